@@ -1,0 +1,54 @@
+Partial Class Form40
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents NumericUpDown3 As NumericUpDown
+    Friend WithEvents DomainUpDown3 As DomainUpDown
+    Friend WithEvents Panel4 As Panel
+    Friend WithEvents Button16 As Button
+    Friend WithEvents Button17 As Button
+    Friend WithEvents Button18 As Button
+    Friend WithEvents Button19 As Button
+    Friend WithEvents Button20 As Button
+    Friend WithEvents Button21 As Button
+    Friend WithEvents Button22 As Button
+    Friend WithEvents Button23 As Button
+    Friend WithEvents Button24 As Button
+    Friend WithEvents Button25 As Button
+    Friend WithEvents Button26 As Button
+    Friend WithEvents Button27 As Button
+    Friend WithEvents Button28 As Button
+    Friend WithEvents Button29 As Button
+    Friend WithEvents Button30 As Button
+    Friend WithEvents Label15 As Label
+    Friend WithEvents Panel5 As Panel
+    Friend WithEvents NumericUpDown4 As NumericUpDown
+    Friend WithEvents DomainUpDown4 As DomainUpDown
+    Friend WithEvents Panel6 As Panel
+    Friend WithEvents Button31 As Button
+    Friend WithEvents Button32 As Button
+    Friend WithEvents Button33 As Button
+    Friend WithEvents Button34 As Button
+    Friend WithEvents Button35 As Button
+    Friend WithEvents Button36 As Button
+    Friend WithEvents Button37 As Button
+    Friend WithEvents Button38 As Button
+    Friend WithEvents Button39 As Button
+    Friend WithEvents Button40 As Button
+    Friend WithEvents Button41 As Button
+    Friend WithEvents Button42 As Button
+    Friend WithEvents Button43 As Button
+    Friend WithEvents Button44 As Button
+    Friend WithEvents Button45 As Button
+    Friend WithEvents Label19 As Label
+    Friend WithEvents Panel7 As Panel
+    Friend WithEvents NumericUpDown5 As NumericUpDown
+    Friend WithEvents DomainUpDown5 As DomainUpDown
+    Friend WithEvents Panel8 As Panel
+    Friend WithEvents Label20 As Label
+    Friend WithEvents Label21 As Label
+    Friend WithEvents Label22 As Label
+    Friend WithEvents CheckBox13 As CheckBox
+    Friend WithEvents CheckBox14 As CheckBox
+    Friend WithEvents CheckBox15 As CheckBox
+End Class
