@@ -511,7 +511,7 @@ Module XAPI2000
     ' __________________________________________________________________________________________________
     Public Sub StrStripLastNulls(ByRef S As String)
         Dim I As Integer
-        I = InStr(1, S, Chr$(0))
+        I = InStr(1, S, Chr(0))
         If I > 1 Then S = Left$(S, I - 1)
         If I = 1 Then S = ""
     End Sub
@@ -523,7 +523,7 @@ Module XAPI2000
         Dim t As String
         Dim I As Integer
         t = ""
-        I = InStr(1, S, Chr$(0))
+        I = InStr(1, S, Chr(0))
         If I > 1 Then t = Left$(S, I - 1)
         If I = 1 Then t = ""
         If I = 0 Then t = S
@@ -686,8 +686,8 @@ Module XAPI2000
         ' after the single native call.
         Dim sFName As String
         Dim sLName As String
-        sFName = New String(Chr$(0), 350)
-        sLName = New String(Chr$(0), 350)
+        sFName = New String(Chr(0), 350)
+        sLName = New String(Chr(0), 350)
         Call PickFirstAndLastName_x(sName, sFName, sLName)
         sFirstName = StrStripLastNullsF(sFName)
         sLastName = StrStripLastNullsF(sLName)
@@ -700,9 +700,9 @@ Module XAPI2000
         Dim sFName As String
         Dim sLName As String
         Dim sMName As String
-        sFName = New String(Chr$(0), 350)
-        sLName = New String(Chr$(0), 350)
-        sMName = New String(Chr$(0), 350)
+        sFName = New String(Chr(0), 350)
+        sLName = New String(Chr(0), 350)
+        sMName = New String(Chr(0), 350)
         Call PickFirstAndLastAndMiddleName_x(sName, sFName, sMName, sLName)
         sFirstName = StrStripLastNullsF(sFName)
         sMidName = StrStripLastNullsF(sMName)
@@ -716,7 +716,7 @@ Module XAPI2000
         Dim I As Integer
         Dim S As String
         I = StringBuilder_Length
-        S = New String(Chr$(0), I)
+        S = New String(Chr(0), I)
         If Not StringBuilder_ToString_x(S, I) Then
             StringBuilder_ToString = ""
             Exit Function
@@ -728,7 +728,7 @@ Module XAPI2000
     Public Function GetFieldValueFromText(ByVal sText As String, ByVal sFieldName As String, ByVal sSep As String) As String
         ' The field value is limited to the 1024-character buffer and cut at its first null.
         Dim Temp As String
-        Temp = New String(Chr$(0), 1024)
+        Temp = New String(Chr(0), 1024)
         Call GetFieldValueFromText_x(sText, sFieldName, sSep, Temp)
         GetFieldValueFromText = StrStripLastNullsF(Temp)
     End Function
@@ -738,8 +738,8 @@ Module XAPI2000
         ' The 300-character allocation is replaced, so only FName plus two nulls reaches the
         ' native routine; the extra null leaves room for one added character plus the terminator.
         Dim S As String
-        S = New String(Chr$(0), 300)
-        S = FName & Chr$(0) & Chr$(0)
+        S = New String(Chr(0), 300)
+        S = FName & Chr(0) & Chr(0)
         Call AppendBackslash_x(S)
         FName = S
         Call StrStripLastNulls(FName)
@@ -750,8 +750,8 @@ Module XAPI2000
         ' Same two-null scheme as AppendBackslash: the edited path can be at most one character
         ' longer than FName.
         Dim S As String
-        S = New String(Chr$(0), 300)
-        S = FName & Chr$(0) & Chr$(0)
+        S = New String(Chr(0), 300)
+        S = FName & Chr(0) & Chr(0)
         Call InsertBackslash_x(S)
         FName = S
         Call StrStripLastNulls(FName)
@@ -762,8 +762,8 @@ Module XAPI2000
         ' Only one null follows FName, so the native edit must not lengthen the path; the
         ' 300-character allocation is replaced before the call.
         Dim S As String
-        S = New String(Chr$(0), 300)
-        S = FName & Chr$(0)
+        S = New String(Chr(0), 300)
+        S = FName & Chr(0)
         Call RemoveDupBackslashes_x(S)
         FName = S
         Call StrStripLastNulls(FName)
@@ -774,8 +774,8 @@ Module XAPI2000
         ' Same one-null scheme as RemoveDupBackslashes, so the result can only keep or lose
         ' characters.
         Dim S As String
-        S = New String(Chr$(0), 300)
-        S = FName & Chr$(0)
+        S = New String(Chr(0), 300)
+        S = FName & Chr(0)
         Call RemoveDupBackslashesEx_x(S)
         FName = S
         Call StrStripLastNulls(FName)
@@ -786,8 +786,8 @@ Module XAPI2000
         ' Same one-null scheme: the path passed in is also the output, and it can only keep or
         ' lose characters.
         Dim S As String
-        S = New String(Chr$(0), 300)
-        S = FName & Chr$(0)
+        S = New String(Chr(0), 300)
+        S = FName & Chr(0)
         Call RemoveLastBackslash_x(S)
         FName = S
         Call StrStripLastNulls(FName)
@@ -799,8 +799,8 @@ Module XAPI2000
         ' plus the terminator, which matches Mid$ clipping Drv to its first three characters; a
         ' shorter Drv is passed whole.
         Dim S, M As String
-        S = New String(Chr$(0), 350)
-        S = Path & Chr$(0) & Chr$(0) & Chr$(0) & Chr$(0)
+        S = New String(Chr(0), 350)
+        S = Path & Chr(0) & Chr(0) & Chr(0) & Chr(0)
         M = Mid$(Drv, 1, 3)
         Call InsertDriveName_x(S, M)
         Path = S
@@ -812,7 +812,7 @@ Module XAPI2000
         Dim S As String
         ' StringBuilder.Length both pads with nulls and truncates, so the buffer is exactly 350
         ' characters, leaving room for an extension longer than the current one.
-        S = (New System.Text.StringBuilder(FName & Chr$(0)) With {.Length = 350}).ToString
+        S = (New System.Text.StringBuilder(FName & Chr(0)) With {.Length = 350}).ToString
         Call ChangeFilenameExt_x(S, Ext)
         FName = S
         Call StrStripLastNulls(FName)
@@ -823,8 +823,8 @@ Module XAPI2000
         Dim Temp As String
         ' The 300-character allocation is replaced by S plus one null, so the locale-formatted
         ' number must not be longer than the input text.
-        Temp = New String(Chr$(0), 300)
-        Temp = S & Chr$(0)
+        Temp = New String(Chr(0), 300)
+        Temp = S & Chr(0)
         Call ConvertToLocaleNumberFormat_x(Temp)
         ConvertToLocaleNumberFormat = StrStripLastNullsF(Temp)
     End Function
@@ -834,7 +834,7 @@ Module XAPI2000
         Dim sAbsolutePath As String
         ' A 512-character buffer receives the absolute path; a False return gives "", so callers
         ' detect failure by the empty string.
-        sAbsolutePath = New String(Chr$(0), 512)
+        sAbsolutePath = New String(Chr(0), 512)
         If Not CreateAbsolutePathFromRelativePath_x(sFromDir, sRelativePath, sAbsolutePath) Then
             CreateAbsolutePathFromRelativePath = ""
             Exit Function
@@ -848,7 +848,7 @@ Module XAPI2000
         ' PathRelativePathTo needs an output buffer of at least MAX_PATH (260) characters, which
         ' 512 covers; 16 is FILE_ATTRIBUTE_DIRECTORY for sFromDir and 128 is FILE_ATTRIBUTE_NORMAL
         ' for sPath, so the first is treated as a folder and the second as a file.
-        sRelativePath = New String(Chr$(0), 512)
+        sRelativePath = New String(Chr(0), 512)
         ' A zero return, for example when the two paths share no common root, becomes an empty
         ' string.
         If 0 = PathRelativePathTo(sRelativePath, sFromDir, 16, sPath, 128) Then
@@ -863,8 +863,8 @@ Module XAPI2000
         ' Only FName plus one null reaches the native routine, so the compacted path must not be
         ' longer than FName; Limit is passed through unchanged.
         Dim S As String
-        S = New String(Chr$(0), 300)
-        S = FName & Chr$(0)
+        S = New String(Chr(0), 300)
+        S = FName & Chr(0)
         Call CreateCompactPath_x(S, Limit)
         CreateCompactPath = StrStripLastNullsF(S)
     End Function
@@ -874,7 +874,7 @@ Module XAPI2000
         ' Directory and FName are inputs only; the joined path is written into a separate
         ' 300-character buffer and cut at its first null.
         Dim S As String
-        S = New String(Chr$(0), 300)
+        S = New String(Chr(0), 300)
         Call CreatePath_x(Directory, FName, S)
         CreatePath = StrStripLastNullsF(S)
     End Function
@@ -883,7 +883,7 @@ Module XAPI2000
     Public Function CreateSystemPath(ByVal FName As String) As String
         ' Same separate 300-character output buffer as CreatePath, with FName as the only input.
         Dim S As String
-        S = New String(Chr$(0), 300)
+        S = New String(Chr(0), 300)
         Call CreateSystemPath_x(FName, S)
         CreateSystemPath = StrStripLastNullsF(S)
     End Function
@@ -900,7 +900,7 @@ Module XAPI2000
         ' The four Extract functions share one scheme: Path is input only, and the extracted part
         ' is written into a fresh 300-character buffer and cut at its first null.
         Dim S As String
-        S = New String(Chr$(0), 300)
+        S = New String(Chr(0), 300)
         Call ExtractDirectory_x(Path, S)
         ExtractDirectory = StrStripLastNullsF(S)
     End Function
@@ -909,7 +909,7 @@ Module XAPI2000
     Public Function ExtractFilename(ByVal Path As String) As String
         ' Same scheme as ExtractDirectory; an empty result is what an unfilled buffer gives.
         Dim S As String
-        S = New String(Chr$(0), 300)
+        S = New String(Chr(0), 300)
         Call ExtractFilename_x(Path, S)
         ExtractFilename = StrStripLastNullsF(S)
     End Function
@@ -917,7 +917,7 @@ Module XAPI2000
     ' __________________________________________________________________________________________________
     Public Function ExtractFilenameExt(ByVal Path As String) As String
         Dim S As String
-        S = New String(Chr$(0), 300)
+        S = New String(Chr(0), 300)
         Call ExtractFilenameExt_x(Path, S)
         ExtractFilenameExt = StrStripLastNullsF(S)
     End Function
@@ -925,7 +925,7 @@ Module XAPI2000
     ' __________________________________________________________________________________________________
     Public Function ExtractNamePart(ByVal Path As String) As String
         Dim S As String
-        S = New String(Chr$(0), 300)
+        S = New String(Chr(0), 300)
         Call ExtractNamePart_x(Path, S)
         ExtractNamePart = StrStripLastNullsF(S)
     End Function
@@ -935,7 +935,7 @@ Module XAPI2000
         ' CmdLine is always overwritten, even when the native call returns False, with the
         ' buffer's text up to its first null, which is "" if nothing was written.
         Dim Temp As String
-        Temp = New String(Chr$(0), 300)
+        Temp = New String(Chr(0), 300)
         GetAssociatedApp = GetAssociatedApp_x(Ext, Temp)
         CmdLine = Temp
         Call StrStripLastNulls(CmdLine)
@@ -946,7 +946,7 @@ Module XAPI2000
         ' Desc is overwritten whatever the result, the same way as CmdLine in GetAssociatedApp, so
         ' test the Boolean rather than the text.
         Dim Temp As String
-        Temp = New String(Chr$(0), 300)
+        Temp = New String(Chr(0), 300)
         GetFilenameExtDescription = GetFilenameExtDescription_x(Ext, Temp)
         Desc = Temp
         Call StrStripLastNulls(Desc)
@@ -965,14 +965,14 @@ Module XAPI2000
         Dim Copyright As String
         Dim Comments As String
         
-        CompanyName = New String(Chr$(0), 300)
-        ProductName = New String(Chr$(0), 300)
-        ProductVersion = New String(Chr$(0), 300)
-        FileDescription = New String(Chr$(0), 300)
-        FileVersion = New String(Chr$(0), 300)
-        InternalName = New String(Chr$(0), 300)
-        Copyright = New String(Chr$(0), 300)
-        Comments = New String(Chr$(0), 300)
+        CompanyName = New String(Chr(0), 300)
+        ProductName = New String(Chr(0), 300)
+        ProductVersion = New String(Chr(0), 300)
+        FileDescription = New String(Chr(0), 300)
+        FileVersion = New String(Chr(0), 300)
+        InternalName = New String(Chr(0), 300)
+        Copyright = New String(Chr(0), 300)
+        Comments = New String(Chr(0), 300)
         
         ' The Boolean result is returned, but the fields below are copied regardless, so on
         ' failure FileVerData gets whatever each buffer holds up to its first null, "" for any
@@ -1004,7 +1004,7 @@ Module XAPI2000
         ' the first BytesToRead characters are kept nulls included, and Buffer is left unchanged
         ' when the call fails.
         Dim Temp As String
-        Temp = New String(Chr$(0), 2060)
+        Temp = New String(Chr(0), 2060)
         If ReadFileDataBytes_x(FName, StartOffset, BytesToRead, Temp) Then
             Buffer = Left$(Temp, BytesToRead)
             ReadFileDataBytes = True
@@ -1029,7 +1029,7 @@ Module XAPI2000
         ' The version text must fit a 128-character buffer and is cut at its first null;
         ' GetOfficeVersionAsStr uses the same size.
         Dim Temp As String
-        Temp = New String(Chr$(0), 128)
+        Temp = New String(Chr(0), 128)
         Call GetWinVersionAsStr_x(Temp)
         GetWinVersionAsStr = StrStripLastNullsF(Temp)
     End Function
@@ -1037,7 +1037,7 @@ Module XAPI2000
     ' __________________________________________________________________________________________________
     Public Function GetOfficeVersionAsStr() As String
         Dim Temp As String
-        Temp = New String(Chr$(0), 128)
+        Temp = New String(Chr(0), 128)
         Call GetOfficeVersionAsStr_x(Temp)
         GetOfficeVersionAsStr = StrStripLastNullsF(Temp)
     End Function
@@ -1048,8 +1048,8 @@ Module XAPI2000
         ' null after the one native call.
         Dim sProc As String
         Dim sVendor As String
-        sProc = New String(Chr$(0), 256)
-        sVendor = New String(Chr$(0), 256)
+        sProc = New String(Chr(0), 256)
+        sVendor = New String(Chr(0), 256)
         Call GetCentralProcessorType_x(sProc, sVendor)
         Processor = sProc
         VendorId = sVendor
@@ -1062,8 +1062,8 @@ Module XAPI2000
         ' Same two-buffer pattern as GetCentralProcessorType, each output 256 characters at most.
         Dim sName As String
         Dim sCompany As String
-        sName = New String(Chr$(0), 256)
-        sCompany = New String(Chr$(0), 256)
+        sName = New String(Chr(0), 256)
+        sCompany = New String(Chr(0), 256)
         Call GetWindowsRegisteredOwner_x(sName, sCompany)
         Name = sName
         Company = sCompany
@@ -1076,7 +1076,7 @@ Module XAPI2000
         ' 260 characters is the Win32 MAX_PATH length, the buffer size all the folder getters
         ' below use.
         Dim S As String
-        S = New String(Chr$(0), 260)
+        S = New String(Chr(0), 260)
         Call GetWindowsDir_x(S)
         GetWindowsDir = StrStripLastNullsF(S)
     End Function
@@ -1084,7 +1084,7 @@ Module XAPI2000
     ' __________________________________________________________________________________________________
     Public Function GetSystemDir() As String
         Dim S As String
-        S = New String(Chr$(0), 260)
+        S = New String(Chr(0), 260)
         Call GetSystemDir_x(S)
         GetSystemDir = StrStripLastNullsF(S)
     End Function
@@ -1092,7 +1092,7 @@ Module XAPI2000
     ' __________________________________________________________________________________________________
     Public Function GetProgramFilesDir() As String
         Dim S As String
-        S = New String(Chr$(0), 260)
+        S = New String(Chr(0), 260)
         Call GetProgramFilesDir_x(S)
         GetProgramFilesDir = StrStripLastNullsF(S)
     End Function
@@ -1100,7 +1100,7 @@ Module XAPI2000
     ' __________________________________________________________________________________________________
     Public Function GetCommonFilesDir() As String
         Dim S As String
-        S = New String(Chr$(0), 260)
+        S = New String(Chr(0), 260)
         Call GetCommonFilesDir_x(S)
         GetCommonFilesDir = StrStripLastNullsF(S)
     End Function
@@ -1108,7 +1108,7 @@ Module XAPI2000
     ' __________________________________________________________________________________________________
     Public Function GetMyDocumentsDir() As String
         Dim S As String
-        S = New String(Chr$(0), 260)
+        S = New String(Chr(0), 260)
         Call GetMyDocumentsDir_x(S)
         GetMyDocumentsDir = StrStripLastNullsF(S)
     End Function
@@ -1116,7 +1116,7 @@ Module XAPI2000
     ' __________________________________________________________________________________________________
     Public Function GetMyPicturesDir() As String
         Dim S As String
-        S = New String(Chr$(0), 260)
+        S = New String(Chr(0), 260)
         Call GetMyPicturesDir_x(S)
         GetMyPicturesDir = StrStripLastNullsF(S)
     End Function
@@ -1124,7 +1124,7 @@ Module XAPI2000
     ' __________________________________________________________________________________________________
     Public Function GetDesktopDir() As String
         Dim S As String
-        S = New String(Chr$(0), 260)
+        S = New String(Chr(0), 260)
         Call GetDesktopDir_x(S)
         GetDesktopDir = StrStripLastNullsF(S)
     End Function
@@ -1132,7 +1132,7 @@ Module XAPI2000
     ' __________________________________________________________________________________________________
     Public Function GetSysAppDataDir() As String
         Dim S As String
-        S = New String(Chr$(0), 260)
+        S = New String(Chr(0), 260)
         Call GetSysAppDataDirectory_x(S)
         GetSysAppDataDir = StrStripLastNullsF(S)
     End Function
@@ -1140,7 +1140,7 @@ Module XAPI2000
     ' __________________________________________________________________________________________________
     Public Function GetSysLocalAppDataDir() As String
         Dim S As String
-        S = New String(Chr$(0), 260)
+        S = New String(Chr(0), 260)
         Call GetSysLocalAppDataDirectory_x(S)
         GetSysLocalAppDataDir = StrStripLastNullsF(S)
     End Function
@@ -1148,7 +1148,7 @@ Module XAPI2000
     ' __________________________________________________________________________________________________
     Public Function GetSysTemplatesDir() As String
         Dim S As String
-        S = New String(Chr$(0), 260)
+        S = New String(Chr(0), 260)
         Call GetSysTemplatesDirectory_x(S)
         GetSysTemplatesDir = StrStripLastNullsF(S)
     End Function
@@ -1156,7 +1156,7 @@ Module XAPI2000
     ' __________________________________________________________________________________________________
     Public Function GetFontDir() As String
         Dim S As String
-        S = New String(Chr$(0), 260)
+        S = New String(Chr(0), 260)
         Call GetFontDir_x(S)
         GetFontDir = StrStripLastNullsF(S)
     End Function
@@ -1167,8 +1167,8 @@ Module XAPI2000
         ' even when the result is False, so test the Boolean rather than the text.
         Dim sName As String
         Dim sFileName As String
-        sName = New String(Chr$(0), 302)
-        sFileName = New String(Chr$(0), 302)
+        sName = New String(Chr(0), 302)
+        sFileName = New String(Chr(0), 302)
         GetFontInformation = GetFontInformation_x(Index, sName, sFileName)
         sFontName = StrStripLastNullsF(sName)
         sFontFileName = StrStripLastNullsF(sFileName)
@@ -1177,7 +1177,7 @@ Module XAPI2000
     ' __________________________________________________________________________________________________
     Public Function GetFontFamilyInformation(ByVal sFontFamilyName As String, ByVal Index As Integer, ByRef sFontFullName As String) As Boolean
         Dim sFullName As String
-        sFullName = New String(Chr$(0), 302)
+        sFullName = New String(Chr(0), 302)
         ' Same rule as GetFontInformation: sFontFullName is replaced even when the Boolean result
         ' is False.
         GetFontFamilyInformation = GetFontFamilyInformation_x(sFontFamilyName, Index, sFullName)
@@ -1187,7 +1187,7 @@ Module XAPI2000
     ' __________________________________________________________________________________________________
     Public Function GetTemporaryDir() As String
         Dim S As String
-        S = New String(Chr$(0), 260)
+        S = New String(Chr(0), 260)
         Call GetTemporaryDir_x(S)
         GetTemporaryDir = StrStripLastNullsF(S)
     End Function
@@ -1197,7 +1197,7 @@ Module XAPI2000
         ' The drive text comes back in a MAX_PATH-sized buffer; "" means the native routine wrote
         ' nothing.
         Dim S As String
-        S = New String(Chr$(0), 260)
+        S = New String(Chr(0), 260)
         Call GetFirstCdRomDrive_x(S)
         GetFirstCdRomDrive = StrStripLastNullsF(S)
     End Function
@@ -1207,7 +1207,7 @@ Module XAPI2000
         ' VolLabel is replaced even when the call fails; GetFileSystem below follows the same
         ' pattern for FS.
         Dim Temp As String
-        Temp = New String(Chr$(0), 260)
+        Temp = New String(Chr(0), 260)
         GetVolumeName = GetVolumeName_x(Drv, Temp)
         VolLabel = Temp
         Call StrStripLastNulls(VolLabel)
@@ -1216,7 +1216,7 @@ Module XAPI2000
     ' __________________________________________________________________________________________________
     Public Function GetFileSystem(ByVal Drv As String, ByRef FS As String) As Boolean
         Dim Temp As String
-        Temp = New String(Chr$(0), 260)
+        Temp = New String(Chr(0), 260)
         GetFileSystem = GetFileSystem_x(Drv, Temp)
         FS = Temp
         Call StrStripLastNulls(FS)
@@ -1237,7 +1237,7 @@ Module XAPI2000
         Dim Temp As String
         ' S is cleared before the call, so a failed read leaves "" rather than stale text; a
         ' successful value is limited to the 1024-character buffer.
-        Temp = New String(Chr$(0), 1024)
+        Temp = New String(Chr(0), 1024)
         S = ""
         GetRegKeyStr = GetRegKeyStr_x(RotKey, SubKey, ValName, Temp)
         If GetRegKeyStr Then
@@ -1278,7 +1278,7 @@ Module XAPI2000
     Public Function HolidayStr(ByVal Code As Integer) As String
         ' Turns a code from HolidayCode into its text through a 260-character buffer.
         Dim S As String
-        S = New String(Chr$(0), 260)
+        S = New String(Chr(0), 260)
         Call GetHolidayStr_x(Code, S)
         HolidayStr = StrStripLastNullsF(S)
     End Function
@@ -1292,7 +1292,7 @@ Module XAPI2000
     ' __________________________________________________________________________________________________
     Public Function SpecialDayStr(ByVal Code As Integer) As String
         Dim S As String
-        S = New String(Chr$(0), 260)
+        S = New String(Chr(0), 260)
         Call GetSpecialDayStr_x(Code, S)
         SpecialDayStr = StrStripLastNullsF(S)
     End Function
@@ -1400,7 +1400,7 @@ DateFormatStr_Err:
     Public Function DayOfWeekStr(ByVal DateVal As Date) As String
         ' The weekday name is written into a 260-character buffer and cut at its first null.
         Dim S As String
-        S = New String(Chr$(0), 260)
+        S = New String(Chr(0), 260)
         Call GetDayOfWeekStr_x(DatePart("yyyy", DateVal), DatePart("m", DateVal), DatePart("d", DateVal), S)
         DayOfWeekStr = StrStripLastNullsF(S)
     End Function
@@ -1409,7 +1409,7 @@ DateFormatStr_Err:
     Public Function MonthStr(ByVal DateVal As Date) As String
         ' Only the month number is passed, so the year and day do not affect the name.
         Dim S As String
-        S = New String(Chr$(0), 260)
+        S = New String(Chr(0), 260)
         Call GetMonthStr_x(DatePart("m", DateVal), S)
         MonthStr = StrStripLastNullsF(S)
     End Function
@@ -1440,11 +1440,11 @@ DateFormatStr_Err:
         ' The 300-character allocation is replaced by the trimmed text plus six nulls, so the
         ' native formatter can lengthen the time by at most five characters and still end with a
         ' terminator.
-        Dim Temp As String = New String(Chr$(0), 300)
+        Dim Temp As String = New String(Chr(0), 300)
         Dim dTime As Date
         On Error GoTo TimeFormatStr_Err
         Temp = Trim(S)
-        Temp &= Chr$(0) & Chr$(0) & Chr$(0) & Chr$(0) & Chr$(0) & Chr$(0)
+        Temp &= Chr(0) & Chr(0) & Chr(0) & Chr(0) & Chr(0) & Chr(0)
         ' CInt(True) is -1 in VB, so bUseSeconds reaches the native routine as -1 or 0.
         Call TimeFormatStr_x(Temp, Separator, CInt(bUseSeconds))
         TimeFormatStr = Temp
@@ -1488,7 +1488,7 @@ TimeFormatStr_Err:
         ' Each locale getter gets its own 300-character buffer, cut at the first null after the
         ' single native call.
         Dim S As String
-        S = New String(Chr$(0), 300)
+        S = New String(Chr(0), 300)
         Call GetLocaleCountryID_x(S)
         GetLocaleCountryID = StrStripLastNullsF(S)
     End Function
@@ -1496,7 +1496,7 @@ TimeFormatStr_Err:
     ' __________________________________________________________________________________________________
     Public Function GetLocaleCountryStr() As String
         Dim S As String
-        S = New String(Chr$(0), 300)
+        S = New String(Chr(0), 300)
         Call GetLocaleCountryStr_x(S)
         GetLocaleCountryStr = StrStripLastNullsF(S)
     End Function
@@ -1504,7 +1504,7 @@ TimeFormatStr_Err:
     ' __________________________________________________________________________________________________
     Public Function GetLocaleCurrency() As String
         Dim S As String
-        S = New String(Chr$(0), 300)
+        S = New String(Chr(0), 300)
         Call GetLocaleCurrency_x(S)
         GetLocaleCurrency = StrStripLastNullsF(S)
     End Function
@@ -1512,7 +1512,7 @@ TimeFormatStr_Err:
     ' __________________________________________________________________________________________________
     Public Function GetLocaleDateFormat() As String
         Dim S As String
-        S = New String(Chr$(0), 300)
+        S = New String(Chr(0), 300)
         Call GetLocaleDateFormat_x(S)
         GetLocaleDateFormat = StrStripLastNullsF(S)
     End Function
@@ -1520,7 +1520,7 @@ TimeFormatStr_Err:
     ' __________________________________________________________________________________________________
     Public Function GetLocaleDateSep() As String
         Dim S As String
-        S = New String(Chr$(0), 300)
+        S = New String(Chr(0), 300)
         Call GetLocaleDateSep_x(S)
         GetLocaleDateSep = StrStripLastNullsF(S)
     End Function
@@ -1528,7 +1528,7 @@ TimeFormatStr_Err:
     ' __________________________________________________________________________________________________
     Public Function GetLocaleDecimalDelimiter() As String
         Dim S As String
-        S = New String(Chr$(0), 300)
+        S = New String(Chr(0), 300)
         Call GetLocaleDecimalDelimiter_x(S)
         GetLocaleDecimalDelimiter = StrStripLastNullsF(S)
     End Function
@@ -1536,7 +1536,7 @@ TimeFormatStr_Err:
     ' __________________________________________________________________________________________________
     Public Function GetLocaleLanguageID() As String
         Dim S As String
-        S = New String(Chr$(0), 300)
+        S = New String(Chr(0), 300)
         Call GetLocaleLanguageID_x(S)
         GetLocaleLanguageID = StrStripLastNullsF(S)
     End Function
@@ -1544,7 +1544,7 @@ TimeFormatStr_Err:
     ' __________________________________________________________________________________________________
     Public Function GetLocaleLanguageStr() As String
         Dim S As String
-        S = New String(Chr$(0), 300)
+        S = New String(Chr(0), 300)
         Call GetLocaleLanguageStr_x(S)
         GetLocaleLanguageStr = StrStripLastNullsF(S)
     End Function
@@ -1552,7 +1552,7 @@ TimeFormatStr_Err:
     ' __________________________________________________________________________________________________
     Public Function GetLocaleThousandDelimiter() As String
         Dim S As String
-        S = New String(Chr$(0), 300)
+        S = New String(Chr(0), 300)
         Call GetLocaleThousandDelimiter_x(S)
         GetLocaleThousandDelimiter = StrStripLastNullsF(S)
     End Function
@@ -1560,7 +1560,7 @@ TimeFormatStr_Err:
     ' __________________________________________________________________________________________________
     Public Function GetLocaleTimeFormat() As String
         Dim S As String
-        S = New String(Chr$(0), 300)
+        S = New String(Chr(0), 300)
         Call GetLocaleTimeFormat_x(S)
         GetLocaleTimeFormat = StrStripLastNullsF(S)
     End Function
@@ -1568,7 +1568,7 @@ TimeFormatStr_Err:
     ' __________________________________________________________________________________________________
     Public Function GetLocaleTimeSep() As String
         Dim S As String
-        S = New String(Chr$(0), 300)
+        S = New String(Chr(0), 300)
         Call GetLocaleTimeSep_x(S)
         GetLocaleTimeSep = StrStripLastNullsF(S)
     End Function
@@ -1576,7 +1576,7 @@ TimeFormatStr_Err:
     ' __________________________________________________________________________________________________
     Public Function GetLocaleTimeZoneStr() As String
         Dim S As String
-        S = New String(Chr$(0), 300)
+        S = New String(Chr(0), 300)
         Call GetLocaleTimeZoneStr_x(S)
         GetLocaleTimeZoneStr = StrStripLastNullsF(S)
     End Function
@@ -1587,7 +1587,7 @@ TimeFormatStr_Err:
         ' otherwise Psw is overwritten with the buffer's text up to its first null, even when the
         ' call fails.
         Dim Temp As String
-        Temp = New String(Chr$(0), 300)
+        Temp = New String(Chr(0), 300)
         If FName <> "" Then
             PswLoadPassword = PswLoadPassword_x(FName, Temp, Key1, Key2)
             Psw = Temp
@@ -1601,7 +1601,7 @@ TimeFormatStr_Err:
     Public Function UnPackLongToCnr(ByVal Cnr As Integer) As String
         ' Turns the packed Integer back into text through a 300-character buffer.
         Dim S As String
-        S = New String(Chr$(0), 300)
+        S = New String(Chr(0), 300)
         Call UnPackLongToCnr_x(Cnr, S)
         UnPackLongToCnr = StrStripLastNullsF(S)
     End Function
@@ -1611,9 +1611,9 @@ TimeFormatStr_Err:
         ' An empty S returns False with no call and S unchanged; otherwise only S plus one null
         ' reaches the native routine, so the adjusted name must not be longer than the original.
         Dim Temp As String
-        Temp = New String(Chr$(0), 500)
+        Temp = New String(Chr(0), 500)
         If S <> "" Then
-            Temp = S & Chr$(0)
+            Temp = S & Chr(0)
             AdjustCompanyName = AdjustCompanyName_x(Temp)
             S = Temp
             Call StrStripLastNulls(S)
@@ -1627,9 +1627,9 @@ TimeFormatStr_Err:
         ' An empty PostNr is left as it was; otherwise the text plus one null is reformatted in
         ' place and cut at its first null.
         Dim Temp As String
-        Temp = New String(Chr$(0), 300)
+        Temp = New String(Chr(0), 300)
         If PostNr <> "" Then
-            Temp = PostNr & Chr$(0)
+            Temp = PostNr & Chr(0)
             Call XPNrFormatPnr_x(Temp, IncludeSpace)
             PostNr = Temp
             Call StrStripLastNulls(PostNr)
@@ -1641,7 +1641,7 @@ TimeFormatStr_Err:
         ' An empty PostNr returns 6 without a native call and leaves Place unchanged; otherwise
         ' the native status is returned and Place is overwritten from the 300-character buffer.
         Dim Temp As String
-        Temp = New String(Chr$(0), 300)
+        Temp = New String(Chr(0), 300)
         If PostNr <> "" Then
             XPNrGetPlace = XPNrGetPlace_x(PostNr, Temp)
             Place = Temp
@@ -1718,7 +1718,7 @@ TimeFormatStr_Err:
         ' S is overwritten with the converted digits from a 300-character buffer, cut at the first
         ' null.
         Dim Temp As String
-        Temp = New String(Chr$(0), 300)
+        Temp = New String(Chr(0), 300)
         Call ConvertLongToString_x(X, Temp, Radix)
         S = Temp
         Call StrStripLastNulls(S)
@@ -1728,7 +1728,7 @@ TimeFormatStr_Err:
     Public Function ConvertRGBValueToHexString(ByVal RGBColor As Integer) As String
         ' The hex text is written into a 300-character buffer and cut at its first null.
         Dim Temp As String
-        Temp = New String(Chr$(0), 300)
+        Temp = New String(Chr(0), 300)
         Call ConvertRGBValueToHexString_x(RGBColor, Temp)
         ConvertRGBValueToHexString = StrStripLastNullsF(Temp)
     End Function
