@@ -56,8 +56,8 @@ Partial Public Class Form17
         ' Shows the position marker beside the first block before its work begins. Its Top is
         ' moved to 499, 548 and 599 as each block finishes, so the marker's height tracks which
         ' block is next.
-        Form17.PictureBox1.Visible = True
-        Form17.PictureBox1.Top = 450
+        Me.PictureBox1.Visible = True
+        Me.PictureBox1.Top = 450
 
 
         'TESTAR FLYTANDE GRUPPSPÄRR 1 + 2 + 3 + 4
@@ -903,28 +903,28 @@ Partial Public Class Form17
             '*******************************************************************
             'REDOVISNING FLYTANDE GRUPP SPÄRR 1
             '*******************************************************************
-            Form17.DataGridView7.Rows.Add()
+            Me.DataGridView7.Rows.Add()
             ' Block 1's figures always go to grid row 0. Cell 1 holds the kept count and cell 3
             ' the removed count; cells 2 and 4 hold their shares of this block's input.
-            Form17.DataGridView7.Rows(0).Cells(0).Value = "Flytande grupper nr:1"
+            Me.DataGridView7.Rows(0).Cells(0).Value = "Flytande grupper nr:1"
             ' The kept count goes in as a Single. For a block that ran, it is a whole number
             ' between 0 and the block's input count.
-            Form17.DataGridView7.Rows(0).Cells(1).Value = antal_summarader_hittade
+            Me.DataGridView7.Rows(0).Cells(1).Value = antal_summarader_hittade
             ' Percentages keep two decimals by truncation: 10000 * kept / input, cut down by Int,
             ' then divided by 100. Example: 1234 kept of 5000 gives 2468 after Int, shown as
             ' 24.68.
-            Form17.DataGridView7.Rows(0).Cells(2).Value = Int(10000 * antal_summarader_hittade / antalet_kombinationer_utgangsram) / 100
+            Me.DataGridView7.Rows(0).Cells(2).Value = Int(10000 * antal_summarader_hittade / antalet_kombinationer_utgangsram) / 100
             ' Removed rows are measured against the row count before this block. That count is
             ' still unchanged here, because the reassignment comes after the grid is filled.
-            Form17.DataGridView7.Rows(0).Cells(3).Value = antalet_kombinationer_utgangsram - antal_summarader_hittade
+            Me.DataGridView7.Rows(0).Cells(3).Value = antalet_kombinationer_utgangsram - antal_summarader_hittade
             ' The removed share is truncated the same way, so the kept and removed percentages can
             ' add up to slightly less than 100. Example: 1 kept of 3 gives 33.33 and 2 removed
             ' gives 66.66, a total of 99.99.
-            Form17.DataGridView7.Rows(0).Cells(4).Value = Int(10000 * (antalet_kombinationer_utgangsram - antal_summarader_hittade) / antalet_kombinationer_utgangsram) / 100
+            Me.DataGridView7.Rows(0).Cells(4).Value = Int(10000 * (antalet_kombinationer_utgangsram - antal_summarader_hittade) / antalet_kombinationer_utgangsram) / 100
             ' Cell 5 divides by antalet_kombinationer_grundram_fast instead, so it shows the
             ' survivors as a share of that fixed total rather than of this block's input. Example:
             ' 500 kept against 20000 gives 2.5.
-            Form17.DataGridView7.Rows(0).Cells(5).Value = Int(10000 * antal_summarader_hittade / antalet_kombinationer_grundram_fast) / 100
+            Me.DataGridView7.Rows(0).Cells(5).Value = Int(10000 * antal_summarader_hittade / antalet_kombinationer_grundram_fast) / 100
 
 
             ' Shrinking the row count here is what chains the blocks: the next block's loop runs
@@ -943,9 +943,9 @@ Partial Public Class Form17
         Label20.Text = "100%"
         Label20.BackColor = Color.LightGreen
 
-        Form17.PictureBox1.Visible = True
+        Me.PictureBox1.Visible = True
         ' Moves the marker down to the second block's position before block 2 begins.
-        Form17.PictureBox1.Top = 499
+        Me.PictureBox1.Top = 499
 
 
         '-----------------------------------------------------------------------------------
@@ -1705,19 +1705,19 @@ Partial Public Class Form17
             '*******************************************************************
             'REDOVISNING FLYTANDE GRUPP SPÄRR 2
             '*******************************************************************
-            Form17.DataGridView7.Rows.Add()
+            Me.DataGridView7.Rows.Add()
             ' Block 2's figures go to grid row 1, with the same cell layout as block 1's row.
-            Form17.DataGridView7.Rows(1).Cells(0).Value = "Flytande grupper nr:2"
-            Form17.DataGridView7.Rows(1).Cells(1).Value = antal_summarader_hittade
+            Me.DataGridView7.Rows(1).Cells(0).Value = "Flytande grupper nr:2"
+            Me.DataGridView7.Rows(1).Cells(1).Value = antal_summarader_hittade
             ' The kept share is relative to block 2's input, which is block 1's kept count when
             ' block 1 ran, so shares across chained blocks multiply. Example: 50 % kept in each of
             ' two blocks leaves 25 % of the first block's input.
-            Form17.DataGridView7.Rows(1).Cells(2).Value = Int(10000 * antal_summarader_hittade / antalet_kombinationer_utgangsram) / 100
-            Form17.DataGridView7.Rows(1).Cells(3).Value = antalet_kombinationer_utgangsram - antal_summarader_hittade
-            Form17.DataGridView7.Rows(1).Cells(4).Value = Int(10000 * (antalet_kombinationer_utgangsram - antal_summarader_hittade) / antalet_kombinationer_utgangsram) / 100
+            Me.DataGridView7.Rows(1).Cells(2).Value = Int(10000 * antal_summarader_hittade / antalet_kombinationer_utgangsram) / 100
+            Me.DataGridView7.Rows(1).Cells(3).Value = antalet_kombinationer_utgangsram - antal_summarader_hittade
+            Me.DataGridView7.Rows(1).Cells(4).Value = Int(10000 * (antalet_kombinationer_utgangsram - antal_summarader_hittade) / antalet_kombinationer_utgangsram) / 100
             ' Cell 5 still divides by the fixed total, so across grid rows 0 to 3 it shows the
             ' cumulative shrinkage rather than each block's own.
-            Form17.DataGridView7.Rows(1).Cells(5).Value = Int(10000 * antal_summarader_hittade / antalet_kombinationer_grundram_fast) / 100
+            Me.DataGridView7.Rows(1).Cells(5).Value = Int(10000 * antal_summarader_hittade / antalet_kombinationer_grundram_fast) / 100
 
             ' Block 3's loop will run over this reduced count, and block 4's loop over whatever
             ' count block 3 then leaves.
@@ -1729,9 +1729,9 @@ Partial Public Class Form17
         Label29.Text = "100%"
         Label29.BackColor = Color.LightGreen
 
-        Form17.PictureBox1.Visible = True
+        Me.PictureBox1.Visible = True
         ' Moves the marker down to the third block's position.
-        Form17.PictureBox1.Top = 548
+        Me.PictureBox1.Top = 548
         '-----------------------------------------------------------------------------------
         '******************SLUT PÅ RAD 2 ********************************
         '-----------------------------------------------------------------------------------
@@ -2412,18 +2412,18 @@ Partial Public Class Form17
             '*******************************************************************
             'REDOVISNING FLYTANDE GRUPP SPÄRR 3
             '*******************************************************************
-            Form17.DataGridView7.Rows.Add()
+            Me.DataGridView7.Rows.Add()
             ' Block 3's figures go to grid row 2.
-            Form17.DataGridView7.Rows(2).Cells(0).Value = "Flytande grupper nr:3"
-            Form17.DataGridView7.Rows(2).Cells(1).Value = antal_summarader_hittade
+            Me.DataGridView7.Rows(2).Cells(0).Value = "Flytande grupper nr:3"
+            Me.DataGridView7.Rows(2).Cells(1).Value = antal_summarader_hittade
             ' The share is relative to block 3's own input count, which is still unchanged when
             ' this line runs.
-            Form17.DataGridView7.Rows(2).Cells(2).Value = Int(10000 * antal_summarader_hittade / antalet_kombinationer_utgangsram) / 100
-            Form17.DataGridView7.Rows(2).Cells(3).Value = antalet_kombinationer_utgangsram - antal_summarader_hittade
-            Form17.DataGridView7.Rows(2).Cells(4).Value = Int(10000 * (antalet_kombinationer_utgangsram - antal_summarader_hittade) / antalet_kombinationer_utgangsram) / 100
+            Me.DataGridView7.Rows(2).Cells(2).Value = Int(10000 * antal_summarader_hittade / antalet_kombinationer_utgangsram) / 100
+            Me.DataGridView7.Rows(2).Cells(3).Value = antalet_kombinationer_utgangsram - antal_summarader_hittade
+            Me.DataGridView7.Rows(2).Cells(4).Value = Int(10000 * (antalet_kombinationer_utgangsram - antal_summarader_hittade) / antalet_kombinationer_utgangsram) / 100
             ' The share of the fixed total, which keeps shrinking from row to row as each enabled
             ' block removes rows.
-            Form17.DataGridView7.Rows(2).Cells(5).Value = Int(10000 * antal_summarader_hittade / antalet_kombinationer_grundram_fast) / 100
+            Me.DataGridView7.Rows(2).Cells(5).Value = Int(10000 * antal_summarader_hittade / antalet_kombinationer_grundram_fast) / 100
 
 
             ' After this, block 4 loops over only block 3's survivors.
@@ -2436,9 +2436,9 @@ Partial Public Class Form17
         Label33.Text = "100%"
         Label33.BackColor = Color.LightGreen
 
-        Form17.PictureBox1.Visible = True
+        Me.PictureBox1.Visible = True
         ' Moves the marker down to the fourth block's position.
-        Form17.PictureBox1.Top = 599
+        Me.PictureBox1.Top = 599
         '-----------------------------------------------------------------------------------
         '******************SLUT PÅ RAD 3 ********************************
         '-----------------------------------------------------------------------------------
@@ -3116,19 +3116,19 @@ Partial Public Class Form17
             '*******************************************************************
             'REDOVISNING FLYTANDE GRUPP SPÄRR 4
             '*******************************************************************
-            Form17.DataGridView7.Rows.Add()
-            Form17.DataGridView7.Rows.Add()
-            Form17.DataGridView7.Rows.Add()
-            Form17.DataGridView7.Rows.Add()
+            Me.DataGridView7.Rows.Add()
+            Me.DataGridView7.Rows.Add()
+            Me.DataGridView7.Rows.Add()
+            Me.DataGridView7.Rows.Add()
             ' Block 4's figures go to grid row 3.
-            Form17.DataGridView7.Rows(3).Cells(0).Value = "Flytande grupper nr:4"
-            Form17.DataGridView7.Rows(3).Cells(1).Value = antal_summarader_hittade
+            Me.DataGridView7.Rows(3).Cells(0).Value = "Flytande grupper nr:4"
+            Me.DataGridView7.Rows(3).Cells(1).Value = antal_summarader_hittade
             ' The share is relative to block 4's own input, using the same two-decimal truncation.
-            Form17.DataGridView7.Rows(3).Cells(2).Value = Int(10000 * antal_summarader_hittade / antalet_kombinationer_utgangsram) / 100
-            Form17.DataGridView7.Rows(3).Cells(3).Value = antalet_kombinationer_utgangsram - antal_summarader_hittade
-            Form17.DataGridView7.Rows(3).Cells(4).Value = Int(10000 * (antalet_kombinationer_utgangsram - antal_summarader_hittade) / antalet_kombinationer_utgangsram) / 100
+            Me.DataGridView7.Rows(3).Cells(2).Value = Int(10000 * antal_summarader_hittade / antalet_kombinationer_utgangsram) / 100
+            Me.DataGridView7.Rows(3).Cells(3).Value = antalet_kombinationer_utgangsram - antal_summarader_hittade
+            Me.DataGridView7.Rows(3).Cells(4).Value = Int(10000 * (antalet_kombinationer_utgangsram - antal_summarader_hittade) / antalet_kombinationer_utgangsram) / 100
             ' The last cell 5 shows what fraction of the fixed total survives every enabled block.
-            Form17.DataGridView7.Rows(3).Cells(5).Value = Int(10000 * antal_summarader_hittade / antalet_kombinationer_grundram_fast) / 100
+            Me.DataGridView7.Rows(3).Cells(5).Value = Int(10000 * antal_summarader_hittade / antalet_kombinationer_grundram_fast) / 100
 
 
             ' After this, the row count holds the final number of rows that passed all enabled

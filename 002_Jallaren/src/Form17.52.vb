@@ -71,21 +71,21 @@ Partial Public Class Form17
 
             ' Percent truncated to two decimals. Example: 3 of 8 filters gives 10000 * 3 / 8 =
             ' 3750, and Int(3750) / 100 = 37.5.
-            Form17.Label6.Text = "Testade  " & Int(10000 * testade_utgangsrader / totalt_antal_utgangsfilter) / 100 & " %"
+            Me.Label6.Text = "Testade  " & Int(10000 * testade_utgangsrader / totalt_antal_utgangsfilter) / 100 & " %"
 
-            Form17.DataGridView2.Rows.Add()
+            Me.DataGridView2.Rows.Add()
             antalfilter = antalfilter + 1
             ' The columns are, in order: filter kind, filter number, rows kept, percent kept of
             ' this pass's input, rows removed, percent removed, and percent kept of
             ' antalet_kombinationer_grundram_fast. Example: 37 kept of 120 gives Int(3083.33) /
             ' 100 = 30.83 and 83 removed.
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(0).Value = "U-Poängsumma "
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(1).Value = aktivt_tvingatfilter(17, j)
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(2).Value = antaleliminerade
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(3).Value = Int(10000 * antaleliminerade / antalet_kombinationer_utgangsram) / 100
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(4).Value = antalet_kombinationer_utgangsram - antaleliminerade
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(5).Value = Int(10000 * (antalet_kombinationer_utgangsram - antaleliminerade) / antalet_kombinationer_utgangsram) / 100
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(6).Value = Int(10000 * (antaleliminerade / antalet_kombinationer_grundram_fast)) / 100
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(0).Value = "U-Poängsumma "
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(1).Value = aktivt_tvingatfilter(17, j)
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(2).Value = antaleliminerade
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(3).Value = Int(10000 * antaleliminerade / antalet_kombinationer_utgangsram) / 100
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(4).Value = antalet_kombinationer_utgangsram - antaleliminerade
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(5).Value = Int(10000 * (antalet_kombinationer_utgangsram - antaleliminerade) / antalet_kombinationer_utgangsram) / 100
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(6).Value = Int(10000 * (antaleliminerade / antalet_kombinationer_grundram_fast)) / 100
 
             ' Must come after the grid cells, which still need the pre-filter count as their
             ' denominator.
@@ -175,17 +175,17 @@ Partial Public Class Form17
 
             testade_utgangsrader = testade_utgangsrader + 1
 
-            Form17.Label6.Text = "Testade  " & Int(10000 * testade_utgangsrader / totalt_antal_utgangsfilter) / 100 & " %"
+            Me.Label6.Text = "Testade  " & Int(10000 * testade_utgangsrader / totalt_antal_utgangsfilter) / 100 & " %"
 
-            Form17.DataGridView2.Rows.Add()
+            Me.DataGridView2.Rows.Add()
             antalfilter = antalfilter + 1
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(0).Value = "U-Differenser"
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(1).Value = aktivt_tvingatfilter(16, j)
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(2).Value = antaleliminerade
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(3).Value = Int(10000 * antaleliminerade / antalet_kombinationer_utgangsram) / 100
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(4).Value = antalet_kombinationer_utgangsram - antaleliminerade
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(5).Value = Int(10000 * (antalet_kombinationer_utgangsram - antaleliminerade) / antalet_kombinationer_utgangsram) / 100
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(6).Value = Int(10000 * (antaleliminerade / antalet_kombinationer_grundram_fast)) / 100
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(0).Value = "U-Differenser"
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(1).Value = aktivt_tvingatfilter(16, j)
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(2).Value = antaleliminerade
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(3).Value = Int(10000 * antaleliminerade / antalet_kombinationer_utgangsram) / 100
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(4).Value = antalet_kombinationer_utgangsram - antaleliminerade
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(5).Value = Int(10000 * (antalet_kombinationer_utgangsram - antaleliminerade) / antalet_kombinationer_utgangsram) / 100
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(6).Value = Int(10000 * (antaleliminerade / antalet_kombinationer_grundram_fast)) / 100
 
             ' Later filters and later Kontrollera_ subs read only the first
             ' antalet_kombinationer_utgangsram entries.
@@ -292,17 +292,17 @@ Label1:
 
             testade_utgangsrader = testade_utgangsrader + 1
 
-            Form17.Label6.Text = "Testade  " & Int(10000 * testade_utgangsrader / totalt_antal_utgangsfilter) / 100 & " %"
+            Me.Label6.Text = "Testade  " & Int(10000 * testade_utgangsrader / totalt_antal_utgangsfilter) / 100 & " %"
 
-            Form17.DataGridView2.Rows.Add()
+            Me.DataGridView2.Rows.Add()
             antalfilter = antalfilter + 1
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(0).Value = "U-Inverser"
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(1).Value = aktivt_tvingatfilter(15, j)
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(2).Value = antaleliminerade
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(3).Value = Int(10000 * antaleliminerade / antalet_kombinationer_utgangsram) / 100
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(4).Value = antalet_kombinationer_utgangsram - antaleliminerade
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(5).Value = Int(10000 * (antalet_kombinationer_utgangsram - antaleliminerade) / antalet_kombinationer_utgangsram) / 100
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(6).Value = Int(10000 * (antaleliminerade / antalet_kombinationer_grundram_fast)) / 100
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(0).Value = "U-Inverser"
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(1).Value = aktivt_tvingatfilter(15, j)
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(2).Value = antaleliminerade
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(3).Value = Int(10000 * antaleliminerade / antalet_kombinationer_utgangsram) / 100
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(4).Value = antalet_kombinationer_utgangsram - antaleliminerade
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(5).Value = Int(10000 * (antalet_kombinationer_utgangsram - antaleliminerade) / antalet_kombinationer_utgangsram) / 100
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(6).Value = Int(10000 * (antaleliminerade / antalet_kombinationer_grundram_fast)) / 100
 
             antalet_kombinationer_utgangsram = antaleliminerade
 
@@ -400,17 +400,17 @@ Label1:
 
             testade_utgangsrader = testade_utgangsrader + 1
 
-            Form17.Label6.Text = "Testade  " & Int(10000 * testade_utgangsrader / totalt_antal_utgangsfilter) / 100 & " %"
+            Me.Label6.Text = "Testade  " & Int(10000 * testade_utgangsrader / totalt_antal_utgangsfilter) / 100 & " %"
 
-            Form17.DataGridView2.Rows.Add()
+            Me.DataGridView2.Rows.Add()
             antalfilter = antalfilter + 1
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(0).Value = "U-Inverstyp"
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(1).Value = aktivt_tvingatfilter(14, j)
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(2).Value = antaleliminerade
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(3).Value = Int(10000 * antaleliminerade / antalet_kombinationer_utgangsram) / 100
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(4).Value = antalet_kombinationer_utgangsram - antaleliminerade
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(5).Value = Int(10000 * (antalet_kombinationer_utgangsram - antaleliminerade) / antalet_kombinationer_utgangsram) / 100
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(6).Value = Int(10000 * (antaleliminerade / antalet_kombinationer_grundram_fast)) / 100
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(0).Value = "U-Inverstyp"
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(1).Value = aktivt_tvingatfilter(14, j)
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(2).Value = antaleliminerade
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(3).Value = Int(10000 * antaleliminerade / antalet_kombinationer_utgangsram) / 100
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(4).Value = antalet_kombinationer_utgangsram - antaleliminerade
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(5).Value = Int(10000 * (antalet_kombinationer_utgangsram - antaleliminerade) / antalet_kombinationer_utgangsram) / 100
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(6).Value = Int(10000 * (antaleliminerade / antalet_kombinationer_grundram_fast)) / 100
 
             antalet_kombinationer_utgangsram = antaleliminerade
 
@@ -508,17 +508,17 @@ Label1:
             testade_utgangsrader = testade_utgangsrader + 1
 
 
-            Form17.Label6.Text = "Testade  " & Int(10000 * testade_utgangsrader / totalt_antal_utgangsfilter) / 100 & " %"
+            Me.Label6.Text = "Testade  " & Int(10000 * testade_utgangsrader / totalt_antal_utgangsfilter) / 100 & " %"
 
-            Form17.DataGridView2.Rows.Add()
+            Me.DataGridView2.Rows.Add()
             antalfilter = antalfilter + 1
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(0).Value = "U-Sekvenser"
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(1).Value = aktivt_tvingatfilter(13, j)
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(2).Value = antaleliminerade
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(3).Value = Int(10000 * antaleliminerade / antalet_kombinationer_utgangsram) / 100
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(4).Value = antalet_kombinationer_utgangsram - antaleliminerade
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(5).Value = Int(10000 * (antalet_kombinationer_utgangsram - antaleliminerade) / antalet_kombinationer_utgangsram) / 100
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(6).Value = Int(10000 * (antaleliminerade / antalet_kombinationer_grundram_fast)) / 100
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(0).Value = "U-Sekvenser"
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(1).Value = aktivt_tvingatfilter(13, j)
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(2).Value = antaleliminerade
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(3).Value = Int(10000 * antaleliminerade / antalet_kombinationer_utgangsram) / 100
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(4).Value = antalet_kombinationer_utgangsram - antaleliminerade
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(5).Value = Int(10000 * (antalet_kombinationer_utgangsram - antaleliminerade) / antalet_kombinationer_utgangsram) / 100
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(6).Value = Int(10000 * (antaleliminerade / antalet_kombinationer_grundram_fast)) / 100
 
             antalet_kombinationer_utgangsram = antaleliminerade
             My.Application.DoEvents()
@@ -609,17 +609,17 @@ Label1:
 
             testade_utgangsrader = testade_utgangsrader + 1
 
-            Form17.Label6.Text = "Testade  " & Int(10000 * testade_utgangsrader / totalt_antal_utgangsfilter) / 100 & " %"
+            Me.Label6.Text = "Testade  " & Int(10000 * testade_utgangsrader / totalt_antal_utgangsfilter) / 100 & " %"
 
-            Form17.DataGridView2.Rows.Add()
+            Me.DataGridView2.Rows.Add()
             antalfilter = antalfilter + 1
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(0).Value = "U-Sekvenstyper"
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(1).Value = aktivt_tvingatfilter(12, j)
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(2).Value = antaleliminerade
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(3).Value = Int(10000 * antaleliminerade / antalet_kombinationer_utgangsram) / 100
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(4).Value = antalet_kombinationer_utgangsram - antaleliminerade
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(5).Value = Int(10000 * (antalet_kombinationer_utgangsram - antaleliminerade) / antalet_kombinationer_utgangsram) / 100
-            Form17.DataGridView2.Rows(antalfilter - 1).Cells(6).Value = Int(10000 * (antaleliminerade / antalet_kombinationer_grundram_fast)) / 100
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(0).Value = "U-Sekvenstyper"
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(1).Value = aktivt_tvingatfilter(12, j)
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(2).Value = antaleliminerade
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(3).Value = Int(10000 * antaleliminerade / antalet_kombinationer_utgangsram) / 100
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(4).Value = antalet_kombinationer_utgangsram - antaleliminerade
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(5).Value = Int(10000 * (antalet_kombinationer_utgangsram - antaleliminerade) / antalet_kombinationer_utgangsram) / 100
+            Me.DataGridView2.Rows(antalfilter - 1).Cells(6).Value = Int(10000 * (antaleliminerade / antalet_kombinationer_grundram_fast)) / 100
 
             ' Same handoff as the other filters: the next forced filter works on the reduced set.
             antalet_kombinationer_utgangsram = antaleliminerade

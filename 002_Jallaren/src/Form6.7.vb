@@ -294,4 +294,109 @@ Partial Public Class Form6
         End If
     End Sub
 
+    ''' <summary>
+    ''' Hides every tracked panel and clears its aktivtformular flag, as the other handlers do
+    ''' before they show their own panel at 140, 347.
+    ''' </summary>
+    Private Sub Doljpanelerna()
+        knapptryck = True : Form7.DataGridView1.CurrentCell = Form7.DataGridView1(0, 0)
+        If aktivtformular(5) = True Then Form5.Hide() : aktivtformular(5) = False
+        If aktivtformular(9) = True Then Form9.Hide() : aktivtformular(9) = False
+        If aktivtformular(10) = True Then Form10.Hide() : aktivtformular(10) = False
+        If aktivtformular(11) = True Then Form11.Hide() : aktivtformular(11) = False
+        If aktivtformular(12) = True Then Form12.Hide() : aktivtformular(12) = False
+        If aktivtformular(13) = True Then Form13.Hide() : aktivtformular(13) = False
+        If aktivtformular(14) = True Then Form14.Hide() : aktivtformular(14) = False
+        If aktivtformular(15) = True Then Form15.Hide() : aktivtformular(15) = False
+        If aktivtformular(16) = True Then Form16.Hide() : aktivtformular(16) = False
+        If aktivtformular(17) = True Then Form17.Hide() : aktivtformular(17) = False
+        If aktivtformular(19) = True Then aktivtformular(19) = False : Form19.Hide()
+        If aktivtformular(20) = True Then Form20.Hide() : aktivtformular(20) = False
+        If aktivtformular(21) = True Then Form21.Hide() : aktivtformular(21) = False
+        If aktivtformular(22) = True Then Form22.Hide() : aktivtformular(22) = False
+        If aktivtformular(23) = True Then aktivtformular(23) = False : Form23.Hide()
+        If aktivtformular(24) = True Then aktivtformular(24) = False : Form24.Hide()
+        If aktivtformular(25) = True Then Form25.Hide() : aktivtformular(25) = False
+        If aktivtformular(26) = True Then Form26.Hide() : aktivtformular(26) = False
+        If aktivtformular(27) = True Then aktivtformular(27) = False : Form27.Hide()
+        If aktivtformular(28) = True Then Form28.Hide() : aktivtformular(28) = False
+        If aktivtformular(29) = True Then aktivtformular(29) = False : Form29.Hide()
+        If aktivtformular(30) = True Then Form30.Hide() : aktivtformular(30) = False
+        If aktivtformular(31) = True Then Form31.Hide() : aktivtformular(31) = False
+        If aktivtformular(32) = True Then Form32.Hide() : aktivtformular(32) = False
+        If aktivtformular(33) = True Then Form33.Hide() : aktivtformular(33) = False
+        If aktivtformular(34) = True Then Form34.Hide() : aktivtformular(34) = False
+        If aktivtformular(35) = True Then Form35.Hide() : aktivtformular(35) = False
+        If aktivtformular(36) = True Then Form36.Hide() : aktivtformular(36) = False
+        If aktivtformular(37) = True Then Form37.Hide() : aktivtformular(37) = False
+        If aktivtformular(39) = True Then Form39.Hide() : aktivtformular(39) = False
+        If aktivtformular(73) = True Then Form73.Hide() : aktivtformular(73) = False
+        If aktivtformular(77) = True Then Form77.Hide() : aktivtformular(77) = False
+        If aktivtformular(95) = True Then aktivtformular(95) = False : Form95.Hide()
+    End Sub
+
+    ''' <summary>
+    ''' Opens Form35, the point-difference tables (filters 91 to 98, shown in this button's colour by
+    ''' Laddaform35), on table A.
+    ''' </summary>
+    Private Sub Button13_Click(sender As System.Object, e As System.EventArgs) Handles Button13.Click
+        Doljpanelerna()
+        Form35.Top = 347 : Form35.Left = -5000 : Form35.Visible = True : Form35.Left = 140
+        aktivtformular(35) = True
+        Form35.Show()
+        antal_poangdiff_aktiv_tabell_grundram = 1
+        Form35.ComboBox1.Text = textbox_poangdiff_grundram(1, 1)
+        Form35.ComboBox2.Text = textbox_poangdiff_grundram(1, 2)
+        Form35.Check_tabell_visa()
+        Form35.Ritagraf()
+        Form35.TextBox49.Text = etabell_max_sft_poangdiff_grundrgam(antal_poangdiff_aktiv_tabell_grundram)
+        Form35.TextBox48.Text = etabell_min_sft_poangdiff_grundrgam(antal_poangdiff_aktiv_tabell_grundram)
+        Form35.Label35.Text = "Tabell A"
+        Form35.Button117.BackColor = Color.Gold
+        Form35.Visa_vita_tabellen()
+    End Sub
+
+    ''' <summary>
+    ''' Opens Form34, the point-sum tables (its check paints this button), on table A.
+    ''' </summary>
+    Private Sub Button20_Click(sender As System.Object, e As System.EventArgs) Handles Button20.Click
+        Doljpanelerna()
+        Form34.Top = 347 : Form34.Left = -5000 : Form34.Visible = True : Form34.Left = 140
+        aktivtformular(34) = True
+        Form34.Show()
+        antal_poang_aktiv_tabell_grundram = 1
+        Form34.ComboBox1.Text = textbox_Etecken_poangsumma_grundram(1)
+        Form34.Check_tabell_visa()
+        Form34.Ritagraf()
+        Form34.TextBox48.Text = etabell_min_sft_poang_grundrgam(1)
+        Form34.TextBox49.Text = etabell_max_sft_poang_grundrgam(1)
+        Form34.Label35.Text = "Tabell A"
+        Form34.Button117.BackColor = Color.Gold
+        Form34.Visa_vita_tabellen()
+    End Sub
+
+    ''' <summary>
+    ''' Opens Form33, the E-table sequences (its check paints this button), like Button32 opens
+    ''' Form32: the table selector is refilled and table A is shown.
+    ''' </summary>
+    Private Sub Button33_Click(sender As System.Object, e As System.EventArgs) Handles Button33.Click
+        Doljpanelerna()
+        Form33.Top = 347 : Form33.Left = -5000 : Form33.Visible = True : Form33.Left = 140
+        Form33.ComboBox1.Items.Clear()
+        Form33.skapaantalspelobjekt()
+        Form33.Show()
+        aktivtformular(33) = True
+        For i = 1 To 55
+            If Mid(tabell_text_konvertering(i), 1, 1) <> "" Then Form33.ComboBox1.Items.Add(tabell_text_konvertering(i))
+        Next
+        antal_esekvenser_aktiv_tabell_grundram = 1
+        Form33.ComboBox1.Text = textbox_Etecken_sekvenser_grundram(1)
+        Form33.check_antal_esekvenstyper_aktiv_tabell()
+        Form33.Label21.Text = "Tabell A"
+        Form33.Button117.BackColor = Color.Gold
+        Form33.check_antal_esekvenstyper_tabeller_grundram()
+        Form33.visa_etabell_esekvenstyper_grundram()
+        Form33.visa_sekvenserna_etabell_visa()
+    End Sub
+
 End Class

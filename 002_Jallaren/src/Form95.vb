@@ -40,6 +40,7 @@ Public Class Form95
 
 
         Dim sum_sannolikhet As Single
+        Dim odds As Integer
         Dim antal_intervall, antal_intervall_inom_min_tar As Integer
         Dim maxminsannolikhetstryktipset As Single
         Dim utdelningwinmax As Single
@@ -189,6 +190,7 @@ Public Class Form95
     Public Sub trackaettaneuropatipset()
 
         Dim sum_sannolikhet As Single
+        Dim odds As Integer
         Dim antal_intervall, antal_intervall_inom_min_tar As Integer
         Dim maxminsannolikhetstryktipset As Single
         Dim utdelningwinmax As Single
@@ -301,6 +303,7 @@ Public Class Form95
     Public Sub trackaettantopptipset()
 
         Dim sum_sannolikhet As Single
+        Dim odds As Integer
         Dim antal_intervall, antal_intervall_inom_min_tar As Integer
         Dim maxminsannolikhetstryktipset As Single
         Dim utdelningwinmax As Single
@@ -428,6 +431,7 @@ Public Class Form95
     Public Sub trackaettantopptipset_tva()
 
         Dim sum_sannolikhet As Single
+        Dim odds As Integer
         Dim antal_intervall, antal_intervall_inom_min_tar As Integer
         Dim maxminsannolikhetstryktipset As Single
         Dim utdelningwinmax As Single
@@ -551,6 +555,7 @@ Public Class Form95
 
 
         Dim sum_sannolikhet As Single
+        Dim odds As Integer
         Dim antal_intervall, antal_intervall_inom_min_tar As Integer
         Dim maxminsannolikhetstryktipset As Single
         Dim utdelningwinmax As Single
@@ -681,6 +686,7 @@ Public Class Form95
     Public Sub trackatvaaneuropatipset()
 
         Dim sum_sannolikhet As Single
+        Dim odds As Integer
         Dim antal_intervall, antal_intervall_inom_min_tar As Integer
         Dim maxminsannolikhetstryktipset As Single
         Dim utdelningwinmax As Single
@@ -803,6 +809,7 @@ Public Class Form95
     Public Sub trackatvaantopptipset()
 
         Dim sum_sannolikhet As Single
+        Dim odds As Integer
         Dim antal_intervall, antal_intervall_inom_min_tar As Integer
         Dim maxminsannolikhetstryktipset As Single
         Dim utdelningwinmax As Single

@@ -38,6 +38,7 @@ Partial Public Class LoginForm1
                 Form2.BackColor = Color.Orange
                 Form1.Show()
                 losenord = 0
+                Exit Sub
             Else
                 losenord = 0
 
@@ -48,9 +49,7 @@ Partial Public Class LoginForm1
             End If
 
         End If
-        ' UCase makes the comparison ignore case, so demo, Demo and DEMO all match. After the demo
-        ' branch above the box holds DEMO, so control also reaches this test and takes the Else
-        ' branch at the end.
+        ' UCase makes the comparison ignore case, so demo, Demo and DEMO all match.
         If UCase(UsernameTextBox.Text) <> "DEMO" Then
 
             ' Only losenord equal to 1 after Kontrolleralosenord opens Form1; any other value

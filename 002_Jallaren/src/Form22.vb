@@ -1,0 +1,230 @@
+''' <summary>
+''' Antal E-tecken i följd on the base frame. The user picks one of the eight tables A to H
+''' (Button117 to Button124), fills it from a conversion table in ComboBox1, marks which table
+''' values count as E-signs (Button1 to Button101 for the values 0 to 100) and which counts are
+''' allowed (Button102 to Button116 for 0 to 14). Everything lives in Module1:
+''' antal_Etecken_ifoljd_grundram(value, table), antal_Etecken_ifoljd_tabell_grundram(match, sign,
+''' table), antal_Etecken_ifoljd_tal_grundram(count, table) and
+''' textbox_Etecken_ifoljd_grundram(table). Table t is switched on by filter(50 + t); the row is
+''' kept when its longest run of signs with a marked table value is a marked count.
+''' </summary>
+Public Class Form22
+
+    ''' <summary>
+    ''' The active table, 1 to 8; anything else falls back to table A.
+    ''' </summary>
+    Private Function Aktiv() As Integer
+        If antal_Etecken_ifoljd_aktiv_tabell_grundram < 1 Or antal_Etecken_ifoljd_aktiv_tabell_grundram > 8 Then antal_Etecken_ifoljd_aktiv_tabell_grundram = 1
+        Return antal_Etecken_ifoljd_aktiv_tabell_grundram
+    End Function
+
+    ''' <summary>
+    ''' Shows the active table: its letter in Label19, its selector button in Gold and its marked
+    ''' values and counts.
+    ''' </summary>
+    Public Sub Check_antal_etecken_ifoljd_aktiv_tabell()
+        Dim t As Integer = Aktiv()
+        Label19.Text = "Tabell " & Chr(64 + t)
+        For i As Integer = 1 To 8
+            If i = t Then
+                Panel3.Controls("Button" & (116 + i)).BackColor = Color.Gold
+            Else
+                Panel3.Controls("Button" & (116 + i)).BackColor = Color.White
+            End If
+        Next
+        Visa_knappar()
+    End Sub
+
+    ''' <summary>
+    ''' Paints the value and count buttons from the active table's arrays (Gold = marked).
+    ''' </summary>
+    Private Sub Visa_knappar()
+        Dim t As Integer = Aktiv()
+        For v As Integer = 0 To 100
+            If antal_Etecken_ifoljd_grundram(v, t) = True Then
+                Panel1.Controls("Button" & (v + 1)).BackColor = Color.Gold
+            Else
+                Panel1.Controls("Button" & (v + 1)).BackColor = Color.White
+            End If
+        Next
+        For j As Integer = 0 To 14
+            If antal_Etecken_ifoljd_tal_grundram(j, t) = True Then
+                Panel2.Controls("Button" & (102 + j)).BackColor = Color.Gold
+            Else
+                Panel2.Controls("Button" & (102 + j)).BackColor = Color.White
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' filter(50 + t) is on for the active table t when at least one count is marked.
+    ''' </summary>
+    Public Sub Check_antal_etecken_ifoljd_tal_grundram()
+        Dim t As Integer = Aktiv()
+        filter(50 + t) = False
+        For j As Integer = 0 To 14
+            If antal_Etecken_ifoljd_tal_grundram(j, t) = True Then filter(50 + t) = True
+        Next
+        Check_knappar_farg()
+    End Sub
+
+    ''' <summary>
+    ''' Same rule for all eight tables, filter(51) to filter(58).
+    ''' </summary>
+    Public Sub Check_antal_etecken_ifoljd_tabeller_grundram()
+        For t As Integer = 1 To 8
+            filter(50 + t) = False
+            For j As Integer = 0 To 14
+                If antal_Etecken_ifoljd_tal_grundram(j, t) = True Then filter(50 + t) = True
+            Next
+        Next
+        Check_knappar_farg()
+    End Sub
+
+    ''' <summary>
+    ''' Lists the active table's value for each match and sign (1, X, 2) and paints its buttons.
+    ''' Matches above spelobjekt are hidden.
+    ''' </summary>
+    Public Sub Visa_etabell_antal_tecken_grundram()
+        Dim t As Integer = Aktiv()
+        If DataGridView1.Rows.Count = 0 Then DataGridView1.Rows.Add(14)
+        For j As Integer = 1 To 14
+            DataGridView1.Rows(j - 1).Cells(0).Value = j
+            For k As Integer = 1 To 3
+                DataGridView1.Rows(j - 1).Cells(k).Value = antal_Etecken_ifoljd_tabell_grundram(j, k, t)
+            Next
+            DataGridView1.Rows(j - 1).Visible = (j <= spelobjekt Or spelobjekt = 0)
+        Next
+        Visa_knappar()
+    End Sub
+
+    ''' <summary>
+    ''' Form6.Button39 is Gold while any table of this panel is on. Every change marks the reduction
+    ''' stale.
+    ''' </summary>
+    Public Sub Check_knappar_farg()
+        Dim aktivt As Boolean = False
+        For n As Integer = 51 To 58
+            If filter(n) = True Then aktivt = True
+        Next
+        If aktivt = True Then
+            Form6.Button39.BackColor = Color.Gold
+        Else
+            Form6.Button39.BackColor = Color.WhiteSmoke
+        End If
+        Form2.Stoppared()
+    End Sub
+
+    ''' <summary>
+    ''' Counts above spelobjekt cannot occur and are hidden; the stored marks stay.
+    ''' </summary>
+    Public Sub Skapaantalspelobjekt()
+        For j As Integer = 0 To 14
+            Panel2.Controls("Button" & (102 + j)).Visible = (j <= spelobjekt)
+        Next
+        For j As Integer = 1 To DataGridView1.Rows.Count
+            DataGridView1.Rows(j - 1).Visible = (j <= spelobjekt Or spelobjekt = 0)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Button1 to Button101 toggle the table values 0 to 100 of the active table.
+    ''' </summary>
+    Private Sub Vardeknapp_Click(sender As Object, e As EventArgs) Handles _
+        Button1.Click, Button2.Click, Button3.Click, Button4.Click, Button5.Click, Button6.Click, Button7.Click, Button8.Click, _
+        Button9.Click, Button10.Click, Button11.Click, Button12.Click, Button13.Click, Button14.Click, Button15.Click, Button16.Click, _
+        Button17.Click, Button18.Click, Button19.Click, Button20.Click, Button21.Click, Button22.Click, Button23.Click, Button24.Click, _
+        Button25.Click, Button26.Click, Button27.Click, Button28.Click, Button29.Click, Button30.Click, Button31.Click, Button32.Click, _
+        Button33.Click, Button34.Click, Button35.Click, Button36.Click, Button37.Click, Button38.Click, Button39.Click, Button40.Click, _
+        Button41.Click, Button42.Click, Button43.Click, Button44.Click, Button45.Click, Button46.Click, Button47.Click, Button48.Click, _
+        Button49.Click, Button50.Click, Button51.Click, Button52.Click, Button53.Click, Button54.Click, Button55.Click, Button56.Click, _
+        Button57.Click, Button58.Click, Button59.Click, Button60.Click, Button61.Click, Button62.Click, Button63.Click, Button64.Click, _
+        Button65.Click, Button66.Click, Button67.Click, Button68.Click, Button69.Click, Button70.Click, Button71.Click, Button72.Click, _
+        Button73.Click, Button74.Click, Button75.Click, Button76.Click, Button77.Click, Button78.Click, Button79.Click, Button80.Click, _
+        Button81.Click, Button82.Click, Button83.Click, Button84.Click, Button85.Click, Button86.Click, Button87.Click, Button88.Click, _
+        Button89.Click, Button90.Click, Button91.Click, Button92.Click, Button93.Click, Button94.Click, Button95.Click, Button96.Click, _
+        Button97.Click, Button98.Click, Button99.Click, Button100.Click, Button101.Click
+        Dim knapp As Button = CType(sender, Button)
+        Dim v As Integer = CInt(Mid(knapp.Name, 7)) - 1
+        Dim t As Integer = Aktiv()
+        If antal_Etecken_ifoljd_grundram(v, t) = True Then
+            antal_Etecken_ifoljd_grundram(v, t) = False
+            knapp.BackColor = Color.White
+        Else
+            antal_Etecken_ifoljd_grundram(v, t) = True
+            knapp.BackColor = Color.Gold
+        End If
+        Check_antal_etecken_ifoljd_tal_grundram()
+    End Sub
+
+    ''' <summary>
+    ''' Button102 to Button116 toggle the allowed counts 0 to 14 of the active table.
+    ''' </summary>
+    Private Sub Antalknapp_Click(sender As Object, e As EventArgs) Handles _
+        Button102.Click, Button103.Click, Button104.Click, Button105.Click, Button106.Click, Button107.Click, Button108.Click, Button109.Click, _
+        Button110.Click, Button111.Click, Button112.Click, Button113.Click, Button114.Click, Button115.Click, Button116.Click
+        Dim knapp As Button = CType(sender, Button)
+        Dim j As Integer = CInt(Mid(knapp.Name, 7)) - 102
+        Dim t As Integer = Aktiv()
+        If antal_Etecken_ifoljd_tal_grundram(j, t) = True Then
+            antal_Etecken_ifoljd_tal_grundram(j, t) = False
+            knapp.BackColor = Color.White
+        Else
+            antal_Etecken_ifoljd_tal_grundram(j, t) = True
+            knapp.BackColor = Color.Gold
+        End If
+        Check_antal_etecken_ifoljd_tal_grundram()
+    End Sub
+
+    ''' <summary>
+    ''' Button117 to Button124 make table A to H the active table.
+    ''' </summary>
+    Private Sub Tabellknapp_Click(sender As Object, e As EventArgs) Handles _
+        Button117.Click, Button118.Click, Button119.Click, Button120.Click, Button121.Click, Button122.Click, Button123.Click, Button124.Click
+        antal_Etecken_ifoljd_aktiv_tabell_grundram = CInt(Mid(CType(sender, Button).Name, 7)) - 116
+        ComboBox1.Text = textbox_Etecken_ifoljd_grundram(antal_Etecken_ifoljd_aktiv_tabell_grundram)
+        Check_antal_etecken_ifoljd_aktiv_tabell()
+        Visa_etabell_antal_tecken_grundram()
+    End Sub
+
+    ''' <summary>
+    ''' A conversion table picked by the user is copied into the active table (values are kept
+    ''' within 0 to 100, the range of the value buttons) and its name is stored.
+    ''' </summary>
+    Private Sub ComboBox1_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles ComboBox1.SelectionChangeCommitted
+        If ComboBox1.SelectedItem Is Nothing Then Exit Sub
+        Dim namn As String = ComboBox1.SelectedItem.ToString()
+        Dim konv As Integer = 0
+        For i As Integer = 1 To 55
+            If tabell_text_konvertering(i) = namn Then konv = i : Exit For
+        Next
+        If konv = 0 Then Exit Sub
+        Dim t As Integer = Aktiv()
+        For j As Integer = 1 To 14
+            For k As Integer = 1 To 3
+                Dim varde As Integer = egentabell_konvertering(j, k, konv)
+                If varde < 0 Then varde = 0
+                If varde > 100 Then varde = 100
+                antal_Etecken_ifoljd_tabell_grundram(j, k, t) = varde
+            Next
+        Next
+        textbox_Etecken_ifoljd_grundram(t) = namn
+        Visa_etabell_antal_tecken_grundram()
+        Check_antal_etecken_ifoljd_tal_grundram()
+    End Sub
+
+    ''' <summary>
+    ''' Clears the marked values and counts of the active table.
+    ''' </summary>
+    Private Sub Button125_Click(sender As Object, e As EventArgs) Handles Button125.Click
+        Dim t As Integer = Aktiv()
+        For v As Integer = 0 To 100
+            antal_Etecken_ifoljd_grundram(v, t) = False
+        Next
+        For j As Integer = 0 To 14
+            antal_Etecken_ifoljd_tal_grundram(j, t) = False
+        Next
+        Visa_knappar()
+        Check_antal_etecken_ifoljd_tal_grundram()
+    End Sub
+End Class

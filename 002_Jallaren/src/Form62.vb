@@ -1,0 +1,3 @@
+Public Class Form62
+
+End Class

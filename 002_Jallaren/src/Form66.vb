@@ -1,0 +1,3 @@
+Public Class Form66
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Form76
+
+End Class

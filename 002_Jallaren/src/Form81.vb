@@ -1,0 +1,3 @@
+Public Class Form81
+
+End Class

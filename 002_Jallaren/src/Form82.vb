@@ -1,0 +1,3 @@
+Public Class Form82
+
+End Class

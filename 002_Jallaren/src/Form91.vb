@@ -1,0 +1,3 @@
+Public Class Form91
+
+End Class

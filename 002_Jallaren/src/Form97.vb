@@ -1,0 +1,3 @@
+Public Class Form97
+
+End Class

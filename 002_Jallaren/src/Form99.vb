@@ -1,0 +1,3 @@
+Public Class Form99
+
+End Class
