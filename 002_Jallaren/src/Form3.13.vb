@@ -63,7 +63,7 @@ Partial Public Class Form3
         Form4.DataGridView1.Columns(1).Width = 92
         Form4.DataGridView1.Columns(2).Width = 25
         Form4.DataGridView1.Columns(3).Width = 25
-        Form4.DataGridView1.Columns(4).Width = 5
+        Form4.DataGridView1.Columns(4).Width = 25
         Form4.DataGridView1.Columns(5).Width = 2
         Form4.DataGridView1.Columns(6).Width = 25
         Form4.DataGridView1.Columns(7).Width = 25

@@ -869,6 +869,7 @@ Partial Class Form5
         '
         Me.PictureBox5.Location = New System.Drawing.Point(711, 10)
         Me.PictureBox5.Name = "PictureBox5"
+        Me.PictureBox5.Image = My.Resources.Resources.SOPBIL
         Me.PictureBox5.Size = New System.Drawing.Size(50, 32)
         Me.PictureBox5.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox5.TabIndex = 35
@@ -878,6 +879,7 @@ Partial Class Form5
         '
         Me.PictureBox4.Location = New System.Drawing.Point(713, 213)
         Me.PictureBox4.Name = "PictureBox4"
+        Me.PictureBox4.Image = My.Resources.Resources.Trash_Recyclebin_Empty_Closed
         Me.PictureBox4.Size = New System.Drawing.Size(37, 34)
         Me.PictureBox4.TabIndex = 33
         Me.PictureBox4.TabStop = False
@@ -886,6 +888,7 @@ Partial Class Form5
         '
         Me.PictureBox3.Location = New System.Drawing.Point(713, 163)
         Me.PictureBox3.Name = "PictureBox3"
+        Me.PictureBox3.Image = My.Resources.Resources.Trash_Recyclebin_Empty_Closed
         Me.PictureBox3.Size = New System.Drawing.Size(37, 34)
         Me.PictureBox3.TabIndex = 32
         Me.PictureBox3.TabStop = False
@@ -894,6 +897,7 @@ Partial Class Form5
         '
         Me.PictureBox2.Location = New System.Drawing.Point(713, 113)
         Me.PictureBox2.Name = "PictureBox2"
+        Me.PictureBox2.Image = My.Resources.Resources.Trash_Recyclebin_Empty_Closed
         Me.PictureBox2.Size = New System.Drawing.Size(37, 34)
         Me.PictureBox2.TabIndex = 31
         Me.PictureBox2.TabStop = False
@@ -902,6 +906,7 @@ Partial Class Form5
         '
         Me.PictureBox1.Location = New System.Drawing.Point(713, 63)
         Me.PictureBox1.Name = "PictureBox1"
+        Me.PictureBox1.Image = My.Resources.Resources.Trash_Recyclebin_Empty_Closed
         Me.PictureBox1.Size = New System.Drawing.Size(37, 34)
         Me.PictureBox1.TabIndex = 30
         Me.PictureBox1.TabStop = False
