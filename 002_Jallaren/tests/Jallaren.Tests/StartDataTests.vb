@@ -55,6 +55,8 @@ Public Class StartDataTests
             Assert.False(login.Visible)
             Assert.True(Jallaren.My.MyProject.Forms.Form2.Visible)
             Assert.True(Jallaren.My.MyProject.Forms.Form18.Visible)
+            ' Form20's graph is drawn from the start, so a coupon fetch goes on past its graph check.
+            Assert.NotEqual(0F, Module1.xstegvarde_graf_FT)
 
             ' Each probability file: the first block (ranks, CSng) and the second (payouts) line up.
             For Each spel In New Object() {
