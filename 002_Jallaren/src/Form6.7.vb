@@ -300,39 +300,9 @@ Partial Public Class Form6
     ''' </summary>
     Private Sub Doljpanelerna()
         knapptryck = True : Form7.DataGridView1.CurrentCell = Form7.DataGridView1(0, 0)
-        If aktivtformular(5) = True Then Form5.Hide() : aktivtformular(5) = False
-        If aktivtformular(9) = True Then Form9.Hide() : aktivtformular(9) = False
-        If aktivtformular(10) = True Then Form10.Hide() : aktivtformular(10) = False
-        If aktivtformular(11) = True Then Form11.Hide() : aktivtformular(11) = False
-        If aktivtformular(12) = True Then Form12.Hide() : aktivtformular(12) = False
-        If aktivtformular(13) = True Then Form13.Hide() : aktivtformular(13) = False
-        If aktivtformular(14) = True Then Form14.Hide() : aktivtformular(14) = False
-        If aktivtformular(15) = True Then Form15.Hide() : aktivtformular(15) = False
-        If aktivtformular(16) = True Then Form16.Hide() : aktivtformular(16) = False
-        If aktivtformular(17) = True Then Form17.Hide() : aktivtformular(17) = False
-        If aktivtformular(19) = True Then aktivtformular(19) = False : Form19.Hide()
-        If aktivtformular(20) = True Then Form20.Hide() : aktivtformular(20) = False
-        If aktivtformular(21) = True Then Form21.Hide() : aktivtformular(21) = False
-        If aktivtformular(22) = True Then Form22.Hide() : aktivtformular(22) = False
-        If aktivtformular(23) = True Then aktivtformular(23) = False : Form23.Hide()
-        If aktivtformular(24) = True Then aktivtformular(24) = False : Form24.Hide()
-        If aktivtformular(25) = True Then Form25.Hide() : aktivtformular(25) = False
-        If aktivtformular(26) = True Then Form26.Hide() : aktivtformular(26) = False
-        If aktivtformular(27) = True Then aktivtformular(27) = False : Form27.Hide()
-        If aktivtformular(28) = True Then Form28.Hide() : aktivtformular(28) = False
-        If aktivtformular(29) = True Then aktivtformular(29) = False : Form29.Hide()
-        If aktivtformular(30) = True Then Form30.Hide() : aktivtformular(30) = False
-        If aktivtformular(31) = True Then Form31.Hide() : aktivtformular(31) = False
-        If aktivtformular(32) = True Then Form32.Hide() : aktivtformular(32) = False
-        If aktivtformular(33) = True Then Form33.Hide() : aktivtformular(33) = False
-        If aktivtformular(34) = True Then Form34.Hide() : aktivtformular(34) = False
-        If aktivtformular(35) = True Then Form35.Hide() : aktivtformular(35) = False
-        If aktivtformular(36) = True Then Form36.Hide() : aktivtformular(36) = False
-        If aktivtformular(37) = True Then Form37.Hide() : aktivtformular(37) = False
-        If aktivtformular(39) = True Then Form39.Hide() : aktivtformular(39) = False
-        If aktivtformular(73) = True Then Form73.Hide() : aktivtformular(73) = False
-        If aktivtformular(77) = True Then Form77.Hide() : aktivtformular(77) = False
-        If aktivtformular(95) = True Then aktivtformular(95) = False : Form95.Hide()
+        Dolj_flaggade(Form5, Form9, Form10, Form11, Form12, Form13, Form14, Form15, Form16, Form17, Form19, _
+                      Form20, Form21, Form22, Form23, Form24, Form25, Form26, Form27, Form28, Form29, Form30, _
+                      Form31, Form32, Form33, Form34, Form35, Form36, Form37, Form39, Form73, Form77, Form95)
     End Sub
 
     ''' <summary>
