@@ -92,7 +92,7 @@ Public Class StartDataTests
     ' Clicks Yes on the open message box, if there is one.
     Private Shared Sub SvaraJa()
         For Each ruta As Form In Application.OpenForms
-            For Each knapp In ruta.Controls.OfType(Of Button)()
+            For Each knapp As Button In ruta.Controls.OfType(Of Button)()
                 If knapp.Text.Replace("&", "") = "Yes" Then knapp.PerformClick() : Return
             Next
         Next
