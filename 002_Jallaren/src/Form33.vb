@@ -4,29 +4,29 @@
 ''' code patterns (esekvenser_etabell_grundram, count in antal_etabell_sekvens_grundram), and the count buttons Button4 to Button104 the allowed
 ''' number of hits 0 to 100 (antal_etabell_sekvenser_grundram, Gold on, White off). The active table is
 ''' antal_esekvenser_aktiv_tabell_grundram, and table t drives filter(74 + t), the flag the reduction engine checks
-''' before it runs this filter for that table. Every change ends in check_knappar_farg, which paints
+''' before it runs this filter for that table. The shared logic is in Esekvenspanel. Every change ends in check_knappar_farg, which paints
 ''' Form6.Button33 and marks an earlier reduction as stale.
 ''' </summary>
 Public Class Form33
 
     ''' <summary>
-    ''' Returns the active table, 1 to 8. A counter outside that range (0 before any load) is set to
-    ''' 1, so no routine here touches another filter's flag through filter(74 + 0).
+    ''' Table t drives filter(filterbas + t); flest is the highest allowed count and the most patterns a table holds.
+    ''' </summary>
+    Private Const filterbas As Integer = 74
+    Private Const flest As Integer = 100
+
+    ''' <summary>
+    ''' Returns the active table, 1 to 8 (a counter outside that range is set to 1).
     ''' </summary>
     Private Function aktiv_tabell() As Integer
-        If antal_esekvenser_aktiv_tabell_grundram < 1 Or antal_esekvenser_aktiv_tabell_grundram > 8 Then antal_esekvenser_aktiv_tabell_grundram = 1
-        Return antal_esekvenser_aktiv_tabell_grundram
+        Return Epanel_aktiv_tabell(antal_esekvenser_aktiv_tabell_grundram)
     End Function
 
     ''' <summary>
     ''' Sets filter(74 + t) for the active table: on when any allowed count is marked.
     ''' </summary>
     Public Sub check_antal_esekvenstyper_aktiv_tabell()
-        Dim t As Integer = aktiv_tabell()
-        filter(74 + t) = False
-        For n As Integer = 0 To 100
-            If antal_etabell_sekvenser_grundram(n, t) = True Then filter(74 + t) = True
-        Next
+        Epanel_filter(filterbas, aktiv_tabell(), antal_etabell_sekvenser_grundram, flest)
         check_knappar_farg()
     End Sub
 
@@ -36,10 +36,7 @@ Public Class Form33
     ''' </summary>
     Public Sub check_antal_esekvenstyper_tabeller_grundram()
         For t As Integer = 1 To 8
-            filter(74 + t) = False
-            For n As Integer = 0 To 100
-                If antal_etabell_sekvenser_grundram(n, t) = True Then filter(74 + t) = True
-            Next
+            Epanel_filter(filterbas, t, antal_etabell_sekvenser_grundram, flest)
         Next
         check_knappar_farg()
     End Sub
@@ -49,14 +46,7 @@ Public Class Form33
     ''' the count, then rechecks the table's filter flag.
     ''' </summary>
     Public Sub check_e_tabell_filtertyp()
-        Dim t As Integer = aktiv_tabell()
-        For s As Integer = 1 To 100
-            esekvenser_etabell_grundram(s, t) = ""
-        Next
-        For s As Integer = 1 To ListBox1.Items.Count
-            esekvenser_etabell_grundram(s, t) = ListBox1.Items.Item(s - 1)
-        Next
-        antal_etabell_sekvens_grundram(t) = ListBox1.Items.Count
+        Epanel_spara_sekvenser(ListBox1, esekvenser_etabell_grundram, antal_etabell_sekvens_grundram, aktiv_tabell(), flest)
         check_antal_esekvenstyper_aktiv_tabell()
     End Sub
 
@@ -65,24 +55,7 @@ Public Class Form33
     ''' active filter on their buttons, and voids an earlier reduction.
     ''' </summary>
     Public Sub check_knappar_farg()
-        Dim aktiv As Boolean = False
-        For t As Integer = 1 To 8
-            If filter(74 + t) = True Then aktiv = True
-            If filter(74 + t) = True Then
-                Me.Controls("Button" & (116 + t)).ForeColor = Color.DarkRed
-            Else
-                Me.Controls("Button" & (116 + t)).ForeColor = Color.Black
-            End If
-        Next
-        If aktiv = True Then
-            Form6.Button33.BackColor = Color.Gold
-        Else
-            Form6.Button33.BackColor = Color.WhiteSmoke
-        End If
-        grundramsreduceringklar = False
-        utgangsramsreduceringklar = False
-        Form2.Button6.BackColor = Color.White
-        Form2.Stoppared()
+        Epanel_knappar_farg(Me, filterbas, Form6.Button33)
     End Sub
 
     ''' <summary>
@@ -90,43 +63,21 @@ Public Class Form33
     ''' counts on the count buttons.
     ''' </summary>
     Public Sub visa_etabell_esekvenstyper_grundram()
-        Dim t As Integer = aktiv_tabell()
-        If DataGridView1.Rows.Count < 14 Then DataGridView1.Rows.Add(14 - DataGridView1.Rows.Count)
-        For i As Integer = 1 To 14
-            DataGridView1.Rows(i - 1).HeaderCell.Value = CStr(i)
-            For k As Integer = 1 To 3
-                DataGridView1.Rows(i - 1).Cells(k - 1).Value = antal_Etecken_sekvenser_tabell_grundram(i, k, t)
-            Next
-        Next
-        For n As Integer = 0 To 100
-            If antal_etabell_sekvenser_grundram(n, t) = True Then
-                Me.Controls("Button" & (n + 4)).BackColor = Color.Gold
-            Else
-                Me.Controls("Button" & (n + 4)).BackColor = Color.White
-            End If
-        Next
+        Epanel_visa_tabell(Me, DataGridView1, antal_Etecken_sekvenser_tabell_grundram, antal_etabell_sekvenser_grundram, aktiv_tabell(), flest)
     End Sub
 
     ''' <summary>
     ''' Lists the patterns of the active table in ListBox1.
     ''' </summary>
     Public Sub visa_sekvenserna_etabell_visa()
-        Dim t As Integer = aktiv_tabell()
-        ListBox1.Items.Clear()
-        For s As Integer = 1 To antal_etabell_sekvens_grundram(t)
-            If s > 100 Then Exit For
-            ListBox1.Items.Add(esekvenser_etabell_grundram(s, t))
-        Next
+        Epanel_visa_sekvenser(ListBox1, esekvenser_etabell_grundram, antal_etabell_sekvens_grundram, aktiv_tabell(), flest)
     End Sub
 
     ''' <summary>
     ''' Shows only the table rows of the matches that spelobjekt has.
     ''' </summary>
     Public Sub skapaantalspelobjekt()
-        If DataGridView1.Rows.Count < 14 Then DataGridView1.Rows.Add(14 - DataGridView1.Rows.Count)
-        For i As Integer = 1 To 14
-            DataGridView1.Rows(i - 1).Visible = (i <= spelobjekt)
-        Next
+        Epanel_visa_spelobjekt(DataGridView1)
     End Sub
 
     ''' <summary>
@@ -143,16 +94,7 @@ Public Class Form33
             Button84.Click, Button85.Click, Button86.Click, Button87.Click, Button88.Click, Button89.Click, Button90.Click, Button91.Click, Button92.Click, Button93.Click, _
             Button94.Click, Button95.Click, Button96.Click, Button97.Click, Button98.Click, Button99.Click, Button100.Click, Button101.Click, Button102.Click, Button103.Click, _
             Button104.Click
-        Dim knapp As Button = CType(sender, Button)
-        Dim n As Integer = CInt(Mid(knapp.Name, 7)) - 4
-        Dim t As Integer = aktiv_tabell()
-        If antal_etabell_sekvenser_grundram(n, t) = False Then
-            antal_etabell_sekvenser_grundram(n, t) = True
-            knapp.BackColor = Color.Gold
-        Else
-            antal_etabell_sekvenser_grundram(n, t) = False
-            knapp.BackColor = Color.White
-        End If
+        Epanel_vaxla_antal(CType(sender, Button), antal_etabell_sekvenser_grundram, aktiv_tabell())
         check_antal_esekvenstyper_aktiv_tabell()
     End Sub
 
@@ -160,15 +102,7 @@ Public Class Form33
     ''' Button117 to Button124 choose table A to H.
     ''' </summary>
     Private Sub Tabell_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button117.Click, Button118.Click, Button119.Click, Button120.Click, Button121.Click, Button122.Click, Button123.Click, Button124.Click
-        Dim knapp As Button = CType(sender, Button)
-        Dim t As Integer = CInt(Mid(knapp.Name, 7)) - 116
-        antal_esekvenser_aktiv_tabell_grundram = t
-        For k As Integer = 117 To 124
-            Me.Controls("Button" & k).BackColor = Color.WhiteSmoke
-        Next
-        knapp.BackColor = Color.Gold
-        Label21.Text = "Tabell " & Mid("ABCDEFGH", t, 1)
-        ComboBox1.Text = textbox_Etecken_sekvenser_grundram(t)
+        Epanel_valj_tabell(Me, CType(sender, Button), antal_esekvenser_aktiv_tabell_grundram, Label21, ComboBox1, textbox_Etecken_sekvenser_grundram)
         visa_etabell_esekvenstyper_grundram()
         visa_sekvenserna_etabell_visa()
     End Sub
@@ -178,19 +112,7 @@ Public Class Form33
     ''' takes its name.
     ''' </summary>
     Private Sub ComboBox1_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectionChangeCommitted
-        Dim t As Integer = aktiv_tabell()
-        Dim namn As String = CStr(ComboBox1.SelectedItem)
-        For v As Integer = 1 To 55
-            If tabell_text_konvertering(v) = namn And namn <> "" Then
-                For i As Integer = 1 To 14
-                    For k As Integer = 1 To 3
-                        antal_Etecken_sekvenser_tabell_grundram(i, k, t) = Math.Max(0, Math.Min(255, egentabell_konvertering(i, k, v)))
-                    Next
-                Next
-                Exit For
-            End If
-        Next
-        textbox_Etecken_sekvenser_grundram(t) = namn
+        Epanel_ladda_konvertering(ComboBox1, antal_Etecken_sekvenser_tabell_grundram, textbox_Etecken_sekvenser_grundram, aktiv_tabell())
         visa_etabell_esekvenstyper_grundram()
         check_antal_esekvenstyper_aktiv_tabell()
     End Sub
@@ -203,10 +125,7 @@ Public Class Form33
     ''' An edited code is stored in the active table as a number from 0 to 255.
     ''' </summary>
     Private Sub DataGridView1_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellEndEdit
-        Dim t As Integer = aktiv_tabell()
-        Dim varde As Double = Val(CStr(DataGridView1.Rows(e.RowIndex).Cells(e.ColumnIndex).Value & ""))
-        antal_Etecken_sekvenser_tabell_grundram(e.RowIndex + 1, e.ColumnIndex + 1, t) = Math.Max(0, Math.Min(255, Int(varde)))
-        DataGridView1.Rows(e.RowIndex).Cells(e.ColumnIndex).Value = antal_Etecken_sekvenser_tabell_grundram(e.RowIndex + 1, e.ColumnIndex + 1, t)
+        Epanel_spara_cell(DataGridView1, e, antal_Etecken_sekvenser_tabell_grundram, aktiv_tabell())
         check_antal_esekvenstyper_aktiv_tabell()
     End Sub
 
@@ -214,19 +133,7 @@ Public Class Form33
     ''' Adds the typed pattern, at most 100 per table and no duplicates.
     ''' </summary>
     Private Sub Lagg_till_sekvens()
-        If ListBox1.Items.Count >= 100 Then
-            MsgBox("Programmet kan hantera max 100 sekvenser per tabell", MsgBoxStyle.Exclamation, "Maxvärde nått")
-            Exit Sub
-        End If
-        If Len(TextBox1.Text) = 0 Or ListBox1.Items.Contains(TextBox1.Text) Then
-            TextBox1.Focus()
-            TextBox1.SelectAll()
-            Exit Sub
-        End If
-        ListBox1.Items.Add(TextBox1.Text)
-        TextBox1.Focus()
-        TextBox1.SelectAll()
-        check_e_tabell_filtertyp()
+        If Epanel_ny_sekvens(ListBox1, TextBox1, flest) Then check_e_tabell_filtertyp()
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -237,29 +144,15 @@ Public Class Form33
     ''' Codes are digits joined by "-"; * and ? are wildcards. Enter adds the pattern.
     ''' </summary>
     Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
-        If e.KeyChar = Chr(13) Then
-            e.Handled = True
-            Lagg_till_sekvens()
-        ElseIf Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "-" Or e.KeyChar = "*" Or e.KeyChar = "?" Or Asc(e.KeyChar) = 8) Then
-            e.Handled = True
-        End If
+        If Epanel_tangent(e) Then Lagg_till_sekvens()
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        If ListBox1.SelectedIndex >= 0 Then
-            If MsgBox("Vill du radera " & ListBox1.Items.Item(ListBox1.SelectedIndex) & " ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Radera") = vbYes Then
-                ListBox1.Items.RemoveAt(ListBox1.SelectedIndex)
-                check_e_tabell_filtertyp()
-            End If
-        End If
+        If Epanel_radera_vald(ListBox1) Then check_e_tabell_filtertyp()
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        If MsgBox("Vill du radera alla sekvenser i tabellen", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Radera allt") = vbYes Then
-            ListBox1.Items.Clear()
-            TextBox1.Text = ""
-            check_e_tabell_filtertyp()
-        End If
+        If Epanel_radera_alla(ListBox1, TextBox1) Then check_e_tabell_filtertyp()
     End Sub
 
 End Class
