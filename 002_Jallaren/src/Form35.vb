@@ -12,8 +12,7 @@ Public Class Form35
     ''' Returns the active table, 1 to 8; a counter outside that range is set to 1.
     ''' </summary>
     Private Function aktiv_tabell() As Integer
-        If antal_poangdiff_aktiv_tabell_grundram < 1 Or antal_poangdiff_aktiv_tabell_grundram > 8 Then antal_poangdiff_aktiv_tabell_grundram = 1
-        Return antal_poangdiff_aktiv_tabell_grundram
+        Return Poang_aktiv_tabell(antal_poangdiff_aktiv_tabell_grundram)
     End Function
 
     ''' <summary>
@@ -22,7 +21,7 @@ Public Class Form35
     ''' </summary>
     Public Sub Check_tabell_visa()
         Dim t As Integer = aktiv_tabell()
-        If DataGridView1.Rows.Count < 14 Then DataGridView1.Rows.Add(14 - DataGridView1.Rows.Count)
+        Poang_fjorton_rader(DataGridView1)
         For i As Integer = 1 To 14
             DataGridView1.Rows(i - 1).HeaderCell.Value = CStr(i)
             For k As Integer = 1 To 3
@@ -30,20 +29,7 @@ Public Class Form35
                 DataGridView1.Rows(i - 1).Cells(k + 2).Value = etabell_poangdiff_aktivtabell(i, k, t, 2)
             Next
         Next
-        Dim aktiv As Boolean = False
-        For n As Integer = 1 To 8
-            If filter(90 + n) = True Then
-                aktiv = True
-                Me.Controls("Label" & (63 - n)).BackColor = Color.Gold
-            Else
-                Me.Controls("Label" & (63 - n)).BackColor = Color.WhiteSmoke
-            End If
-        Next
-        If aktiv = True Then
-            Form6.Button13.BackColor = Color.Gold
-        Else
-            Form6.Button13.BackColor = Color.WhiteSmoke
-        End If
+        Poang_tabellflaggor(Me, 90, Form6.Button13)
     End Sub
 
     ''' <summary>
@@ -63,17 +49,7 @@ Public Class Form35
         End If
         Check_tabell_visa()
         Ritagraf()
-        markera_ny_reducering()
-    End Sub
-
-    ''' <summary>
-    ''' Voids an earlier reduction after a change on this panel.
-    ''' </summary>
-    Private Sub markera_ny_reducering()
-        grundramsreduceringklar = False
-        utgangsramsreduceringklar = False
-        Form2.Button6.BackColor = Color.White
-        Form2.Stoppared()
+        Poang_markera_ny_reducering()
     End Sub
 
     ''' <summary>
@@ -83,38 +59,8 @@ Public Class Form35
     ''' </summary>
     Public Sub Ritagraf()
         Dim t As Integer = aktiv_tabell()
-        Dim lagst, hogst As Double
-        For i As Integer = 1 To spelobjekt
-            Dim radmin As Double = Double.MaxValue, radmax As Double = Double.MinValue
-            Dim valda As Boolean = grundram(i, 1) Or grundram(i, 2) Or grundram(i, 3)
-            For k As Integer = 1 To 3
-                If grundram(i, k) = True Or valda = False Then
-                    Dim p As Double = etabell_poangdiff_aktivtabell(i, k, t, 1) - etabell_poangdiff_aktivtabell(i, k, t, 2)
-                    If p < radmin Then radmin = p
-                    If p > radmax Then radmax = p
-                End If
-            Next
-            lagst = lagst + radmin
-            hogst = hogst + radmax
-        Next
-        Label38.Text = "Möjliga värden: " & lagst & " - " & hogst
-        Dim bild As New Bitmap(Math.Max(1, PictureBox1.Width), Math.Max(1, PictureBox1.Height))
-        Using g As Graphics = Graphics.FromImage(bild)
-            g.Clear(Color.White)
-            Dim bredd As Double = hogst - lagst
-            If bredd <= 0 Then bredd = 1
-            Dim skala As Double = (bild.Width - 20) / bredd
-            g.FillRectangle(Brushes.LightGray, 10, 40, CSng(bredd * skala), 40)
-            If IsNumeric(etabell_min_sft_poangdiff_grundrgam(t)) And IsNumeric(etabell_max_sft_poangdiff_grundrgam(t)) Then
-                Dim fran As Double = Math.Max(lagst, CDbl(etabell_min_sft_poangdiff_grundrgam(t)))
-                Dim till As Double = Math.Min(hogst, CDbl(etabell_max_sft_poangdiff_grundrgam(t)))
-                If till >= fran Then g.FillRectangle(Brushes.Gold, CSng(10 + (fran - lagst) * skala), 40, CSng(Math.Max(1, (till - fran) * skala)), 40)
-            End If
-            g.DrawRectangle(Pens.Black, 10, 40, CSng(bredd * skala), 40)
-            g.DrawString(CStr(lagst), Me.Font, Brushes.Black, 10, 85)
-            g.DrawString(CStr(hogst), Me.Font, Brushes.Black, bild.Width - 40, 85)
-        End Using
-        PictureBox1.Image = bild
+        Poang_rita_mojliga(Function(i, k) etabell_poangdiff_aktivtabell(i, k, t, 1) - etabell_poangdiff_aktivtabell(i, k, t, 2),
+                           etabell_min_sft_poangdiff_grundrgam(t), etabell_max_sft_poangdiff_grundrgam(t), Label38, PictureBox1, Me.Font)
     End Sub
 
     ''' <summary>
@@ -122,31 +68,15 @@ Public Class Form35
     ''' and the others in grey.
     ''' </summary>
     Public Sub Visa_vita_tabellen()
-        If DataGridView1.Rows.Count < 14 Then DataGridView1.Rows.Add(14 - DataGridView1.Rows.Count)
-        For i As Integer = 1 To 14
-            DataGridView1.Rows(i - 1).Visible = (i <= spelobjekt)
-            For c As Integer = 0 To DataGridView1.ColumnCount - 1
-                If grundram(i, (c Mod 3) + 1) = True Then
-                    DataGridView1.Rows(i - 1).Cells(c).Style.BackColor = Color.White
-                Else
-                    DataGridView1.Rows(i - 1).Cells(c).Style.BackColor = Color.Gainsboro
-                End If
-            Next
-        Next
+        Poang_vita_tabellen(DataGridView1)
     End Sub
 
     ''' <summary>
     ''' Button117 to Button124 choose table A to H.
     ''' </summary>
     Private Sub Tabell_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button117.Click, Button118.Click, Button119.Click, Button120.Click, Button121.Click, Button122.Click, Button123.Click, Button124.Click
-        Dim knapp As Button = CType(sender, Button)
-        Dim t As Integer = CInt(Mid(knapp.Name, 7)) - 116
+        Dim t As Integer = Poang_valj_tabell(Me, CType(sender, Button), Label35)
         antal_poangdiff_aktiv_tabell_grundram = t
-        For k As Integer = 117 To 124
-            Me.Controls("Button" & k).BackColor = Color.WhiteSmoke
-        Next
-        knapp.BackColor = Color.Gold
-        Label35.Text = "Tabell " & Mid("ABCDEFGH", t, 1)
         ComboBox1.Text = textbox_poangdiff_grundram(t, 1)
         ComboBox2.Text = textbox_poangdiff_grundram(t, 2)
         TextBox48.Text = etabell_min_sft_poangdiff_grundrgam(t)
@@ -160,10 +90,10 @@ Public Class Form35
     ''' Label62 (table A) to Label55 (table H) switch that table's filter on and off.
     ''' </summary>
     Private Sub Tabellfilter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label55.Click, Label56.Click, Label57.Click, Label58.Click, Label59.Click, Label60.Click, Label61.Click, Label62.Click
-        Dim t As Integer = 63 - CInt(Mid(CType(sender, Label).Name, 6))
+        Dim t As Integer = Poang_tabell_for_etikett(sender)
         filter(90 + t) = Not filter(90 + t)
         Check_tabell_visa()
-        markera_ny_reducering()
+        Poang_markera_ny_reducering()
     End Sub
 
     ''' <summary>
@@ -189,61 +119,33 @@ Public Class Form35
         etabell_poangdiff_aktivtabell(e.RowIndex + 1, (e.ColumnIndex Mod 3) + 1, t, (e.ColumnIndex \ 3) + 1) = CSng(varde)
         Check_tabell_visa()
         Ritagraf()
-        markera_ny_reducering()
+        Poang_markera_ny_reducering()
     End Sub
 
     ''' <summary>
-    ''' Picking a conversion table in ComboBox1 loads its values as the points of the active table (sub-table 1)
-    ''' and takes its name.
+    ''' Picking a conversion table in ComboBox1 (sub-table 1) or ComboBox2 (sub-table 2) loads its values as
+    ''' those points of the active table and takes its name.
     ''' </summary>
-    Private Sub ComboBox1_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectionChangeCommitted
+    Private Sub Konvertering_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectionChangeCommitted, ComboBox2.SelectionChangeCommitted
         Dim t As Integer = aktiv_tabell()
-        Dim namn As String = CStr(ComboBox1.SelectedItem)
-        For v As Integer = 1 To 55
-            If tabell_text_konvertering(v) = namn And namn <> "" Then
-                For i As Integer = 1 To 14
-                    For k As Integer = 1 To 3
-                        etabell_poangdiff_aktivtabell(i, k, t, 1) = egentabell_konvertering(i, k, v)
-                    Next
+        Dim d As Integer = If(sender Is ComboBox2, 2, 1)
+        Dim namn As String = CStr(CType(sender, ComboBox).SelectedItem)
+        Dim v As Integer = Poang_konvertering(namn)
+        If v > 0 Then
+            For i As Integer = 1 To 14
+                For k As Integer = 1 To 3
+                    etabell_poangdiff_aktivtabell(i, k, t, d) = egentabell_konvertering(i, k, v)
                 Next
-                Exit For
-            End If
-        Next
-        textbox_poangdiff_grundram(t, 1) = namn
+            Next
+        End If
+        textbox_poangdiff_grundram(t, d) = namn
         Check_tabell_visa()
         Ritagraf()
-        markera_ny_reducering()
+        Poang_markera_ny_reducering()
     End Sub
 
-    Private Sub ComboBox1_TextUpdate(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.TextUpdate
-        textbox_poangdiff_grundram(aktiv_tabell(), 1) = ComboBox1.Text
-    End Sub
-
-    ''' <summary>
-    ''' Picking a conversion table in ComboBox2 loads its values as the points of the active table (sub-table 2)
-    ''' and takes its name.
-    ''' </summary>
-    Private Sub ComboBox2_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox2.SelectionChangeCommitted
-        Dim t As Integer = aktiv_tabell()
-        Dim namn As String = CStr(ComboBox2.SelectedItem)
-        For v As Integer = 1 To 55
-            If tabell_text_konvertering(v) = namn And namn <> "" Then
-                For i As Integer = 1 To 14
-                    For k As Integer = 1 To 3
-                        etabell_poangdiff_aktivtabell(i, k, t, 2) = egentabell_konvertering(i, k, v)
-                    Next
-                Next
-                Exit For
-            End If
-        Next
-        textbox_poangdiff_grundram(t, 2) = namn
-        Check_tabell_visa()
-        Ritagraf()
-        markera_ny_reducering()
-    End Sub
-
-    Private Sub ComboBox2_TextUpdate(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox2.TextUpdate
-        textbox_poangdiff_grundram(aktiv_tabell(), 2) = ComboBox2.Text
+    Private Sub Konvertering_TextUpdate(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.TextUpdate, ComboBox2.TextUpdate
+        textbox_poangdiff_grundram(aktiv_tabell(), If(sender Is ComboBox2, 2, 1)) = CType(sender, ComboBox).Text
     End Sub
 
 End Class
