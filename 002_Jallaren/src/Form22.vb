@@ -23,15 +23,7 @@ Public Class Form22
     ''' values and counts.
     ''' </summary>
     Public Sub Check_antal_etecken_ifoljd_aktiv_tabell()
-        Dim t As Integer = Aktiv()
-        Label19.Text = "Tabell " & Chr(64 + t)
-        For i As Integer = 1 To 8
-            If i = t Then
-                Panel3.Controls("Button" & (116 + i)).BackColor = Color.Gold
-            Else
-                Panel3.Controls("Button" & (116 + i)).BackColor = Color.White
-            End If
-        Next
+        Visa_aktiv_etabell(Panel3, Label19, Aktiv())
         Visa_knappar()
     End Sub
 
@@ -40,31 +32,15 @@ Public Class Form22
     ''' </summary>
     Private Sub Visa_knappar()
         Dim t As Integer = Aktiv()
-        For v As Integer = 0 To 100
-            If antal_Etecken_ifoljd_grundram(v, t) = True Then
-                Panel1.Controls("Button" & (v + 1)).BackColor = Color.Gold
-            Else
-                Panel1.Controls("Button" & (v + 1)).BackColor = Color.White
-            End If
-        Next
-        For j As Integer = 0 To 14
-            If antal_Etecken_ifoljd_tal_grundram(j, t) = True Then
-                Panel2.Controls("Button" & (102 + j)).BackColor = Color.Gold
-            Else
-                Panel2.Controls("Button" & (102 + j)).BackColor = Color.White
-            End If
-        Next
+        Farga_etabell_knappar(Panel1, 1, antal_Etecken_ifoljd_grundram, t)
+        Farga_etabell_knappar(Panel2, 102, antal_Etecken_ifoljd_tal_grundram, t)
     End Sub
 
     ''' <summary>
     ''' filter(50 + t) is on for the active table t when at least one count is marked.
     ''' </summary>
     Public Sub Check_antal_etecken_ifoljd_tal_grundram()
-        Dim t As Integer = Aktiv()
-        filter(50 + t) = False
-        For j As Integer = 0 To 14
-            If antal_Etecken_ifoljd_tal_grundram(j, t) = True Then filter(50 + t) = True
-        Next
+        Satt_etabell_filter(antal_Etecken_ifoljd_tal_grundram, 50, Aktiv())
         Check_knappar_farg()
     End Sub
 
@@ -73,10 +49,7 @@ Public Class Form22
     ''' </summary>
     Public Sub Check_antal_etecken_ifoljd_tabeller_grundram()
         For t As Integer = 1 To 8
-            filter(50 + t) = False
-            For j As Integer = 0 To 14
-                If antal_Etecken_ifoljd_tal_grundram(j, t) = True Then filter(50 + t) = True
-            Next
+            Satt_etabell_filter(antal_Etecken_ifoljd_tal_grundram, 50, t)
         Next
         Check_knappar_farg()
     End Sub
@@ -86,15 +59,7 @@ Public Class Form22
     ''' Matches above spelobjekt are hidden.
     ''' </summary>
     Public Sub Visa_etabell_antal_tecken_grundram()
-        Dim t As Integer = Aktiv()
-        If DataGridView1.Rows.Count = 0 Then DataGridView1.Rows.Add(14)
-        For j As Integer = 1 To 14
-            DataGridView1.Rows(j - 1).Cells(0).Value = j
-            For k As Integer = 1 To 3
-                DataGridView1.Rows(j - 1).Cells(k).Value = antal_Etecken_ifoljd_tabell_grundram(j, k, t)
-            Next
-            DataGridView1.Rows(j - 1).Visible = (j <= spelobjekt Or spelobjekt = 0)
-        Next
+        Visa_etabell(DataGridView1, antal_Etecken_ifoljd_tabell_grundram, Aktiv())
         Visa_knappar()
     End Sub
 
@@ -103,28 +68,15 @@ Public Class Form22
     ''' stale.
     ''' </summary>
     Public Sub Check_knappar_farg()
-        Dim aktivt As Boolean = False
-        For n As Integer = 51 To 58
-            If filter(n) = True Then aktivt = True
-        Next
-        If aktivt = True Then
-            Form6.Button39.BackColor = Color.Gold
-        Else
-            Form6.Button39.BackColor = Color.WhiteSmoke
-        End If
-        Form2.Stoppared()
+        Farga_etabell_indikator(Form6.Button39, 51)
     End Sub
 
     ''' <summary>
     ''' Counts above spelobjekt cannot occur and are hidden; the stored marks stay.
     ''' </summary>
     Public Sub Skapaantalspelobjekt()
-        For j As Integer = 0 To 14
-            Panel2.Controls("Button" & (102 + j)).Visible = (j <= spelobjekt)
-        Next
-        For j As Integer = 1 To DataGridView1.Rows.Count
-            DataGridView1.Rows(j - 1).Visible = (j <= spelobjekt Or spelobjekt = 0)
-        Next
+        Dolj_etabell_antal(Panel2, 102, spelobjekt)
+        Dolj_etabell_rader(DataGridView1)
     End Sub
 
     ''' <summary>
@@ -144,16 +96,7 @@ Public Class Form22
         Button81.Click, Button82.Click, Button83.Click, Button84.Click, Button85.Click, Button86.Click, Button87.Click, Button88.Click, _
         Button89.Click, Button90.Click, Button91.Click, Button92.Click, Button93.Click, Button94.Click, Button95.Click, Button96.Click, _
         Button97.Click, Button98.Click, Button99.Click, Button100.Click, Button101.Click
-        Dim knapp As Button = CType(sender, Button)
-        Dim v As Integer = CInt(Mid(knapp.Name, 7)) - 1
-        Dim t As Integer = Aktiv()
-        If antal_Etecken_ifoljd_grundram(v, t) = True Then
-            antal_Etecken_ifoljd_grundram(v, t) = False
-            knapp.BackColor = Color.White
-        Else
-            antal_Etecken_ifoljd_grundram(v, t) = True
-            knapp.BackColor = Color.Gold
-        End If
+        Vaxla_etabell_knapp(CType(sender, Button), 1, antal_Etecken_ifoljd_grundram, Aktiv())
         Check_antal_etecken_ifoljd_tal_grundram()
     End Sub
 
@@ -163,16 +106,7 @@ Public Class Form22
     Private Sub Antalknapp_Click(sender As Object, e As EventArgs) Handles _
         Button102.Click, Button103.Click, Button104.Click, Button105.Click, Button106.Click, Button107.Click, Button108.Click, Button109.Click, _
         Button110.Click, Button111.Click, Button112.Click, Button113.Click, Button114.Click, Button115.Click, Button116.Click
-        Dim knapp As Button = CType(sender, Button)
-        Dim j As Integer = CInt(Mid(knapp.Name, 7)) - 102
-        Dim t As Integer = Aktiv()
-        If antal_Etecken_ifoljd_tal_grundram(j, t) = True Then
-            antal_Etecken_ifoljd_tal_grundram(j, t) = False
-            knapp.BackColor = Color.White
-        Else
-            antal_Etecken_ifoljd_tal_grundram(j, t) = True
-            knapp.BackColor = Color.Gold
-        End If
+        Vaxla_etabell_knapp(CType(sender, Button), 102, antal_Etecken_ifoljd_tal_grundram, Aktiv())
         Check_antal_etecken_ifoljd_tal_grundram()
     End Sub
 
@@ -192,23 +126,11 @@ Public Class Form22
     ''' within 0 to 100, the range of the value buttons) and its name is stored.
     ''' </summary>
     Private Sub ComboBox1_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles ComboBox1.SelectionChangeCommitted
-        If ComboBox1.SelectedItem Is Nothing Then Exit Sub
-        Dim namn As String = ComboBox1.SelectedItem.ToString()
-        Dim konv As Integer = 0
-        For i As Integer = 1 To 55
-            If tabell_text_konvertering(i) = namn Then konv = i : Exit For
-        Next
+        Dim konv As Integer = Vald_konvertering(ComboBox1)
         If konv = 0 Then Exit Sub
         Dim t As Integer = Aktiv()
-        For j As Integer = 1 To 14
-            For k As Integer = 1 To 3
-                Dim varde As Integer = egentabell_konvertering(j, k, konv)
-                If varde < 0 Then varde = 0
-                If varde > 100 Then varde = 100
-                antal_Etecken_ifoljd_tabell_grundram(j, k, t) = varde
-            Next
-        Next
-        textbox_Etecken_ifoljd_grundram(t) = namn
+        Kopiera_konvertering(konv, antal_Etecken_ifoljd_tabell_grundram, t)
+        textbox_Etecken_ifoljd_grundram(t) = ComboBox1.SelectedItem.ToString()
         Visa_etabell_antal_tecken_grundram()
         Check_antal_etecken_ifoljd_tal_grundram()
     End Sub
@@ -218,12 +140,8 @@ Public Class Form22
     ''' </summary>
     Private Sub Button125_Click(sender As Object, e As EventArgs) Handles Button125.Click
         Dim t As Integer = Aktiv()
-        For v As Integer = 0 To 100
-            antal_Etecken_ifoljd_grundram(v, t) = False
-        Next
-        For j As Integer = 0 To 14
-            antal_Etecken_ifoljd_tal_grundram(j, t) = False
-        Next
+        Rensa_etabell(antal_Etecken_ifoljd_grundram, t)
+        Rensa_etabell(antal_Etecken_ifoljd_tal_grundram, t)
         Visa_knappar()
         Check_antal_etecken_ifoljd_tal_grundram()
     End Sub
