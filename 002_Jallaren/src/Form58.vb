@@ -14,29 +14,21 @@ Public Class Form58
     ''' </summary>
     Public Sub Check_knappar_farg()
         laddar = True
-        DataGridView1.Rows.Clear()
-        DataGridView2.Rows.Clear()
-        For m As Integer = 1 To spelobjekt
-            DataGridView1.Rows.Add(m, diff_ram1_utgangsram(aktivtutgangssystem, 1, m), diff_ram1_utgangsram(aktivtutgangssystem, 2, m), diff_ram1_utgangsram(aktivtutgangssystem, 3, m))
-            DataGridView2.Rows.Add(m, diff_ram2_utgangsram(aktivtutgangssystem, 1, m), diff_ram2_utgangsram(aktivtutgangssystem, 2, m), diff_ram2_utgangsram(aktivtutgangssystem, 3, m))
-        Next
+        Visa_utgangstabell(DataGridView1, diff_ram1_utgangsram)
+        Visa_utgangstabell(DataGridView2, diff_ram2_utgangsram)
         TextBox1.Text = min_diffsumma_utgangsram(aktivtutgangssystem)
         TextBox2.Text = max_diffsumma_utgangsram(aktivtutgangssystem)
-        Dim lage As Byte = utgangsfilter(aktivtutgangssystem, 18)
-        If lage > 2 Then lage = 0
-        DomainUpDown1.Text = New String() {"Inaktiv", "Aktiv", "Grupp"}(lage)
-        NumericUpDown8.Value = Math.Min(utgangsfilter_grupp(aktivtutgangssystem, 18), NumericUpDown8.Maximum)
+        Las_utgangslage(DomainUpDown1, NumericUpDown8, 18)
         laddar = False
-        Visa_lage()
         check_filter_ok()
         kollautgangsfilter()
     End Sub
 
     ''' <summary>
-    ''' Form18.Button35 is Gold while slot 17 is Aktiv or Grupp, White otherwise.
+    ''' Form18.Button35 is Gold while slot 18 is Aktiv or Grupp, White otherwise.
     ''' </summary>
     Public Sub kollautgangsfilter()
-        If utgangsfilter(aktivtutgangssystem, 18) > 0 Then Form18.Button35.BackColor = Color.Gold Else Form18.Button35.BackColor = Color.White
+        Farga_utgangsindikator(Form18.Button35, {18})
     End Sub
 
     ''' <summary>
@@ -45,51 +37,22 @@ Public Class Form58
     ''' </summary>
     Sub check_filter_ok()
         Dim ok As Boolean = min_diffsumma_utgangsram(aktivtutgangssystem) <= max_diffsumma_utgangsram(aktivtutgangssystem)
-        DomainUpDown1.Enabled = ok
-        NumericUpDown8.Enabled = ok
-        If Not ok Then
-            laddar = True
-            DomainUpDown1.Text = "Inaktiv"
-            laddar = False
-            utgangsfilter(aktivtutgangssystem, 18) = 0
-            Visa_lage()
-        End If
-    End Sub
-
-    Private Sub Visa_lage()
-        DomainUpDown1.BackColor = Color.Tomato
-        If DomainUpDown1.Text = "Aktiv" Then DomainUpDown1.BackColor = Color.Lime
-        If DomainUpDown1.Text = "Grupp" Then DomainUpDown1.BackColor = Color.Cyan
-        NumericUpDown8.Visible = (DomainUpDown1.Text = "Grupp")
-    End Sub
-
-    ''' <summary>
-    ''' Marks the output reduction as stale after any change.
-    ''' </summary>
-    Private Sub Andrat()
-        utgangsramsreduceringklar = False
-        Form2.Button6.BackColor = Color.White
-        Form2.Stopparedutgang()
+        laddar = True
+        Tillat_utgangslage(DomainUpDown1, NumericUpDown8, 18, ok)
+        laddar = False
     End Sub
 
     Private Sub DomainUpDown1_SelectedItemChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DomainUpDown1.SelectedItemChanged
         If laddar Then Exit Sub
-        If DomainUpDown1.Text = "Inaktiv" Then utgangsfilter(aktivtutgangssystem, 18) = 0
-        If DomainUpDown1.Text = "Aktiv" Then utgangsfilter(aktivtutgangssystem, 18) = 1
-        If DomainUpDown1.Text = "Grupp" Then
-            utgangsfilter(aktivtutgangssystem, 18) = 2
-            utgangsfilter_grupp(aktivtutgangssystem, 18) = CByte(NumericUpDown8.Value)
-        End If
-        Visa_lage()
+        Spara_utgangslage(DomainUpDown1, NumericUpDown8, 18)
         check_filter_ok()
         kollautgangsfilter()
-        Andrat()
+        Utgangsfilter_andrat()
     End Sub
 
     Private Sub NumericUpDown8_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown8.ValueChanged
         If laddar Then Exit Sub
-        utgangsfilter_grupp(aktivtutgangssystem, 18) = CByte(NumericUpDown8.Value)
-        Form2.Stopparedutgang()
+        Spara_utgangsgrupp(NumericUpDown8, 18)
     End Sub
 
     ''' <summary>
@@ -97,14 +60,8 @@ Public Class Form58
     ''' (DataGridView2) as (sys, sign, match); column 1 is sign 1.
     ''' </summary>
     Private Sub DataGridView_CellValueChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellValueChanged, DataGridView2.CellValueChanged
-        If laddar Or e.RowIndex < 0 Or e.ColumnIndex < 1 Then Exit Sub
-        Dim varde As String = CStr(Val(CType(sender, DataGridView).Rows(e.RowIndex).Cells(e.ColumnIndex).Value))
-        If sender Is DataGridView1 Then
-            diff_ram1_utgangsram(aktivtutgangssystem, e.ColumnIndex, e.RowIndex + 1) = varde
-        Else
-            diff_ram2_utgangsram(aktivtutgangssystem, e.ColumnIndex, e.RowIndex + 1) = varde
-        End If
-        Andrat()
+        If laddar Then Exit Sub
+        If Spara_utgangscell(CType(sender, DataGridView), e, If(sender Is DataGridView1, diff_ram1_utgangsram, diff_ram2_utgangsram)) Then Utgangsfilter_andrat()
     End Sub
 
     ''' <summary>
@@ -113,19 +70,9 @@ Public Class Form58
     ''' </summary>
     Private Sub ComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged, ComboBox2.SelectedIndexChanged
         If laddar Then Exit Sub
-        Dim tabell As Integer = Array.IndexOf(tabell_text_konvertering, CStr(CType(sender, ComboBox).SelectedItem))
-        If tabell < 1 Then Exit Sub
-        For m As Integer = 1 To spelobjekt
-            For k As Integer = 1 To 3
-                If sender Is ComboBox1 Then
-                    diff_ram1_utgangsram(aktivtutgangssystem, k, m) = CStr(egentabell_konvertering(m, k, tabell))
-                Else
-                    diff_ram2_utgangsram(aktivtutgangssystem, k, m) = CStr(egentabell_konvertering(m, k, tabell))
-                End If
-            Next
-        Next
+        If Not Kopiera_utgangskonvertering(CType(sender, ComboBox), If(sender Is ComboBox1, diff_ram1_utgangsram, diff_ram2_utgangsram)) Then Exit Sub
         Check_knappar_farg()
-        Andrat()
+        Utgangsfilter_andrat()
     End Sub
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
@@ -133,7 +80,7 @@ Public Class Form58
         min_diffsumma_utgangsram(aktivtutgangssystem) = CInt(Val(TextBox1.Text))
         check_filter_ok()
         kollautgangsfilter()
-        Andrat()
+        Utgangsfilter_andrat()
     End Sub
 
     Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox2.TextChanged
@@ -141,7 +88,7 @@ Public Class Form58
         max_diffsumma_utgangsram(aktivtutgangssystem) = CInt(Val(TextBox2.Text))
         check_filter_ok()
         kollautgangsfilter()
-        Andrat()
+        Utgangsfilter_andrat()
     End Sub
 
     Private Sub Form58_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged

@@ -19,46 +19,41 @@ Public Class Form78
     Private ReadOnly maxantal() As Integer = {0, 14, 6, 4, 3, 2, 2, 1, 1, 1, 1, 1, 1, 1}
 
     ''' <summary>
+    ''' The allowed-count table of section s (Nothing for no section).
+    ''' </summary>
+    Private Function Tabell(ByVal s As Integer) As Boolean(,)
+        Select Case s
+            Case 1 : Return antal_serie_1x2_singlar_utgangssystem
+            Case 2 : Return antal_serie_1x2_dubbletter_utgangssystem
+            Case 3 : Return antal_serie_1x2_tripplar_utgangssystem
+            Case 4 : Return antal_serie_1x2_fyrlingar_utgangssystem
+            Case 5 : Return antal_serie_1x2_femlingar_utgangssystem
+            Case 6 : Return antal_serie_1x2_sexlingar_utgangssystem
+            Case 7 : Return antal_serie_1x2_sjulingar_utgangssystem
+            Case 8 : Return antal_serie_1x2_attlingar_utgangssystem
+            Case 9 : Return antal_serie_1x2_niolingar_utgangssystem
+            Case 10 : Return antal_serie_1x2_tiolingar_utgangssystem
+            Case 11 : Return antal_serie_1x2_elvingar_utgangssystem
+            Case 12 : Return antal_serie_1x2_tolvingar_utgangssystem
+            Case 13 : Return antal_serie_1x2_trettlingar_utgangssystem
+        End Select
+        Return Nothing
+    End Function
+
+    ''' <summary>
     ''' Reads whether count antal is allowed in section s for the active system.
     ''' </summary>
     Function Tillaten(ByVal s As Integer, ByVal antal As Integer) As Boolean
-        Select Case s
-            Case 1 : Return antal_serie_1x2_singlar_utgangssystem(aktivtutgangssystem, antal)
-            Case 2 : Return antal_serie_1x2_dubbletter_utgangssystem(aktivtutgangssystem, antal)
-            Case 3 : Return antal_serie_1x2_tripplar_utgangssystem(aktivtutgangssystem, antal)
-            Case 4 : Return antal_serie_1x2_fyrlingar_utgangssystem(aktivtutgangssystem, antal)
-            Case 5 : Return antal_serie_1x2_femlingar_utgangssystem(aktivtutgangssystem, antal)
-            Case 6 : Return antal_serie_1x2_sexlingar_utgangssystem(aktivtutgangssystem, antal)
-            Case 7 : Return antal_serie_1x2_sjulingar_utgangssystem(aktivtutgangssystem, antal)
-            Case 8 : Return antal_serie_1x2_attlingar_utgangssystem(aktivtutgangssystem, antal)
-            Case 9 : Return antal_serie_1x2_niolingar_utgangssystem(aktivtutgangssystem, antal)
-            Case 10 : Return antal_serie_1x2_tiolingar_utgangssystem(aktivtutgangssystem, antal)
-            Case 11 : Return antal_serie_1x2_elvingar_utgangssystem(aktivtutgangssystem, antal)
-            Case 12 : Return antal_serie_1x2_tolvingar_utgangssystem(aktivtutgangssystem, antal)
-            Case 13 : Return antal_serie_1x2_trettlingar_utgangssystem(aktivtutgangssystem, antal)
-        End Select
-        Return False
+        Dim t(,) As Boolean = Tabell(s)
+        Return t IsNot Nothing AndAlso t(aktivtutgangssystem, antal)
     End Function
 
     ''' <summary>
     ''' Stores whether count antal is allowed in section s for the active system.
     ''' </summary>
     Sub Satt_tillaten(ByVal s As Integer, ByVal antal As Integer, ByVal varde As Boolean)
-        Select Case s
-            Case 1 : antal_serie_1x2_singlar_utgangssystem(aktivtutgangssystem, antal) = varde
-            Case 2 : antal_serie_1x2_dubbletter_utgangssystem(aktivtutgangssystem, antal) = varde
-            Case 3 : antal_serie_1x2_tripplar_utgangssystem(aktivtutgangssystem, antal) = varde
-            Case 4 : antal_serie_1x2_fyrlingar_utgangssystem(aktivtutgangssystem, antal) = varde
-            Case 5 : antal_serie_1x2_femlingar_utgangssystem(aktivtutgangssystem, antal) = varde
-            Case 6 : antal_serie_1x2_sexlingar_utgangssystem(aktivtutgangssystem, antal) = varde
-            Case 7 : antal_serie_1x2_sjulingar_utgangssystem(aktivtutgangssystem, antal) = varde
-            Case 8 : antal_serie_1x2_attlingar_utgangssystem(aktivtutgangssystem, antal) = varde
-            Case 9 : antal_serie_1x2_niolingar_utgangssystem(aktivtutgangssystem, antal) = varde
-            Case 10 : antal_serie_1x2_tiolingar_utgangssystem(aktivtutgangssystem, antal) = varde
-            Case 11 : antal_serie_1x2_elvingar_utgangssystem(aktivtutgangssystem, antal) = varde
-            Case 12 : antal_serie_1x2_tolvingar_utgangssystem(aktivtutgangssystem, antal) = varde
-            Case 13 : antal_serie_1x2_trettlingar_utgangssystem(aktivtutgangssystem, antal) = varde
-        End Select
+        Dim t(,) As Boolean = Tabell(s)
+        If t IsNot Nothing Then t(aktivtutgangssystem, antal) = varde
     End Sub
 
     Private Function Valjare(ByVal s As Integer) As DomainUpDown
@@ -70,22 +65,19 @@ Public Class Form78
     End Function
 
     ''' <summary>
-    ''' Shows the stored settings of the active system: every count button Gold when allowed and
-    ''' White when not, every mode selector and group spinner from utgangsfilter and
+    ''' Shows the stored settings of the active system: every count button (Button1-51) Gold when
+    ''' allowed and White when not, every mode selector and group spinner from utgangsfilter and
     ''' utgangsfilter_grupp. It ends by recolouring Form18.Button39.
     ''' </summary>
     Public Sub Check_knappar_farg()
         laddar = True
-        For Each b As Button In New Button() {Button1, Button2, Button3, Button4, Button5, Button6, Button7, Button8, Button9, Button10, Button11, Button12, Button13, Button14, Button15, Button16, Button17, Button18, Button19, Button20, Button21, Button22, Button23, Button24, Button25, Button26, Button27, Button28, Button29, Button30, Button31, Button32, Button33, Button34, Button35, Button36, Button37, Button38, Button39, Button40, Button41, Button42, Button43, Button44, Button45, Button46, Button47, Button48, Button49, Button50, Button51}
-            Dim del() As String = CStr(b.Tag).Split(","c)
-            If Tillaten(CInt(del(0)), CInt(del(1))) Then b.BackColor = Color.Gold Else b.BackColor = Color.White
+        For Each b As Button In Utgangsknappar(Me, 1, 51)
+            Dim s, antal As Integer
+            Las_antalstagg(b, s, antal)
+            Farga_antalsknapp(b, Tillaten(s, antal))
         Next
         For s As Integer = 1 To 13
-            Dim lage As Byte = utgangsfilter(aktivtutgangssystem, slotar(s))
-            If lage > 2 Then lage = 0
-            Valjare(s).Text = New String() {"Inaktiv", "Aktiv", "Grupp"}(lage)
-            Gruppval(s).Value = Math.Min(utgangsfilter_grupp(aktivtutgangssystem, slotar(s)), Gruppval(s).Maximum)
-            Visa_lage(s)
+            Las_utgangslage(Valjare(s), Gruppval(s), slotar(s))
             check_filter_ok(s)
         Next
         laddar = False
@@ -97,40 +89,14 @@ Public Class Form78
     ''' otherwise the section is switched off (Inaktiv, slot 0).
     ''' </summary>
     Sub check_filter_ok(ByVal s As Integer)
-        Dim finns As Boolean
-        For antal As Integer = 0 To maxantal(s)
-            If Tillaten(s, antal) Then finns = True
-        Next
-        Valjare(s).Enabled = finns
-        Gruppval(s).Enabled = finns
-        If Not finns Then
-            Valjare(s).Text = "Inaktiv"
-            utgangsfilter(aktivtutgangssystem, slotar(s)) = 0
-            Visa_lage(s)
-        End If
+        Tillat_utgangslage(Valjare(s), Gruppval(s), slotar(s), Nagot_utgangsantal(Tabell(s), maxantal(s)))
     End Sub
 
     ''' <summary>
     ''' Form18.Button39 turns Gold while any slot of this panel (82, 83, 84, 85, 86, 87, 88, 89, 90, 91, 92, 93, 94) is above 0, White otherwise.
     ''' </summary>
     Public Sub kollautgangsfilter()
-        Dim aktiv As Boolean
-        For s As Integer = 1 To 13
-            If utgangsfilter(aktivtutgangssystem, slotar(s)) > 0 Then aktiv = True
-        Next
-        If aktiv Then Form18.Button39.BackColor = Color.Gold Else Form18.Button39.BackColor = Color.White
-    End Sub
-
-    ''' <summary>
-    ''' Colours the selector of section s after its text (Tomato, Lime, Cyan) and shows the
-    ''' group spinner only in Grupp.
-    ''' </summary>
-    Private Sub Visa_lage(ByVal s As Integer)
-        Dim d As DomainUpDown = Valjare(s)
-        d.BackColor = Color.Tomato
-        If d.Text = "Aktiv" Then d.BackColor = Color.Lime
-        If d.Text = "Grupp" Then d.BackColor = Color.Cyan
-        Gruppval(s).Visible = (d.Text = "Grupp")
+        Farga_utgangsindikator(Form18.Button39, slotar.Skip(1))
     End Sub
 
     ''' <summary>
@@ -138,19 +104,10 @@ Public Class Form78
     ''' marks the output reduction as stale.
     ''' </summary>
     Private Sub Valj_lage(ByVal s As Integer)
-        Dim d As DomainUpDown = Valjare(s)
-        If d.Text = "Inaktiv" Then utgangsfilter(aktivtutgangssystem, slotar(s)) = 0
-        If d.Text = "Aktiv" Then utgangsfilter(aktivtutgangssystem, slotar(s)) = 1
-        If d.Text = "Grupp" Then
-            utgangsfilter(aktivtutgangssystem, slotar(s)) = 2
-            utgangsfilter_grupp(aktivtutgangssystem, slotar(s)) = CByte(Gruppval(s).Value)
-        End If
-        Visa_lage(s)
+        Spara_utgangslage(Valjare(s), Gruppval(s), slotar(s))
         check_filter_ok(s)
         kollautgangsfilter()
-        utgangsramsreduceringklar = False
-        Form2.Button6.BackColor = Color.White
-        Form2.Stopparedutgang()
+        Utgangsfilter_andrat()
     End Sub
 
     Private Sub DomainUpDown_SelectedItemChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DomainUpDown1.SelectedItemChanged, DomainUpDown2.SelectedItemChanged, DomainUpDown3.SelectedItemChanged, DomainUpDown4.SelectedItemChanged, DomainUpDown5.SelectedItemChanged, DomainUpDown6.SelectedItemChanged, DomainUpDown7.SelectedItemChanged, DomainUpDown8.SelectedItemChanged, DomainUpDown9.SelectedItemChanged, DomainUpDown10.SelectedItemChanged, DomainUpDown11.SelectedItemChanged, DomainUpDown12.SelectedItemChanged, DomainUpDown13.SelectedItemChanged
@@ -163,9 +120,7 @@ Public Class Form78
     ''' </summary>
     Private Sub NumericUpDown_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown1.ValueChanged, NumericUpDown2.ValueChanged, NumericUpDown3.ValueChanged, NumericUpDown4.ValueChanged, NumericUpDown5.ValueChanged, NumericUpDown6.ValueChanged, NumericUpDown7.ValueChanged, NumericUpDown8.ValueChanged, NumericUpDown9.ValueChanged, NumericUpDown10.ValueChanged, NumericUpDown11.ValueChanged, NumericUpDown12.ValueChanged, NumericUpDown13.ValueChanged
         If laddar Then Exit Sub
-        Dim s As Integer = CInt(Mid(CType(sender, NumericUpDown).Name, 14))
-        utgangsfilter_grupp(aktivtutgangssystem, slotar(s)) = CByte(CType(sender, NumericUpDown).Value)
-        Form2.Stopparedutgang()
+        Spara_utgangsgrupp(CType(sender, NumericUpDown), slotar(CInt(Mid(CType(sender, NumericUpDown).Name, 14))))
     End Sub
 
     ''' <summary>
@@ -173,25 +128,13 @@ Public Class Form78
     ''' signs; turning a count on switches an Inaktiv section to Aktiv.
     ''' </summary>
     Private Sub Antal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click, Button2.Click, Button3.Click, Button4.Click, Button5.Click, Button6.Click, Button7.Click, Button8.Click, Button9.Click, Button10.Click, Button11.Click, Button12.Click, Button13.Click, Button14.Click, Button15.Click, Button16.Click, Button17.Click, Button18.Click, Button19.Click, Button20.Click, Button21.Click, Button22.Click, Button23.Click, Button24.Click, Button25.Click, Button26.Click, Button27.Click, Button28.Click, Button29.Click, Button30.Click, Button31.Click, Button32.Click, Button33.Click, Button34.Click, Button35.Click, Button36.Click, Button37.Click, Button38.Click, Button39.Click, Button40.Click, Button41.Click, Button42.Click, Button43.Click, Button44.Click, Button45.Click, Button46.Click, Button47.Click, Button48.Click, Button49.Click, Button50.Click, Button51.Click
-        Dim ok As Byte
-        For i As Integer = 1 To spelobjekt
-            If utgangssystem(aktivtutgangssystem, i, 1) Or utgangssystem(aktivtutgangssystem, i, 2) Or utgangssystem(aktivtutgangssystem, i, 3) Then ok = 1
-        Next
-        If ok = 0 Then
-            MsgBox("Det finns ingen utgångsram", MsgBoxStyle.Exclamation, "Avsaknad av utgångsram")
-            Exit Sub
-        End If
+        If Not Finns_utgangsram() Then Exit Sub
         Dim b As Button = CType(sender, Button)
-        Dim del() As String = CStr(b.Tag).Split(","c)
-        Dim s As Integer = CInt(del(0))
-        Dim antal As Integer = CInt(del(1))
+        Dim s, antal As Integer
+        Las_antalstagg(b, s, antal)
         Satt_tillaten(s, antal, Not Tillaten(s, antal))
-        If Tillaten(s, antal) Then b.BackColor = Color.Gold Else b.BackColor = Color.White
-        If Tillaten(s, antal) And utgangsfilter(aktivtutgangssystem, slotar(s)) = 0 Then
-            laddar = True
-            Valjare(s).Text = "Aktiv"
-            laddar = False
-        End If
+        Farga_antalsknapp(b, Tillaten(s, antal))
+        If Tillaten(s, antal) Then Aktivera_utgangslage(Valjare(s), slotar(s), laddar)
         Valj_lage(s)
     End Sub
 
