@@ -1,4 +1,4 @@
-Partial Public Class Form17
+﻿Partial Public Class Form17
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
@@ -253,7 +253,8 @@ Partial Public Class Form17
     End Sub
     ''' <summary>
     ''' Copies entries 1 through antalet_kombinationer_utgangsram from filtreradenkelrad_usystem
-    ''' into filtreraderader_kopia. For example, a count of 250 copies indices 1 to 250, and index 0
+    ''' into filtreraderader_kopia, and into reduceradenkelrad, the rows the exports (Form30) and
+    ''' the result grid read. For example, a count of 250 copies indices 1 to 250, and index 0
     ''' is never touched. A count of zero copies nothing and records zero.
     ''' </summary>
     Sub Spelfilstart()
@@ -263,11 +264,13 @@ Partial Public Class Form17
 
         For x = 1 To antalet_kombinationer_utgangsram
             filtreraderader_kopia(x) = filtreradenkelrad_usystem(x)
+            reduceradenkelrad(x) = filtreradenkelrad_usystem(x)
         Next
 
         ' The count is stored after the loop, so antalfiltreraderader_kopia always matches the
         ' range just copied, starting at index 1.
         antalfiltreraderader_kopia = antalet_kombinationer_utgangsram
+        antalreduceraderader = antalet_kombinationer_utgangsram
     End Sub
 
 
