@@ -150,9 +150,10 @@ Public Class Form2
         Visaformular(Form31, 0, 140)
     End Sub
 
-    ' Statistik
+    ' Statistik: the historic draws, listed before the window opens.
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
-        Visaformular(Form96, 0, 140)
+        Form80.Laddaomgangar()
+        Visaformular(Form80, 347, 140)
     End Sub
 
     ' Export av spelsystem

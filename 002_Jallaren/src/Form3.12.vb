@@ -24,7 +24,7 @@ Partial Public Class Form3
 
         Form80.DataGridView1.Rows.Add(140)
         Form80.DataGridView3.Rows.Add(4)
-        Form80.DataGridView4.Rows.Add(12)
+        Form80.DataGridView4.Rows.Add(13)
         ' Columns 8, 12, 16, 20, 24 and 28 are only 5 pixels wide, so they act as thin gaps; from
         ' column 9 on they split the wider columns into groups of three.
         Form80.DataGridView4.Columns(0).Width = 40

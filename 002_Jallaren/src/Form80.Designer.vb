@@ -86,6 +86,7 @@ Partial Class Form80
         '
         'DataGridView4
         '
+        Me.DataGridView4.AllowUserToAddRows = False
         Me.DataGridView4.BackgroundColor = System.Drawing.Color.White
         Me.DataGridView4.ColumnCount = 32
         Me.DataGridView4.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

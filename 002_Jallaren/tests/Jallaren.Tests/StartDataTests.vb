@@ -139,7 +139,7 @@ Public Class StartDataTests
         ' One counted draw per 13 Stryktipset lines, and the last one read is the latest.
         Assert.Equal(stryk / 13, Module1.statistik_antalet_kombinationer_grundram)
         Assert.Equal(CInt(stryk / 13), Module1.statistik_stryktipset_sista)
-        ' Form80's match grid is numbered from "    1" (13 rows with the grid's new-row line).
+        ' Form80's match grid is numbered from "    1", one row per match.
         Assert.Equal("    1", Jallaren.My.MyProject.Forms.Form80.DataGridView4.Rows(0).Cells(0).Value)
         Assert.True(Jallaren.My.MyProject.Forms.Form80.DataGridView4.Rows.Count >= 13)
     End Sub
