@@ -1349,6 +1349,7 @@ Partial Class Form44
         Me.Name = "Form44"
         Me.ShowIcon = False
         Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Utgångssystem - Luckor"
         Me.Panel1.ResumeLayout(False)
         Me.Panel1.PerformLayout()

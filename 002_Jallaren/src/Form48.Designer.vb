@@ -688,6 +688,7 @@ Partial Class Form48
         Me.Name = "Form48"
         Me.ShowIcon = False
         Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Utgångssystem - 2-tkn, 3-tkn, 4-tkn"
         Me.Panel1.ResumeLayout(False)
         Me.Panel1.PerformLayout()

@@ -2149,6 +2149,7 @@ Partial Class Form68
         Me.Name = "Form68"
         Me.ShowIcon = False
         Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Utgångssystem - Stigande/Fallande"
         Me.Panel1.ResumeLayout(False)
         Me.Panel1.PerformLayout()

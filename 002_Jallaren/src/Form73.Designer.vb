@@ -889,6 +889,7 @@ Partial Class Form73
         Me.Name = "Form73"
         Me.ShowIcon = False
         Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Omsättning, jackpot och utdelning"
         Me.Panel1.ResumeLayout(False)
         Me.Panel1.PerformLayout()

@@ -1488,6 +1488,7 @@ Partial Class Form74
         Me.Name = "Form74"
         Me.ShowIcon = False
         Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Utgångssystem - Serier 1X2 U-rad"
         Me.Panel1.ResumeLayout(False)
         Me.Panel1.PerformLayout()

@@ -1488,6 +1488,7 @@ Partial Class Form78
         Me.Name = "Form78"
         Me.ShowIcon = False
         Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Utgångssystem - Serier 1X2"
         Me.Panel1.ResumeLayout(False)
         Me.Panel1.PerformLayout()
