@@ -281,7 +281,7 @@ Partial Class Form6
         Me.Button39.Name = "Button39"
         Me.Button39.Size = New System.Drawing.Size(57, 35)
         Me.Button39.TabIndex = 15
-        Me.Button39.Text = "E-tecken"
+        Me.Button39.Text = "E-i följd"
         Me.Button39.BackColor = System.Drawing.Color.WhiteSmoke
         Me.Button39.Font = New System.Drawing.Font("Microsoft Sans Serif", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button39.UseVisualStyleBackColor = True
@@ -292,7 +292,7 @@ Partial Class Form6
         Me.Button40.Name = "Button40"
         Me.Button40.Size = New System.Drawing.Size(57, 35)
         Me.Button40.TabIndex = 16
-        Me.Button40.Text = "E-i följd"
+        Me.Button40.Text = "E-tecken"
         Me.Button40.BackColor = System.Drawing.Color.WhiteSmoke
         Me.Button40.Font = New System.Drawing.Font("Microsoft Sans Serif", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button40.UseVisualStyleBackColor = True
@@ -369,7 +369,7 @@ Partial Class Form6
         Me.Button19.Name = "Button19"
         Me.Button19.Size = New System.Drawing.Size(57, 35)
         Me.Button19.TabIndex = 23
-        Me.Button19.Text = "Poängprodukt"
+        Me.Button19.Text = "Omsättning utdelning"
         Me.Button19.BackColor = System.Drawing.Color.WhiteSmoke
         Me.Button19.Font = New System.Drawing.Font("Microsoft Sans Serif", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button19.UseVisualStyleBackColor = True
@@ -380,7 +380,7 @@ Partial Class Form6
         Me.Button30.Name = "Button30"
         Me.Button30.Size = New System.Drawing.Size(57, 35)
         Me.Button30.TabIndex = 24
-        Me.Button30.Text = "E-tabell"
+        Me.Button30.Text = "Produktdiff"
         Me.Button30.BackColor = System.Drawing.Color.WhiteSmoke
         Me.Button30.Font = New System.Drawing.Font("Microsoft Sans Serif", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button30.UseVisualStyleBackColor = True
