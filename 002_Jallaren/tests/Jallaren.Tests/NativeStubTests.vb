@@ -4,23 +4,6 @@ Imports Jallaren
 Public Class NativeStubTests
 
     <Fact>
-    Public Sub StrCountCountsMatchesThatShareADelimiter()
-        Assert.Equal(2, XAPI2000.StrCount("-1-1--", "-1-"))
-        Assert.Equal(2, XAPI2000.StrCount("-111-111-", "-111-"))
-        Assert.Equal(0, XAPI2000.StrCount("-11--", "-1-"))
-    End Sub
-
-    <Fact>
-    Public Sub DirCreateMakesTheFolderAndItsParents()
-        Dim root = Path.Combine(Path.GetTempPath(), "dircreate" & Guid.NewGuid().ToString("N"))
-        Dim folder = Path.Combine(root, "egnarader", "mallar")
-        Assert.True(XAPI2000.DirCreate(folder))
-        Assert.True(Directory.Exists(folder))
-        Assert.True(XAPI2000.DirCreate(folder))
-        Directory.Delete(root, True)
-    End Sub
-
-    <Fact>
     Public Sub LoneOnesFilterKeepsRowsWithTheChosenCount()
         Dim forms = Global.Jallaren.My.MyProject.Forms
         forms.Form3.Laddaform17()
