@@ -132,15 +132,19 @@ Partial Public Class Form42
     End Sub
 
     ''' <summary>
-    ''' Only hands off to Form3.Laddaform16 and does no work of its own here.
+    ''' Rebuilds Form16 through Form3.Laddaform16, which shows it; as after a coupon load (Form3.17)
+    ''' it is hidden again, so it does not cover Form4 and Form5.
     ''' </summary>
     Sub Ladda_konverteringstabell()
         Form3.Laddaform16()
+        Form16.Hide()
     End Sub
 
     Sub Ladda_utgangsfilter()
         Dim match As Integer
-        Form7.DataGridView1.Rows.Clear()
+        ' Both grids are rebuilt for the restored coupon (one row per match) before they are written.
+        Form3.Laddaform7()
+        Form3.LADDAFORM4()
 
         ' The outer variable match indexes the first dimension of utgangssystem and selects grid
         ' column match + 1, so columns 2 to 201 are written and columns 0 and 1 are left alone.

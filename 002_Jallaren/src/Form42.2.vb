@@ -12,13 +12,14 @@ Partial Public Class Form42
     ''' </summary>
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
 
-
+        ' A missing or short file goes to Fel below: file number 1 is released and a message shown.
+        On Error GoTo Fel
         ' Releases file number 1 first, so a handle that an earlier run left open under that
         ' number does not make the FileOpen below fail.
         FileClose(1)
         ' The path is exePath, then the spelfiler folder, then the typed name plus .txt; a name of
-        ' omg12 opens exePath & "\spelfiler\omg12.txt". OpenMode.Input throws if that file does
-        ' not exist.
+        ' omg12 opens exePath & "\spelfiler\omg12.txt". OpenMode.Input fails (to Fel) if that file
+        ' does not exist.
         FileOpen(1, exePath & "\spelfiler\" & TextBox1.Text & ".txt", OpenMode.Input)
         ' Three single header lines come first, in this order: aktivkupongnamn, spelbolag, omgang.
         aktivkupongnamn = LineInput(1)
@@ -298,10 +299,6 @@ Partial Public Class Form42
         For gram As Integer = 1 To 11
             antal_tkn4_grundram(gram) = LineInput(1)
         Next
-        ' Called in the middle of reading, after the tkn arrays are filled and before the sorted
-        ' combinations. File number 1 is still open here, and reading resumes with the next line
-        ' afterwards.
-        Form3.Laddaform25()
         ' Laddar in sorterade kombinationer
         For s As Integer = 0 To 14
             For gram As Integer = 0 To 14
@@ -694,8 +691,9 @@ Partial Public Class Form42
         ' The confirmation shows the typed name in upper case, so omg12 appears as OMG12.
         MsgBox("Spelfilen " & UCase(TextBox1.Text) & " har öppnats ", MsgBoxStyle.Exclamation, "Öppnad spelfil")
         Exit Sub
-        MsgBox(Err.Number)
-        Resume Next
+Fel:
+        FileClose(1)
+        MsgBox("Spelfilen " & UCase(TextBox1.Text) & " kunde inte öppnas (fel " & Err.Number & ")", MsgBoxStyle.Exclamation, "Öppnad spelfil")
 
     End Sub
 End Class

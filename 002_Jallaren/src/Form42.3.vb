@@ -465,8 +465,10 @@ Partial Public Class Form42
         Form20.TextBox49.Text = max_sft_poang
     End Sub
 
+    ''' <summary>
+    ''' Lists the splits in Form25 from the sorterade_kombinationer_grundram the file has restored.
+    ''' </summary>
     Sub Ladda_kombinationer()
-
-
+        Form3.Laddaform25()
     End Sub
 End Class
