@@ -314,6 +314,14 @@ Partial Public Class Form6
         Form35.Top = 347 : Form35.Left = -5000 : Form35.Visible = True : Form35.Left = 140
         aktivtformular(35) = True
         Form35.Show()
+        Form35.ComboBox1.Items.Clear()
+        Form35.ComboBox2.Items.Clear()
+        For i = 1 To 55
+            If Mid(tabell_text_konvertering(i), 1, 1) <> "" Then
+                Form35.ComboBox1.Items.Add(tabell_text_konvertering(i))
+                Form35.ComboBox2.Items.Add(tabell_text_konvertering(i))
+            End If
+        Next
         antal_poangdiff_aktiv_tabell_grundram = 1
         Form35.ComboBox1.Text = textbox_poangdiff_grundram(1, 1)
         Form35.ComboBox2.Text = textbox_poangdiff_grundram(1, 2)
@@ -334,6 +342,10 @@ Partial Public Class Form6
         Form34.Top = 347 : Form34.Left = -5000 : Form34.Visible = True : Form34.Left = 140
         aktivtformular(34) = True
         Form34.Show()
+        Form34.ComboBox1.Items.Clear()
+        For i = 1 To 55
+            If Mid(tabell_text_konvertering(i), 1, 1) <> "" Then Form34.ComboBox1.Items.Add(tabell_text_konvertering(i))
+        Next
         antal_poang_aktiv_tabell_grundram = 1
         Form34.ComboBox1.Text = textbox_Etecken_poangsumma_grundram(1)
         Form34.Check_tabell_visa()
