@@ -2,6 +2,8 @@ Partial Public Class Form69
     Inherits System.Windows.Forms.Form
 
     Private Sub HScrollBar1_ValueChanged(sender As Object, e As EventArgs) Handles HScrollBar1.ValueChanged
+        ' The bar's Minimum is 0, and page 0 would start at row -39: the first page is 1.
+        If HScrollBar1.Value < 1 Then HScrollBar1.Value = 1 : Exit Sub
         ' Blanks all 13 match rows in columns 1 to 40 first, so a character other than 1, 2 or 3
         ' leaves its cell empty instead of keeping the previous page's value.
         For i = 0 To 12

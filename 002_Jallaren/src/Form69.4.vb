@@ -5,8 +5,8 @@ Partial Public Class Form69
     ''' Loads a template the user picks and reads it from file number 1 in strict order: a header,
     ''' fourteen flag lines, then a list of stored lines. It colours the 13×3 match grid and the
     ''' U_RAD_0 to U_RAD_13 boxes from that data and shows the header values in labels. It then
-    ''' either stops with a warning, when Label55 plus Label56 exceeds spelobjekt, or runs berakna,
-    ''' bygg, bygga and visamall_bygg. Everything read goes into shared fields, so those fields
+    ''' either stops with a warning, when the template's and the file's hedges together exceed
+    ''' spelobjekt, or runs berakna, bygg, bygga and visamall_bygg. Everything read goes into shared fields, so those fields
     ''' change even when the warning path exits early.
     ''' </summary>
     Private Sub Button404_Click(sender As System.Object, e As System.EventArgs) Handles Button404.Click
@@ -34,8 +34,10 @@ Partial Public Class Form69
         ' below. It is set again before each loop.
         Dim numericupdow1Second As Single
 
-        ' Called with the mallar folder under exePath before the dialog is shown.
+        ' Called with the mallar folder under exePath before the dialog is shown, and the dialog
+        ' opens in that folder.
         DirCreate(exePath & "\mallar")
+        OpenFileDialog1.InitialDirectory = exePath & "\mallar"
         ' Both branches set the same filter, so whatever licensen holds, the dialog lists only
         ' files ending in .txt.
         If licensen = "4" Then
@@ -918,12 +920,12 @@ Partial Public Class Form69
             ' number 1 open.
             FileClose(1)
 
-            ' Compares the sum of the two labels' numbers with spelobjekt, not the counts read
-            ' from the file. Val gives 0 for text without a leading number, while CDbl throws on
-            ' text it cannot convert. Example: Label55 5, Label56 3 and spelobjekt 6 give 8 > 6.
-            ' The warning then shows and the build steps are skipped, although the grid, labels
-            ' and shared fields already hold the new template.
-            If Val(Label55.Text) + CDbl(Label56.Text) > spelobjekt Then
+            ' Compares with spelobjekt the hedge total bygga shows in Label55 and Label56: the
+            ' template's two counts plus the two read from the file. Example: 3 and 2 from the
+            ' template, 1 and 1 from the file and spelobjekt 6 give 7 > 6. The warning then shows
+            ' and the build steps are skipped, although the grid, labels and shared fields
+            ' already hold the new template.
+            If NumericUpDown1.Value + raderbyggda + NumericUpDown2.Value + raderefterbyggda > spelobjekt Then
                 ' The message includes the value of spelobjekt and asks the user to choose another
                 ' template.
                 MsgBox("Du kan endast skapa " & spelobjekt & "garderingar. Välj en annan mall.", MsgBoxStyle.Information, "För många garderingar")

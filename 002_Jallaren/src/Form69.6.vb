@@ -80,13 +80,12 @@ Partial Public Class Form69
 
                 End If
 
-            End If
 
             ' Column 1 cells holding the draw code read ComboBox5. The seven choices and their
             ' stored codes match the home block above. The tests are separate Ifs rather than
             ' ElseIf, but the box text can equal only one of the seven strings, so at most one
             ' branch writes.
-            If radnummer_mall(i, 1) = "2" Then
+            ElseIf radnummer_mall(i, 1) = "2" Then
 
                 ' The box text must match one of the seven strings exactly, spaces included. An
                 ' empty box or hand-typed text matches nothing and leaves the cell as it was.
@@ -113,12 +112,11 @@ Partial Public Class Form69
                     radnummer_mall(i, 1) = "123"
                 End If
 
-            End If
 
             ' Column 1 cells holding the away code read ComboBox6. A cell holding a multi-digit
             ' hedge such as 12, or anything other than 1, 2 or 3, matches none of the three
             ' outcome tests and is not touched.
-            If radnummer_mall(i, 1) = "3" Then
+            ElseIf radnummer_mall(i, 1) = "3" Then
 
                 If ComboBox6.Text = "1" Then
                     radnummer_mall(i, 1) = "1"
@@ -189,10 +187,9 @@ Partial Public Class Form69
 
                 End If
 
-            End If
 
             ' Column 2 draw cells read ComboBox8, which is 3c+2 with c = 2.
-            If radnummer_mall(i, 2) = "2" Then
+            ElseIf radnummer_mall(i, 2) = "2" Then
 
                 If ComboBox8.Text = "1" Then
                     radnummer_mall(i, 2) = "1"
@@ -217,11 +214,10 @@ Partial Public Class Form69
                     radnummer_mall(i, 2) = "123"
                 End If
 
-            End If
 
             ' Column 2 away cells read ComboBox7. If the wrong box is picked here, the away pick
             ' of one match changes a different outcome or a different match.
-            If radnummer_mall(i, 2) = "3" Then
+            ElseIf radnummer_mall(i, 2) = "3" Then
 
                 If ComboBox7.Text = "1" Then
                     radnummer_mall(i, 2) = "1"
@@ -275,10 +271,9 @@ Partial Public Class Form69
                     radnummer_mall(i, 3) = "123"
                 End If
 
-            End If
             ' Column 3 draw cells read ComboBox11. Example: a draw cell with ComboBox11 set to X2
             ' becomes 23.
-            If radnummer_mall(i, 3) = "2" Then
+            ElseIf radnummer_mall(i, 3) = "2" Then
 
                 If ComboBox11.Text = "1" Then
                     radnummer_mall(i, 3) = "1"
@@ -303,11 +298,10 @@ Partial Public Class Form69
                     radnummer_mall(i, 3) = "123"
                 End If
 
-            End If
 
             ' Column 3 away cells read ComboBox10. Every block of choices maps the same seven
             ' strings to the same seven codes; only the box that is read differs.
-            If radnummer_mall(i, 3) = "3" Then
+            ElseIf radnummer_mall(i, 3) = "3" Then
 
                 If ComboBox10.Text = "1" Then
                     radnummer_mall(i, 3) = "1"
@@ -374,11 +368,10 @@ Partial Public Class Form69
 
                 End If
 
-            End If
 
             ' Column 4 draw cells read ComboBox14. Example: row 7, column 4 holding 2 with
             ' ComboBox14 showing 1X2 becomes 123.
-            If radnummer_mall(i, 4) = "2" Then
+            ElseIf radnummer_mall(i, 4) = "2" Then
 
                 If ComboBox14.Text = "1" Then
                     radnummer_mall(i, 4) = "1"
@@ -403,11 +396,10 @@ Partial Public Class Form69
                     radnummer_mall(i, 4) = "123"
                 End If
 
-            End If
 
             ' Column 4 away cells read ComboBox13, the lowest-numbered of that column's three
             ' boxes.
-            If radnummer_mall(i, 4) = "3" Then
+            ElseIf radnummer_mall(i, 4) = "3" Then
 
                 If ComboBox13.Text = "1" Then
                     radnummer_mall(i, 4) = "1"
@@ -473,11 +465,10 @@ Partial Public Class Form69
 
                 End If
 
-            End If
 
             ' Column 5 draw cells read ComboBox17. The combo text is compared, not its list index,
             ' so the list order in the box does not affect the mapping.
-            If radnummer_mall(i, 5) = "2" Then
+            ElseIf radnummer_mall(i, 5) = "2" Then
 
                 If ComboBox17.Text = "1" Then
                     radnummer_mall(i, 5) = "1"
@@ -502,11 +493,10 @@ Partial Public Class Form69
                     radnummer_mall(i, 5) = "123"
                 End If
 
-            End If
 
             ' Column 5 away cells read ComboBox16. Example: with the box set to 1, an away cell
             ' becomes 1, which flips the match to a home pick.
-            If radnummer_mall(i, 5) = "3" Then
+            ElseIf radnummer_mall(i, 5) = "3" Then
 
                 If ComboBox16.Text = "1" Then
                     radnummer_mall(i, 5) = "1"
@@ -572,11 +562,10 @@ Partial Public Class Form69
 
                 End If
 
-            End If
 
             ' Column 6 draw cells read ComboBox20. A draw cell with the choice X is rewritten to
             ' its own value.
-            If radnummer_mall(i, 6) = "2" Then
+            ElseIf radnummer_mall(i, 6) = "2" Then
 
                 If ComboBox20.Text = "1" Then
                     radnummer_mall(i, 6) = "1"
@@ -601,10 +590,9 @@ Partial Public Class Form69
                     radnummer_mall(i, 6) = "123"
                 End If
 
-            End If
 
             ' Column 6 away cells read ComboBox19.
-            If radnummer_mall(i, 6) = "3" Then
+            ElseIf radnummer_mall(i, 6) = "3" Then
 
                 If ComboBox19.Text = "1" Then
                     radnummer_mall(i, 6) = "1"
@@ -670,11 +658,10 @@ Partial Public Class Form69
 
                 End If
 
-            End If
 
             ' Column 7 draw cells read ComboBox23. Example: a choice of 12 turns the draw cell
             ' into 13, covering home and away but no longer the draw.
-            If radnummer_mall(i, 7) = "2" Then
+            ElseIf radnummer_mall(i, 7) = "2" Then
 
                 If ComboBox23.Text = "1" Then
                     radnummer_mall(i, 7) = "1"
@@ -699,10 +686,9 @@ Partial Public Class Form69
                     radnummer_mall(i, 7) = "123"
                 End If
 
-            End If
 
             ' Column 7 away cells read ComboBox22.
-            If radnummer_mall(i, 7) = "3" Then
+            ElseIf radnummer_mall(i, 7) = "3" Then
 
                 If ComboBox22.Text = "1" Then
                     radnummer_mall(i, 7) = "1"
@@ -768,10 +754,9 @@ Partial Public Class Form69
 
                 End If
 
-            End If
 
             ' Column 8 draw cells read ComboBox26.
-            If radnummer_mall(i, 8) = "2" Then
+            ElseIf radnummer_mall(i, 8) = "2" Then
 
                 If ComboBox26.Text = "1" Then
                     radnummer_mall(i, 8) = "1"
@@ -796,11 +781,10 @@ Partial Public Class Form69
                     radnummer_mall(i, 8) = "123"
                 End If
 
-            End If
 
             ' Column 8 away cells read ComboBox25. The same box applies to every row in the range
             ' that holds an away code in this column.
-            If radnummer_mall(i, 8) = "3" Then
+            ElseIf radnummer_mall(i, 8) = "3" Then
 
                 If ComboBox25.Text = "1" Then
                     radnummer_mall(i, 8) = "1"
@@ -866,10 +850,9 @@ Partial Public Class Form69
 
                 End If
 
-            End If
 
             ' Column 9 draw cells read ComboBox29.
-            If radnummer_mall(i, 9) = "2" Then
+            ElseIf radnummer_mall(i, 9) = "2" Then
 
                 If ComboBox29.Text = "1" Then
                     radnummer_mall(i, 9) = "1"
@@ -894,10 +877,9 @@ Partial Public Class Form69
                     radnummer_mall(i, 9) = "123"
                 End If
 
-            End If
 
             ' Column 9 away cells read ComboBox28.
-            If radnummer_mall(i, 9) = "3" Then
+            ElseIf radnummer_mall(i, 9) = "3" Then
 
                 If ComboBox28.Text = "1" Then
                     radnummer_mall(i, 9) = "1"
@@ -963,10 +945,9 @@ Partial Public Class Form69
 
                 End If
 
-            End If
 
             ' Column 10 draw cells read ComboBox32.
-            If radnummer_mall(i, 10) = "2" Then
+            ElseIf radnummer_mall(i, 10) = "2" Then
 
                 If ComboBox32.Text = "1" Then
                     radnummer_mall(i, 10) = "1"
@@ -991,11 +972,10 @@ Partial Public Class Form69
                     radnummer_mall(i, 10) = "123"
                 End If
 
-            End If
 
             ' Column 10 away cells read ComboBox31. Example: an away cell with the box set to 12
             ' becomes 13.
-            If radnummer_mall(i, 10) = "3" Then
+            ElseIf radnummer_mall(i, 10) = "3" Then
 
                 If ComboBox31.Text = "1" Then
                     radnummer_mall(i, 10) = "1"
@@ -1060,10 +1040,9 @@ Partial Public Class Form69
 
                 End If
 
-            End If
 
             ' Column 11 draw cells read ComboBox35.
-            If radnummer_mall(i, 11) = "2" Then
+            ElseIf radnummer_mall(i, 11) = "2" Then
 
                 If ComboBox35.Text = "1" Then
                     radnummer_mall(i, 11) = "1"
@@ -1088,10 +1067,9 @@ Partial Public Class Form69
                     radnummer_mall(i, 11) = "123"
                 End If
 
-            End If
 
             ' Column 11 away cells read ComboBox34.
-            If radnummer_mall(i, 11) = "3" Then
+            ElseIf radnummer_mall(i, 11) = "3" Then
 
                 If ComboBox34.Text = "1" Then
                     radnummer_mall(i, 11) = "1"
@@ -1156,10 +1134,9 @@ Partial Public Class Form69
 
                 End If
 
-            End If
 
             ' Column 12 draw cells read ComboBox38.
-            If radnummer_mall(i, 12) = "2" Then
+            ElseIf radnummer_mall(i, 12) = "2" Then
 
                 If ComboBox38.Text = "1" Then
                     radnummer_mall(i, 12) = "1"
@@ -1184,10 +1161,9 @@ Partial Public Class Form69
                     radnummer_mall(i, 12) = "123"
                 End If
 
-            End If
 
             ' Column 12 away cells read ComboBox37.
-            If radnummer_mall(i, 12) = "3" Then
+            ElseIf radnummer_mall(i, 12) = "3" Then
 
                 If ComboBox37.Text = "1" Then
                     radnummer_mall(i, 12) = "1"
@@ -1254,10 +1230,9 @@ Partial Public Class Form69
 
                 End If
 
-            End If
 
             ' Column 13 draw cells read ComboBox41.
-            If radnummer_mall(i, 13) = "2" Then
+            ElseIf radnummer_mall(i, 13) = "2" Then
 
                 If ComboBox41.Text = "1" Then
                     radnummer_mall(i, 13) = "1"
@@ -1282,11 +1257,10 @@ Partial Public Class Form69
                     radnummer_mall(i, 13) = "123"
                 End If
 
-            End If
 
             ' Column 13 away cells read ComboBox40, the last box read for each row before the loop
             ' moves on.
-            If radnummer_mall(i, 13) = "3" Then
+            ElseIf radnummer_mall(i, 13) = "3" Then
 
                 If ComboBox40.Text = "1" Then
                     radnummer_mall(i, 13) = "1"

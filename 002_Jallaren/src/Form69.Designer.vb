@@ -1347,6 +1347,7 @@ Partial Class Form69
         '
         'HScrollBar1
         '
+        Me.HScrollBar1.LargeChange = 1
         Me.HScrollBar1.Location = New System.Drawing.Point(6, 476)
         Me.HScrollBar1.Name = "HScrollBar1"
         Me.HScrollBar1.Size = New System.Drawing.Size(1168, 17)
