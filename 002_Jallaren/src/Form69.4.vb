@@ -6,8 +6,8 @@ Partial Public Class Form69
     ''' fourteen flag lines, then a list of stored lines. It colours the 13×3 match grid and the
     ''' U_RAD_0 to U_RAD_13 boxes from that data and shows the header values in labels. It then
     ''' either stops with a warning, when the template's and the file's hedges together exceed
-    ''' spelobjekt, or runs berakna, bygg, bygga and visamall_bygg. Everything read goes into shared fields, so those fields
-    ''' change even when the warning path exits early.
+    ''' spelobjekt, or runs berakna, bygg, bygga and visamall_bygg. Everything read goes into
+    ''' shared fields, so those fields change even when the warning path exits early.
     ''' </summary>
     Private Sub Button404_Click(sender As System.Object, e As System.EventArgs) Handles Button404.Click
         ' Closing number 1 first stops a file left open by an earlier click from blocking the
