@@ -14,7 +14,8 @@ Partial Public Class Form17
     Sub Grundramsstart()
         ' Starts from a clean display. It hides Form19, recolours the Form2 group box, resets a
         ' label and empties the six result grids, so no figures from an earlier run stay visible
-        ' while this run works.
+        ' while this run works. Every row of Form89's base-frame grid is shown again, so the steps
+        ' below hide there only the filters that are off in this run.
         Form19.Hide()
         Form2.GroupBox3.BackColor = Color.AliceBlue
         Form2.Label19.Text = "-"
@@ -24,6 +25,9 @@ Partial Public Class Form17
         DataGridView5.Rows.Clear()
         DataGridView6.Rows.Clear()
         DataGridView7.Rows.Clear()
+        For Each statistikrad As DataGridViewRow In Form89.DataGridView1.Rows
+            statistikrad.Visible = True
+        Next
 
         ' From here on, any runtime error continues execution at the next statement instead of
         ' leaving the method. A step that stops part way therefore leaves the shared arrays,
@@ -323,8 +327,8 @@ Partial Public Class Form17
             Filtrera_antalettor_grundram()
 
             My.Application.DoEvents()
-            ' An enabled step only makes its row visible in this form's grid; the same row in
-            ' Form89's grid is not touched here.
+            ' An enabled step makes its row visible in this form's grid; the same row in Form89's
+            ' grid was shown at the start of the run.
             DataGridView1.Rows(0).Visible = True
             g = g + 1
             ' The shown percentage is truncated to two decimals. With g = 3 and

@@ -450,8 +450,10 @@ Partial Public Class Form40
     ''' Maps the selector's text to the mode of filter slot 23 and recolours the selector: "Inaktiv"
     ''' gives 0 on tomato, "Aktiv" gives 1 on lime, and "Grupp" gives 2 on cyan and shows the group
     ''' number box.
+    ''' TextChanged is joined too: when code sets the text, Mono raises only TextChanged and Windows
+    ''' raises both, each storing the same mode.
     ''' </summary>
-    Private Sub DomainUpDown2_SelectedItemChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DomainUpDown2.SelectedItemChanged
+    Private Sub DomainUpDown2_SelectedItemChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DomainUpDown2.SelectedItemChanged, DomainUpDown2.TextChanged
         ' Tomato is set first, so any text other than the three known ones leaves the selector
         ' tomato and the filter value unchanged.
         DomainUpDown2.BackColor = Color.Tomato

@@ -312,8 +312,10 @@ Partial Public Class Form40
     ''' <summary>
     ''' Maps the selected label into utgangsfilter slot 24 for the active system, shows or hides
     ''' NumericUpDown3, and then refreshes this group's colours.
+    ''' TextChanged is joined too: when code sets the text, Mono raises only TextChanged and Windows
+    ''' raises both, each storing the same mode.
     ''' </summary>
-    Private Sub DomainUpDown3_SelectedItemChanged(sender As Object, e As EventArgs) Handles DomainUpDown3.SelectedItemChanged
+    Private Sub DomainUpDown3_SelectedItemChanged(sender As Object, e As EventArgs) Handles DomainUpDown3.SelectedItemChanged, DomainUpDown3.TextChanged
         ' Tomato is set before the checks. Text matching none of the three labels therefore stays
         ' red and leaves slot 24 unchanged.
         DomainUpDown3.BackColor = Color.Tomato

@@ -172,8 +172,10 @@ Partial Public Class Form40
     ''' <summary>
     ''' Maps the text shown in DomainUpDown4 to filter slot 25 of the active system: "Inaktiv"
     ''' stores 0, "Aktiv" stores 1 and "Grupp" stores 2. Each mode gets its own background colour.
+    ''' TextChanged is joined too: when code sets the text, Mono raises only TextChanged and Windows
+    ''' raises both, each storing the same mode.
     ''' </summary>
-    Private Sub DomainUpDown4_SelectedItemChanged(sender As Object, e As EventArgs) Handles DomainUpDown4.SelectedItemChanged
+    Private Sub DomainUpDown4_SelectedItemChanged(sender As Object, e As EventArgs) Handles DomainUpDown4.SelectedItemChanged, DomainUpDown4.TextChanged
         ' Tomato is set first as the default colour. Text that matches none of the three modes
         ' therefore leaves the control Tomato and keeps the slot's previous value.
         DomainUpDown4.BackColor = Color.Tomato
@@ -224,8 +226,10 @@ Partial Public Class Form40
     ''' <summary>
     ''' Same mode mapping as DomainUpDown4, but for filter slot 26: 0 for "Inaktiv", 1 for "Aktiv"
     ''' and 2 for "Grupp". NumericUpDown5 is shown only in group mode.
+    ''' TextChanged is joined too: when code sets the text, Mono raises only TextChanged and Windows
+    ''' raises both, each storing the same mode.
     ''' </summary>
-    Private Sub DomainUpDown5_SelectedItemChanged(sender As Object, e As EventArgs) Handles DomainUpDown5.SelectedItemChanged
+    Private Sub DomainUpDown5_SelectedItemChanged(sender As Object, e As EventArgs) Handles DomainUpDown5.SelectedItemChanged, DomainUpDown5.TextChanged
         DomainUpDown5.BackColor = Color.Tomato
         If DomainUpDown5.Text = "Inaktiv" Then
             DomainUpDown5.BackColor = Color.Tomato

@@ -302,8 +302,10 @@ Partial Public Class Form40
     ''' <summary>
     ''' Maps the selected text to filter slot 1: Inaktiv stores 0, Aktiv stores 1 and Grupp stores
     ''' 2, each with its own back colour.
+    ''' TextChanged is joined too: when code sets the text, Mono raises only TextChanged and Windows
+    ''' raises both, each storing the same mode.
     ''' </summary>
-    Private Sub DomainUpDown1_SelectedItemChanged_1(sender As Object, e As EventArgs) Handles DomainUpDown1.SelectedItemChanged
+    Private Sub DomainUpDown1_SelectedItemChanged_1(sender As Object, e As EventArgs) Handles DomainUpDown1.SelectedItemChanged, DomainUpDown1.TextChanged
 
         ' Tomato is the starting colour, so any text other than the three known ones stays Tomato
         ' and leaves slot 1 untouched.

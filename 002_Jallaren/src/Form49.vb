@@ -112,8 +112,10 @@ Public Class Form49
     ''' <summary>
     ''' Turns the chosen mode into the code stored in slot 10 (Inaktiv 0, Aktiv 1, Grupp 2) and
     ''' gives each mode its own colour.
+    ''' TextChanged is joined too: when code sets the text, Mono raises only TextChanged and Windows
+    ''' raises both, each storing the same mode.
     ''' </summary>
-    Private Sub DomainUpDown1_SelectedItemChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DomainUpDown1.SelectedItemChanged
+    Private Sub DomainUpDown1_SelectedItemChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DomainUpDown1.SelectedItemChanged, DomainUpDown1.TextChanged
         ' Tomato is set first as the default, so the colour from a previous mode never remains.
         ' The Aktiv and Grupp branches override it.
         DomainUpDown1.BackColor = Color.Tomato

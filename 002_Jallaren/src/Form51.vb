@@ -1501,8 +1501,10 @@ L0:
     ''' Maps the selector text to the mode in utgangsfilter slot 12: Inaktiv is 0 with Tomato, Aktiv
     ''' is 1 with Lime, Grupp is 2 with Cyan. DomainUpDown1 is read-only, so its text is always one
     ''' of these three items.
+    ''' TextChanged is joined too: when code sets the text, Mono raises only TextChanged and Windows
+    ''' raises both, each storing the same mode.
     ''' </summary>
-    Private Sub DomainUpDown1_SelectedItemChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DomainUpDown1.SelectedItemChanged
+    Private Sub DomainUpDown1_SelectedItemChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DomainUpDown1.SelectedItemChanged, DomainUpDown1.TextChanged
         ' Tomato is the default; the branches below replace it for Aktiv and Grupp.
         DomainUpDown1.BackColor = Color.Tomato
 

@@ -1878,8 +1878,10 @@ Err1:
     ''' Grupp 2 (Cyan), and NumericUpDown1 is shown only for Grupp. check_filter_ok then turns the
     ''' choice back to Inaktiv and 0 if no count is marked, and check_knappar_farg repaints
     ''' Form18.Button16 from the final value.
+    ''' TextChanged is joined too: when code sets the text, Mono raises only TextChanged and Windows
+    ''' raises both, each storing the same mode.
     ''' </summary>
-    Private Sub DomainUpDown1_SelectedItemChanged(sender As Object, e As EventArgs) Handles DomainUpDown1.SelectedItemChanged
+    Private Sub DomainUpDown1_SelectedItemChanged(sender As Object, e As EventArgs) Handles DomainUpDown1.SelectedItemChanged, DomainUpDown1.TextChanged
 
         ' Tomato is the default, so text matching none of the three items leaves the control red
         ' and writes no filter value.

@@ -2031,8 +2031,10 @@ feltyp:
     ''' Turns the selected filter text into the numeric mode kept in utgangsfilter slot 14. Inaktiv
     ''' gives 0 on Tomato, Aktiv gives 1 on Lime, and Grupp gives 2 on Cyan and also shows
     ''' NumericUpDown1 for the group value.
+    ''' TextChanged is joined too: when code sets the text, Mono raises only TextChanged and Windows
+    ''' raises both, each storing the same mode.
     ''' </summary>
-    Private Sub DomainUpDown1_SelectedItemChanged(sender As Object, e As EventArgs) Handles DomainUpDown1.SelectedItemChanged
+    Private Sub DomainUpDown1_SelectedItemChanged(sender As Object, e As EventArgs) Handles DomainUpDown1.SelectedItemChanged, DomainUpDown1.TextChanged
         ' Tomato is set first, so it stays the colour unless Aktiv or Grupp replaces it.
         DomainUpDown1.BackColor = Color.Tomato
 

@@ -1648,8 +1648,10 @@ hell:
     ''' Maps the selector text to the filter mode in utgangsfilter slot 15: Inaktiv is 0 (tomato),
     ''' Aktiv is 1 (lime) and Grupp is 2 (cyan). Tomato is set first, so text matching none of the
     ''' three leaves the colour tomato and the mode unchanged.
+    ''' TextChanged is joined too: when code sets the text, Mono raises only TextChanged and Windows
+    ''' raises both, each storing the same mode.
     ''' </summary>
-    Private Sub DomainUpDown1_SelectedItemChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DomainUpDown1.SelectedItemChanged
+    Private Sub DomainUpDown1_SelectedItemChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DomainUpDown1.SelectedItemChanged, DomainUpDown1.TextChanged
 
         DomainUpDown1.BackColor = Color.Tomato
 

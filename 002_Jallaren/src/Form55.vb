@@ -1396,8 +1396,10 @@ Public Class Form55
     ''' Maps the three designer items onto utgangsfilter(…, 16): Inaktiv is 0 (Tomato), Aktiv is 1
     ''' (Lime), Grupp is 2 (Cyan). The match is on Text, so these strings must stay identical to the
     ''' items added in the designer.
+    ''' TextChanged is joined too: when code sets the text, Mono raises only TextChanged and Windows
+    ''' raises both, each storing the same mode.
     ''' </summary>
-    Private Sub DomainUpDown1_SelectedItemChanged(sender As Object, e As EventArgs) Handles DomainUpDown1.SelectedItemChanged
+    Private Sub DomainUpDown1_SelectedItemChanged(sender As Object, e As EventArgs) Handles DomainUpDown1.SelectedItemChanged, DomainUpDown1.TextChanged
         ' The color is reset first. A text matching none of the three therefore leaves it Tomato,
         ' while utgangsfilter keeps its earlier value.
         DomainUpDown1.BackColor = Color.Tomato
