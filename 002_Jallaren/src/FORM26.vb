@@ -952,6 +952,7 @@ skippa:
             For rad = 1 To antal_inverstyp_grundram
                 PrintLine(1, inverstyper_grundram(rad))
             Next
+            FileClose(1)
         End If
         check_inverstyper()
         Form4.Enabled = True

@@ -894,7 +894,7 @@ nisse:
         OpenFileDialog1.Filter = "Sekvenser(*.sekv1)|*.sekv1"
         OpenFileDialog1.FilterIndex = 2
         OpenFileDialog1.InitialDirectory = exePath & "\Filter"
-        If OpenFileDialog1.ShowDialog Then
+        If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             FileOpen(1, OpenFileDialog1.FileName, OpenMode.Input)
             ' The first line is the count and is converted to Byte, so it has to be a whole number
             ' from 0 to 255.
@@ -958,7 +958,7 @@ error_handler:
         SaveFileDialog1.FilterIndex = 2
         ' RestoreDirectory makes the dialog put the process's current folder back after it closes.
         SaveFileDialog1.RestoreDirectory = True
-        If SaveFileDialog1.ShowDialog() Then
+        If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             FileOpen(1, SaveFileDialog1.FileName, OpenMode.Output)
             ' PrintLine writes the count as text, which the loader reads back with LineInput and
             ' converts to a number.

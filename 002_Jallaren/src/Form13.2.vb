@@ -952,7 +952,91 @@ Partial Public Class Form13
         Call Check_sekvens()
     End Sub
 
-    Private Sub Button105_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    ''' <summary>
+    ''' "Spara sekvensfil": writes the sequence list to a .sekv1 file chosen in the Filter folder,
+    ''' as FORM26 and Form12 do: the count on the first line, then one sequence per line.
+    ''' </summary>
+    Private Sub Button105_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button105.Click
+        FileClose(1)
+        Form4.Enabled = False
+        On Error Resume Next
+        DirCreate(exePath & "\Filter")
+        SaveFileDialog1.Filter = "Sekvenser(*.sekv1)|*.sekv1"
+        SaveFileDialog1.InitialDirectory = exePath & "\Filter"
+        SaveFileDialog1.FileName = ""
+        If SaveFileDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
+            FileOpen(1, SaveFileDialog1.FileName, OpenMode.Output)
+            PrintLine(1, ListBox1.Items.Count)
+            For rad As Integer = 1 To ListBox1.Items.Count
+                PrintLine(1, sekvens_grundram(rad))
+            Next
+            FileClose(1)
+        End If
+        Check_sekvens()
+        Form4.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' "Ladda upp sekvensfil": adds the sequences of a .sekv1 file to the list, as FORM26 does;
+    ''' sequences already listed are skipped, and loading stops at this form's 100 sequences.
+    ''' </summary>
+    Private Sub Button106_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button106.Click
+        Dim antal As Integer
+        Dim rad_i_fil As String
+        Form4.Enabled = False
+        FileClose(1)
+        On Error Resume Next
+        DirCreate(exePath & "\Filter")
+        OpenFileDialog1.Filter = "Sekvenser(*.sekv1)|*.sekv1"
+        OpenFileDialog1.InitialDirectory = exePath & "\Filter"
+        OpenFileDialog1.FileName = ""
+        If OpenFileDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
+            FileOpen(1, OpenFileDialog1.FileName, OpenMode.Input)
+            antal = LineInput(1)
+            For rad As Integer = 1 To antal
+                If ListBox1.Items.Count > 99 Then
+                    MsgBox("Progammet kan hantera max 100 olika sekvenser för grundramen", MsgBoxStyle.Exclamation, "Maxvärde nådd")
+                    Exit For
+                End If
+                rad_i_fil = UCase(LineInput(1))
+                If Not ListBox1.Items.Contains(rad_i_fil) Then ListBox1.Items.Add(rad_i_fil)
+            Next
+            FileClose(1)
+        End If
+        Check_sekvens()
+        Form4.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' The trash icon clears the counts 0 to 100 and paints Button4 to Button104 White; the list
+    ''' stays.
+    ''' </summary>
+    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
+        For i As Integer = 0 To 100
+            antal_sekvenser_grundram(i) = False
+            Panel2.Controls("Button" & (i + 4)).BackColor = Color.White
+        Next
+        Check_sekvens()
+    End Sub
+
+    ''' <summary>
+    ''' Full reset: the sequence list and the text box are emptied, then the counts as PictureBox1.
+    ''' </summary>
+    Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
+        ListBox1.Items.Clear()
+        TextBox1.Text = ""
+        TextBox1.Focus()
+        PictureBox1_Click(sender, e)
+    End Sub
+
+    ''' <summary>
+    ''' RadioButton1 "Totala sekvenser" is filtering type 1, RadioButton2 "Sekvens-släckning av egen
+    ''' sekvens" type 2. The change only counts as a filter change while the filter is on.
+    ''' </summary>
+    Private Sub RadioButton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged, RadioButton2.CheckedChanged
+        If Not CType(sender, RadioButton).Checked Then Exit Sub
+        If RadioButton1.Checked Then sekvens_grundram_filtreringstyp = 1 Else sekvens_grundram_filtreringstyp = 2
+        If filter(20) = True Then check_knappar_farg()
     End Sub
 
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)

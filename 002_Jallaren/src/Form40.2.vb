@@ -394,10 +394,10 @@ Partial Public Class Form40
     End Sub
 
     ''' <summary>
-    ''' Clicking selector 1 stops the running reduction. No handler for its item change is shown, so
-    ''' any change to filter slot 1 itself happens elsewhere.
+    ''' Clicking selector 1, 3, 4 or 5 stops the running reduction; the mode itself is stored by the
+    ''' selector's SelectedItemChanged handler.
     ''' </summary>
-    Private Sub DomainUpDown1_Click(sender As Object, e As EventArgs) Handles DomainUpDown1.Click
+    Private Sub DomainUpDown1_Click(sender As Object, e As EventArgs) Handles DomainUpDown1.Click, DomainUpDown3.Click, DomainUpDown4.Click, DomainUpDown5.Click
         Form2.Stopparedutgang()
     End Sub
 

@@ -624,4 +624,75 @@ Partial Public Class Form40
         utgangsramsreduceringklar = False
         Form2.Button6.BackColor = Color.White
     End Sub
+
+    ''' <summary>
+    ''' The tvåor row's Button34 to Button32 (counts 11 to 13) toggle as Button35 does, and the
+    ''' 1/X/2 row's Button60 to Button46 (counts 0 to 14) the same way on antalutips_utgangssystem_ekt
+    ''' with filter slot 26, DomainUpDown5 and check_knappar_farg5.
+    ''' </summary>
+    Private Sub Tvaor_Click(sender As Object, e As EventArgs) Handles Button34.Click, Button33.Click, Button32.Click
+        If Not Vaxla_antal(sender, antalutips_utgangssystem_tvaor, 45, 25, DomainUpDown4) Then Exit Sub
+        check_knappar_farg4()
+        Utgangsfilter_andrat()
+    End Sub
+
+    Private Sub Ekt_Click(sender As Object, e As EventArgs) Handles Button60.Click, Button59.Click, Button58.Click, Button57.Click, Button56.Click, Button55.Click, Button54.Click, Button53.Click, Button52.Click, Button51.Click, Button50.Click, Button49.Click, Button48.Click, Button47.Click, Button46.Click
+        If Not Vaxla_antal(sender, antalutips_utgangssystem_ekt, 60, 26, DomainUpDown5) Then Exit Sub
+        check_knappar_farg5()
+        Utgangsfilter_andrat()
+    End Sub
+
+    ''' <summary>
+    ''' Toggles the count of knapp in tabell for the active system; the row's count 0 is on
+    ''' Button(forsta) and count n on Button(forsta - n). Refused (False) without an output frame.
+    ''' Turning a count on shows Aktiv on the row's selector when its slot is off.
+    ''' </summary>
+    Private Function Vaxla_antal(ByVal knapp As Button, ByVal tabell(,) As Boolean, ByVal forsta As Integer, ByVal slot As Integer, ByVal valjare As DomainUpDown) As Boolean
+        If Not Finns_utgangsram() Then Return False
+        Dim antal As Integer = forsta - CInt(Mid(knapp.Name, 7))
+        tabell(aktivtutgangssystem, antal) = Not tabell(aktivtutgangssystem, antal)
+        If tabell(aktivtutgangssystem, antal) Then
+            knapp.BackColor = Color.Gold
+            If utgangsfilter(aktivtutgangssystem, slot) = 0 Then valjare.Text = "Aktiv"
+        Else
+            knapp.BackColor = Color.White
+        End If
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' A click on NumericUpDown3, 4 or 5 stores its group in utgangsfilter_grupp slot 24, 25 or 26,
+    ''' as NumericUpDown1's click does for slot 1.
+    ''' </summary>
+    Private Sub NumericUpDown_Click(sender As Object, e As EventArgs) Handles NumericUpDown3.Click, NumericUpDown4.Click, NumericUpDown5.Click
+        Dim grupp As NumericUpDown = CType(sender, NumericUpDown)
+        utgangsfilter_grupp(aktivtutgangssystem, 21 + CInt(Mid(grupp.Name, 14))) = grupp.Value
+        knapptryck = False
+        Form2.Stopparedutgang()
+    End Sub
+
+    ''' <summary>
+    ''' The trash icon of a row (PictureBox1 to 5: utgångstips, ettor, kryss, tvåor, 1/X/2) clears
+    ''' the row's counts for the active system and paints its buttons White; the row's check then
+    ''' switches its selector to Inaktiv.
+    ''' </summary>
+    Private Sub PictureBox_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click, PictureBox2.Click, PictureBox3.Click, PictureBox4.Click, PictureBox5.Click
+        Dim rad As Integer = CInt(Mid(CType(sender, PictureBox).Name, 11))
+        Dim tabeller()(,) As Boolean = {antalutips_utgangssystem, antalutips_utgangssystem_ettor, antalutips_utgangssystem_kryss, antalutips_utgangssystem_tvaor, antalutips_utgangssystem_ekt}
+        Dim forsta As Integer = {75, 15, 30, 45, 60}(rad - 1)
+        For antal As Integer = 0 To 14
+            tabeller(rad - 1)(aktivtutgangssystem, antal) = False
+            Controls.Find("Button" & (forsta - antal), True)(0).BackColor = Color.White
+        Next
+        Form2.Stopparedutgang()
+        Select Case rad
+            Case 1 : check_knappar_farg1()
+            Case 2 : check_knappar_farg2()
+            Case 3 : check_knappar_farg3()
+            Case 4 : check_knappar_farg4()
+            Case 5 : check_knappar_farg5()
+        End Select
+        utgangsramsreduceringklar = False
+        Form2.Button6.BackColor = Color.White
+    End Sub
 End Class

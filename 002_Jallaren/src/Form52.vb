@@ -2028,9 +2028,7 @@ Err1:
         ' writing.
         If SaveFileDialog1.ShowDialog <> vbCancel Then
 
-            ' OpenMode.Output creates or truncates the chosen file. File 1 is not closed after
-            ' writing in this handler; the FileClose(1) at the start of this handler and of
-            ' Button106_Click releases it.
+            ' OpenMode.Output creates or truncates the chosen file.
             FileOpen(1, SaveFileDialog1.FileName, OpenMode.Output)
 
             PrintLine(1, CInt(ListBox1.Items.Count))
@@ -2038,6 +2036,7 @@ Err1:
                 PrintLine(1, sekvenstyp_utgangsram(aktivtutgangssystem, rad))
 
             Next
+            FileClose(1)
 
         End If
 

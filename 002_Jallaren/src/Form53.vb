@@ -112,7 +112,7 @@ Public Class Form53
     ''' <summary>
     ''' Common refresh run after every change on this form. It resets antal_tvingat(14), runs
     ''' check_knappar_farg (which in turn runs check_filter_ok), copies list items into
-    ''' filtertyp_utgangsram and finally sets the active system's count from the list length.
+    ''' inverstyper_utgangsram and finally sets the active system's count from the list length.
     ''' </summary>
     Sub check_sekvenstyp()
         ' Entry 14 of antal_tvingat is zeroed on every refresh; slot 14 is also the slot this form
@@ -121,7 +121,7 @@ Public Class Form53
         check_knappar_farg()
 
         For X = 1 To ListBox1.Items.Count
-            filtertyp_utgangsram(aktivtutgangssystem, ListBox1.Items.Count) = ListBox1.Items(X - 1)
+            inverstyper_utgangsram(aktivtutgangssystem, X) = ListBox1.Items(X - 1)
         Next
 
         ' The count is taken from the list, so any value stored earlier, such as a header count

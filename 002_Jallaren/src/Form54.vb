@@ -1814,7 +1814,7 @@ hell:
         SaveFileDialog1.FilterIndex = 2
         SaveFileDialog1.RestoreDirectory = True
 
-        If CBool(SaveFileDialog1.ShowDialog) = True Then
+        If SaveFileDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
 
             FileOpen(1, SaveFileDialog1.FileName, OpenMode.Output)
             ' The leading count tells Button106 how many type lines follow.
@@ -1855,7 +1855,7 @@ klar:
         OpenFileDialog1.InitialDirectory = exePath & "\Filter"
         OpenFileDialog1.Filter = "Sekvenser(*.sekv1)|*.sekv1"
         OpenFileDialog1.FilterIndex = 2
-        If CBool(OpenFileDialog1.ShowDialog) = True Then
+        If OpenFileDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
             ' Opened for sequential input on channel 1; the FileClose(1) above ensures the channel
             ' is free.
             FileOpen(1, OpenFileDialog1.FileName, OpenMode.Input)

@@ -190,11 +190,11 @@ Partial Public Class Form6
     End Sub
 
     ''' <summary>
-    ''' Shows Form16 with the same top 347, left -5000, Visible, left 140 sequence as the other
-    ''' handlers. It does not move the grid, sweep the array or set slot 16. It has no Handles
-    ''' clause, so this declaration does not tie it to any control's event.
+    ''' Button11 ("Grundsystem") opens Form16, the base-system window: the sweep of the other
+    ''' handlers, then the same top 347, left -5000, Visible, left 140 sequence, and slot 16 set.
     ''' </summary>
-    Private Sub Button19_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button19_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
+        Doljpanelerna()
         '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
         '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
         ' Bytt till Form16
@@ -204,10 +204,9 @@ Partial Public Class Form6
 
         Form16.Top = 347
         Form16.Left = -5000
-        ' Slot 16 is not set by this handler. A later sweep checks slot 16 before hiding Form16,
-        ' so a form shown only through this call is not hidden on that account.
         Form16.Visible = True
         Form16.Left = 140
+        aktivtformular(16) = True
 
 
     End Sub

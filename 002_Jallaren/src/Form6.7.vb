@@ -307,13 +307,18 @@ Partial Public Class Form6
 
     ''' <summary>
     ''' Opens Form35, the point-difference tables (filters 91 to 98, shown in this button's colour by
-    ''' Laddaform35), on table A.
+    ''' Laddaform35), on table A, its two table lists filled as Form77's by Button30.
     ''' </summary>
     Private Sub Button13_Click(sender As System.Object, e As System.EventArgs) Handles Button13.Click
         Doljpanelerna()
         Form35.Top = 347 : Form35.Left = -5000 : Form35.Visible = True : Form35.Left = 140
         aktivtformular(35) = True
         Form35.Show()
+        Form35.ComboBox1.Items.Clear()
+        Form35.ComboBox2.Items.Clear()
+        For i As Integer = 1 To 55
+            If Mid(tabell_text_konvertering(i), 1, 1) <> "" Then Form35.ComboBox1.Items.Add(tabell_text_konvertering(i)) : Form35.ComboBox2.Items.Add(tabell_text_konvertering(i))
+        Next
         antal_poangdiff_aktiv_tabell_grundram = 1
         Form35.ComboBox1.Text = textbox_poangdiff_grundram(1, 1)
         Form35.ComboBox2.Text = textbox_poangdiff_grundram(1, 2)
@@ -327,13 +332,18 @@ Partial Public Class Form6
     End Sub
 
     ''' <summary>
-    ''' Opens Form34, the point-sum tables (its check paints this button), on table A.
+    ''' Opens Form34, the point-sum tables (its check paints this button), on table A, its table list
+    ''' filled as Form33's by Button33.
     ''' </summary>
     Private Sub Button20_Click(sender As System.Object, e As System.EventArgs) Handles Button20.Click
         Doljpanelerna()
         Form34.Top = 347 : Form34.Left = -5000 : Form34.Visible = True : Form34.Left = 140
         aktivtformular(34) = True
         Form34.Show()
+        Form34.ComboBox1.Items.Clear()
+        For i As Integer = 1 To 55
+            If Mid(tabell_text_konvertering(i), 1, 1) <> "" Then Form34.ComboBox1.Items.Add(tabell_text_konvertering(i))
+        Next
         antal_poang_aktiv_tabell_grundram = 1
         Form34.ComboBox1.Text = textbox_Etecken_poangsumma_grundram(1)
         Form34.Check_tabell_visa()

@@ -424,7 +424,7 @@ Partial Class Form6
         Me.Button11.Name = "Button11"
         Me.Button11.Size = New System.Drawing.Size(57, 35)
         Me.Button11.TabIndex = 28
-        Me.Button11.Text = ""
+        Me.Button11.Text = "Grund- system"
         Me.Button11.BackColor = System.Drawing.Color.WhiteSmoke
         Me.Button11.Font = New System.Drawing.Font("Microsoft Sans Serif", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button11.UseVisualStyleBackColor = True

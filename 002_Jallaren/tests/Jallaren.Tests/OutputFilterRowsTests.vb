@@ -2,18 +2,19 @@ Imports Xunit
 Imports Jallaren
 
 ' Form40's count rows (Utgångssystem - Antal tecken) driven by their own buttons, then the output
-' stage of the reduction engine (Form17.Utgangsstart) on a few base rows.
+' stage of the reduction engine (Form17.Utgangsstart) on a few base rows; Form13's sequence files.
 Public Class OutputFilterRowsTests
 
-    ' Output system 5 holds every sign on matches 1-3; the base stage left rader (signs coded 1/2/3).
-    Private Shared Function Form40medrader(ParamArray rader() As String) As Form40
+    ' Output system 5 marks the signs in tecken (1, 2, 3 = 1, X, 2) on every match of the rows the
+    ' base stage left (signs coded 1/2/3).
+    Private Shared Function Form40medrader(tecken As String, ParamArray rader() As String) As Form40
         Array.Clear(Module1.utgangsfilter, 0, Module1.utgangsfilter.Length)
-        Module1.spelobjekt = 3
+        Module1.spelobjekt = rader(0).Length
         Module1.aktivtutgangssystem = 5
         Module1.avbryt = False
         For m = 1 To 14
             For k = 1 To 3
-                Module1.utgangssystem(5, m, k) = (m <= 3)
+                Module1.utgangssystem(5, m, k) = m <= rader(0).Length AndAlso tecken.Contains(CStr(k))
             Next
         Next
         For i = 1 To rader.Length
@@ -24,6 +25,7 @@ Public Class OutputFilterRowsTests
         Dim f = Jallaren.My.MyProject.Forms.Form40
         f.Show()
         f.DomainUpDown2.Text = "Inaktiv"
+        f.DomainUpDown5.Text = "Inaktiv"
         Return f
     End Function
 
@@ -34,7 +36,7 @@ Public Class OutputFilterRowsTests
     <Fact>
     Public Sub Form40_ettor_count_buttons_alone_filter_the_output_stage()
         For k = 0 To 14 : Module1.antalutips_utgangssystem_ettor(5, k) = False : Next
-        Dim f = Form40medrader("111", "112", "122", "131", "222", "313", "211")
+        Dim f = Form40medrader("123", "111", "112", "122", "131", "222", "313", "211")
 
         f.Button13.PerformClick() ' two 1s
         f.Button12.PerformClick() ' three 1s
@@ -44,4 +46,72 @@ Public Class OutputFilterRowsTests
         Assert.Equal(1, CInt(Module1.utgangsfilter(5, 23)))
         Assert.Equal({"111", "112", "131", "211"}, Utgangsrader())
     End Sub
+
+    <Fact>
+    Public Sub Form40_1X2_row_buttons_keep_rows_with_five_or_six_of_a_marked_sign()
+        For k = 0 To 14 : Module1.antalutips_utgangssystem_ekt(5, k) = False : Next
+        ' Signs 1 and X are marked on all six matches, sign 2 on none.
+        Dim f = Form40medrader("12", "111113", "222223", "333333", "111122", "111111", "123123", "333331")
+
+        f.Button55.PerformClick() ' 5
+        f.Button54.PerformClick() ' 6
+        Jallaren.My.MyProject.Forms.Form17.Utgangsstart()
+
+        ' By hand: five 1s, five Xs and six 1s stay; 333331 has five 2s, but 2 is not marked.
+        Assert.Equal(Drawing.Color.Gold, f.Button54.BackColor)
+        Assert.Equal(1, CInt(Module1.utgangsfilter(5, 26)))
+        Assert.Equal({"111113", "222223", "111111"}, Utgangsrader())
+    End Sub
+
+    <Fact>
+    Public Sub Form13_sequence_list_saved_cleared_and_loaded_back_is_the_same()
+        Dim fil = IO.Path.Combine(IO.Path.GetTempPath(), "Form13test.sekv1")
+        IO.File.Delete(fil)
+        Module1.exePath = IO.Path.GetTempPath().TrimEnd("/"c)
+        Dim f = Jallaren.My.MyProject.Forms.Form13
+        f.Show()
+        f.ListBox1.Items.Clear()
+        For Each sekvens In {"1X2", "XX", "2"}
+            f.TextBox1.Text = sekvens
+            f.Button1.PerformClick()
+        Next
+
+        Klicka_och_svara(f.Button105, fil)
+        f.ListBox1.Items.Clear()
+        f.check_sekvens()
+        Klicka_och_svara(f.Button106, fil)
+
+        Assert.Equal({"3", "1X2", "XX", "2"}, IO.File.ReadAllLines(fil).Select(Function(r) r.Trim()).ToArray())
+        Assert.Equal({"1X2", "XX", "2"}, f.ListBox1.Items.Cast(Of String)().ToArray())
+        Assert.Equal("XX", Module1.sekvens_grundram(2))
+        Assert.Equal(3, CInt(Module1.antal_sekvens_grundram))
+    End Sub
+
+    ' Clicks knapp and answers the file dialog it opens (Mono's own dialog form) with fil.
+    Private Shared Sub Klicka_och_svara(knapp As Button, fil As String)
+        Using svara As New Timer With {.Interval = 200}
+            AddHandler svara.Tick, Sub() Svara_dialogen(fil)
+            svara.Start()
+            knapp.PerformClick()
+        End Using
+    End Sub
+
+    Private Shared Sub Svara_dialogen(fil As String)
+        For Each ruta As Form In Application.OpenForms
+            If ruta.GetType().Name <> "DialogForm" Then Continue For
+            Dim delar = Kontroller(ruta).ToList()
+            delar.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = fil
+            delar.OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
+            Return
+        Next
+    End Sub
+
+    Private Shared Iterator Function Kontroller(c As Control) As IEnumerable(Of Control)
+        For Each k As Control In c.Controls
+            Yield k
+            For Each u In Kontroller(k)
+                Yield u
+            Next
+        Next
+    End Function
 End Class
