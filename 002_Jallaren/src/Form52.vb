@@ -1878,8 +1878,10 @@ Err1:
     ''' Grupp 2 (Cyan), and NumericUpDown1 is shown only for Grupp. check_filter_ok then turns the
     ''' choice back to Inaktiv and 0 if no count is marked, and check_knappar_farg repaints
     ''' Form18.Button16 from the final value.
+    ''' TextChanged is joined too: when code sets the text, Mono raises only TextChanged and Windows
+    ''' raises both, each storing the same mode.
     ''' </summary>
-    Private Sub DomainUpDown1_SelectedItemChanged(sender As Object, e As EventArgs) Handles DomainUpDown1.SelectedItemChanged
+    Private Sub DomainUpDown1_SelectedItemChanged(sender As Object, e As EventArgs) Handles DomainUpDown1.SelectedItemChanged, DomainUpDown1.TextChanged
 
         ' Tomato is the default, so text matching none of the three items leaves the control red
         ' and writes no filter value.
@@ -2026,9 +2028,7 @@ Err1:
         ' writing.
         If SaveFileDialog1.ShowDialog <> vbCancel Then
 
-            ' OpenMode.Output creates or truncates the chosen file. File 1 is not closed after
-            ' writing in this handler; the FileClose(1) at the start of this handler and of
-            ' Button106_Click releases it.
+            ' OpenMode.Output creates or truncates the chosen file.
             FileOpen(1, SaveFileDialog1.FileName, OpenMode.Output)
 
             PrintLine(1, CInt(ListBox1.Items.Count))
@@ -2036,6 +2036,7 @@ Err1:
                 PrintLine(1, sekvenstyp_utgangsram(aktivtutgangssystem, rad))
 
             Next
+            FileClose(1)
 
         End If
 

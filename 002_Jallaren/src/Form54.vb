@@ -1648,8 +1648,10 @@ hell:
     ''' Maps the selector text to the filter mode in utgangsfilter slot 15: Inaktiv is 0 (tomato),
     ''' Aktiv is 1 (lime) and Grupp is 2 (cyan). Tomato is set first, so text matching none of the
     ''' three leaves the colour tomato and the mode unchanged.
+    ''' TextChanged is joined too: when code sets the text, Mono raises only TextChanged and Windows
+    ''' raises both, each storing the same mode.
     ''' </summary>
-    Private Sub DomainUpDown1_SelectedItemChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DomainUpDown1.SelectedItemChanged
+    Private Sub DomainUpDown1_SelectedItemChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DomainUpDown1.SelectedItemChanged, DomainUpDown1.TextChanged
 
         DomainUpDown1.BackColor = Color.Tomato
 
@@ -1812,7 +1814,7 @@ hell:
         SaveFileDialog1.FilterIndex = 2
         SaveFileDialog1.RestoreDirectory = True
 
-        If CBool(SaveFileDialog1.ShowDialog) = True Then
+        If SaveFileDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
 
             FileOpen(1, SaveFileDialog1.FileName, OpenMode.Output)
             ' The leading count tells Button106 how many type lines follow.
@@ -1853,7 +1855,7 @@ klar:
         OpenFileDialog1.InitialDirectory = exePath & "\Filter"
         OpenFileDialog1.Filter = "Sekvenser(*.sekv1)|*.sekv1"
         OpenFileDialog1.FilterIndex = 2
-        If CBool(OpenFileDialog1.ShowDialog) = True Then
+        If OpenFileDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
             ' Opened for sequential input on channel 1; the FileClose(1) above ensures the channel
             ' is free.
             FileOpen(1, OpenFileDialog1.FileName, OpenMode.Input)
