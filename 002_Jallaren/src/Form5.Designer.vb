@@ -932,7 +932,7 @@ Partial Class Form5
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(39, 13)
         Me.Label5.TabIndex = 0
-        Me.Label5.Text = ""
+        Me.Label5.Text = "DEMO"
         '
         'Label7
         '
