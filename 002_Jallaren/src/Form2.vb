@@ -158,6 +158,8 @@ Public Class Form2
     ' Export av spelsystem
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         Visaformular(Form30, 317, 140)
+        ' The grid of file names follows the current reduction and coupon on every opening.
+        Form30.laddainlas()
     End Sub
 
     ' Filterstatistik: Laddagrid copies the engine's statistics grids before the window opens.
