@@ -1,4 +1,4 @@
-﻿Partial Public Class Form17
+Partial Public Class Form17
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
