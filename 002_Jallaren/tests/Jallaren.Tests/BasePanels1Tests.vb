@@ -87,11 +87,13 @@ Public Class BasePanels1Tests
         Module1.antal_inverssekvenser_grundram(2) = True
         Module1.invers_sekvens_grundram(1) = "1X"
         Module1.antal_inverssekvens_grundram = 1
+        Dim f27 = Jallaren.My.MyProject.Forms.Form27
+        ' Type 2 chosen on the panel, as an earlier test or run may have left it.
+        f27.RadioButton2.Checked = True
         Module1.invers_grundram_filtreringstyp = 2
 
         Jallaren.My.MyProject.Forms.Form42.Ladda_antal_inverstyper_grundram()
 
-        Dim f27 = Jallaren.My.MyProject.Forms.Form27
         Assert.Equal(Color.Gold, f27.Button6.BackColor)
         Assert.Equal(Color.White, f27.Button7.BackColor)
         Assert.Equal(1, f27.ListBox1.Items.Count)
