@@ -115,8 +115,9 @@ Public Class Form2
         Visa_i_arbetsytan(formular, topp, vanster)
     End Sub
 
-    ' Kupongval
+    ' Kupongval: the coupon list is filled with the open draws before it is shown.
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Form3.laddakupongen()
         Visaformular(Form3, 0, 140)
     End Sub
 

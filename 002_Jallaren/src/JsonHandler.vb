@@ -49,6 +49,9 @@ Public Class JsonHandler
         Dim response As WebResponse
         Dim jsonString As String
 
+        ' The API's host as the URLs name it gives way to the address in the setting Apiadress.
+        url = url.Replace("https://api.www.svenskaspel.se", My.Settings.Apiadress).Replace("https://api.spela.svenskaspel.se", My.Settings.Apiadress)
+
         ' Every probe failure is reported as error code 404, whatever its cause, so callers can
         ' check error.code.
         If Not RemoteFileOk(url) Then Return JObject.Parse("{'error':{'code':404}}")

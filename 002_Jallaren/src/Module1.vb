@@ -34,12 +34,12 @@ Module Module1
     ''' </summary>
     Public jackpot As Single
     ''' <summary>
-    ''' Turnover is held as Double here, but the two fields after it are Single. Converting to
-    ''' Single keeps about seven significant digits. For example, 12,345,678.9 assigned to
-    ''' omsattningen is stored as 12,345,679.
+    ''' Turnover is held as Double here and in the fetched turnover after it, but omsattningen is
+    ''' Single. Converting to Single keeps about seven significant digits. For example,
+    ''' 12,345,678.9 assigned to omsattningen is stored as 12,345,679.
     ''' </summary>
     Public omsattning As Double
-    Public omsattning_hamta As Single
+    Public omsattning_hamta As Double
     Public omsattningen As Single
     Public lagett As String
     Public lagtva As String

@@ -43,6 +43,15 @@ Namespace My
 				Return defaultInstance
 			End Get
 		End Property
+		
+		<Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+		 Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+		 Global.System.Configuration.DefaultSettingValueAttribute("https://api.www.svenskaspel.se")>  _
+		Public ReadOnly Property Apiadress() As String
+			Get
+				Return CType(Me("Apiadress"),String)
+			End Get
+		End Property
 	End Class
 End Namespace
 

@@ -1,0 +1,98 @@
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Windows.Forms
+Imports Newtonsoft.Json.Linq
+Imports Xunit
+Imports Jallaren
+
+' Coupons from the draw API (Form3's list, laddakupongen, and its click handler), against the
+' API's stand-in (stubs/DrawApi), which each test starts on a free port with the setting Apiadress
+' pointed at it.
+Public Class CouponTests
+
+    Private Shared ReadOnly Mapp As String = AppDomain.CurrentDomain.BaseDirectory
+
+    Private Shared Sub MedStandIn(atgard As Action)
+        Dim ledig As New TcpListener(IPAddress.Loopback, 0)
+        ledig.Start()
+        Dim port = CType(ledig.LocalEndpoint, IPEndPoint).Port
+        ledig.Stop()
+        Dim server As New DrawApi.DrawServer(port, Path.Combine(Mapp, "draws"))
+        Dim installningar = Global.Jallaren.My.MySettings.Default
+        Dim adress = installningar.Apiadress
+        server.Start()
+        installningar("Apiadress") = "http://127.0.0.1:" & port
+        Try
+            atgard()
+        Finally
+            installningar("Apiadress") = adress
+            server.Stop()
+        End Try
+    End Sub
+
+    ' The draw as the stand-in's file holds it.
+    Private Shared Function Dragning(spel As String, nummer As Object) As JToken
+        Dim fil = JObject.Parse(File.ReadAllText(Path.Combine(Mapp, "draws", spel & ".json")))
+        Return fil("draws").Single(Function(d) CStr(d("drawNumber")) = CStr(nummer))
+    End Function
+
+    ' Lists the draws, then clicks the content of row rad as the mouse does.
+    Private Shared Function Valj(rad As Integer) As DataGridView
+        Dim lista = Jallaren.My.MyProject.Forms.Form3.DataGridView1
+        Jallaren.My.MyProject.Forms.Form3.laddakupongen()
+        Dim klick = GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        ' With no graph drawn (xstegvarde_graf_FT 0) the handler stops once the coupon is in
+        ' Module1, before it reloads every window, whichever tests ran before.
+        Dim graf = Module1.xstegvarde_graf_FT
+        Module1.xstegvarde_graf_FT = 0
+        klick.Invoke(lista, New Object() {New DataGridViewCellEventArgs(0, rad)})
+        Module1.xstegvarde_graf_FT = graf
+        Return lista
+    End Function
+
+    ' Teams, odds, start odds (TTT) and distribution (SFT) of every match, read back in the
+    ' current culture as the program reads them.
+    Private Shared Sub Kupongen_ar(dragningen As JToken)
+        Dim matcher = dragningen("events").Count()
+        Assert.Equal(matcher, CInt(Module1.spelobjekt))
+        Assert.Equal(CStr(dragningen("drawNumber")), Module1.omgang)
+        For i = 1 To matcher
+            Dim match = dragningen("events")(i - 1)
+            Assert.Equal(CStr(match("participants")(0)("name")), Module1.hemmalag(i))
+            Assert.Equal(CStr(match("participants")(1)("name")), Module1.bortalag(i))
+            For k = 1 To 3
+                Dim utfall = {"home", "draw", "away"}(k - 1)
+                Assert.Equal(CDbl(match("odds")(utfall)), CDbl(Module1.Odds(i, k)))
+                Assert.Equal(CDbl(match("startOdds")(utfall)), CDbl(Module1.TTT(i, k)))
+                Assert.Equal(CInt(match("distribution")(utfall)), CInt(Module1.SFT(i, k)))
+            Next
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Stryktipset_row_loads_the_first_open_draw_of_the_list()
+        MedStandIn(Sub()
+                       Dim lista = Valj(0)
+                       ' The four list games, then the two open Topptipset and the two Powerplay draws.
+                       Assert.Equal({"STRYKTIPSET", "TOPPTIPSETSTRYK", "EUROPATIPSET", "TOPPTIPSETEUROPA", "TOPPTIPSET", "TOPPTIPSET", "POWERPLAY", "POWERPLAY"},
+                                    lista.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value)).ToArray())
+                       Assert.Equal(2, CInt(Module1.antalspelkuponger(5)))
+                       Kupongen_ar(Dragning("stryktipset", lista.Rows(0).Cells(7).Value))
+                       Assert.Equal("STRYKTIPSET", Module1.aktivkupongnamn)
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Topptipset_row_loads_the_draw_of_its_number()
+        MedStandIn(Sub()
+                       ' Row 5 is the second open Topptipset draw.
+                       Dim lista = Valj(5)
+                       Dim dragningen = Dragning("topptipset", lista.Rows(5).Cells(7).Value)
+                       Kupongen_ar(dragningen)
+                       Assert.Equal("TOPPTIPSET", Module1.aktivkupongnamn)
+                       ' The turnover box reads back as the draw's turnover.
+                       Assert.Equal(CDbl(dragningen("turnover")), Val(Jallaren.My.MyProject.Forms.Form73.TextBox45.Text))
+                   End Sub)
+    End Sub
+
+End Class
