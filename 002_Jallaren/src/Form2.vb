@@ -146,8 +146,10 @@ Public Class Form2
         Visaformular(Form17, 347, 140)
     End Sub
 
-    ' Rättning
+    ' Rättning: the draw's result is fetched and the rows the reduction left are counted against it.
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        Form31.Hamtaresultat()
+        Form3.Laddaform31()
         Visaformular(Form31, 0, 140)
     End Sub
 

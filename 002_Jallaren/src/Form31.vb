@@ -20,6 +20,22 @@ Public Class Form31
     Private rattecken(14) As String
 
     ''' <summary>
+    ''' Fetches the result of the active draw (kupong_drawnr of the game aktivkupongnamn, whose
+    ''' lower-case name is the game's path in the draw API) into rattresultat: for each match the
+    ''' score "home-away" gives the home goals (column 1) and the away goals (column 2). A match
+    ''' without a score, or a draw without a result (404, where GetJsonSection gives "0"), is left
+    ''' without a result.
+    ''' </summary>
+    Public Sub Hamtaresultat()
+        Dim jObj As Newtonsoft.Json.Linq.JObject = JsonHandler.GetJsonObject(JsonHandler.GetresultJsonurl(LCase(aktivkupongnamn)))
+        For i = 1 To spelobjekt
+            Dim mal() As String = Split(JsonHandler.GetJsonSection(jObj, $"result.events[{i - 1}].score"), "-")
+            rattresultat(i, 1) = If(mal.Length = 2, mal(0), "")
+            rattresultat(i, 2) = If(mal.Length = 2, mal(1), "")
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Builds the correct row from rattresultat, counts the hits of every reduced row and shows the
     ''' tally: the label for N right reads "N Rätt" followed by the number of rows with N right.
     ''' </summary>

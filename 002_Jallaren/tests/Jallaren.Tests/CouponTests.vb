@@ -5,9 +5,9 @@ Imports Newtonsoft.Json.Linq
 Imports Xunit
 Imports Jallaren
 
-' Coupons from the draw API (Form3's list, laddakupongen, and its click handler), against the
-' API's stand-in (stubs/DrawApi), which each test starts on a free port with the setting Apiadress
-' pointed at it.
+' Coupons from the draw API (Form3's list, laddakupongen, and its click handler) and the result
+' check ("Rätta", Form2 Button7), against the API's stand-in (stubs/DrawApi), which each test
+' starts on a free port with the setting Apiadress pointed at it.
 Public Class CouponTests
 
     Private Shared ReadOnly Mapp As String = AppDomain.CurrentDomain.BaseDirectory
@@ -92,6 +92,36 @@ Public Class CouponTests
                        Assert.Equal("TOPPTIPSET", Module1.aktivkupongnamn)
                        ' The turnover box reads back as the draw's turnover.
                        Assert.Equal(CDbl(dragningen("turnover")), Val(Jallaren.My.MyProject.Forms.Form73.TextBox45.Text))
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Ratta_counts_the_reduced_rows_against_the_result_of_the_draw()
+        MedStandIn(Sub()
+                       Module1.aktivkupongnamn = "TOPPTIPSET"
+                       Module1.spelobjekt = 8
+                       ' The rows a reduction leaves, as Spelfilstart hands them on. The stand-in's
+                       ' result of draw 2231 is 2-1 0-1 1-1 2-1 0-2 2-2 3-0 1-2: the correct row 13213213.
+                       Dim rader = {"13213213", "13213211", "33213213", "22222222", "11111111"}
+                       For i = 1 To rader.Length
+                           Module1.filtreradenkelrad_usystem(i) = rader(i - 1)
+                       Next
+                       Module1.antalet_kombinationer_utgangsram = rader.Length
+                       Jallaren.My.MyProject.Forms.Form17.Spelfilstart()
+                       Dim f31 = Jallaren.My.MyProject.Forms.Form31
+                       Jallaren.My.MyProject.Forms.Form2.Show()
+                       Dim tally = Function() Enumerable.Range(18, 9).Select(Function(n) f31.Controls("Label" & n).Text).ToArray()
+
+                       Module1.kupong_drawnr = 2231
+                       Jallaren.My.MyProject.Forms.Form2.Button7.PerformClick()
+                       Assert.Equal({"2", "1", "1", "2"}, {Module1.rattresultat(1, 1), Module1.rattresultat(1, 2), Module1.rattresultat(8, 1), Module1.rattresultat(8, 2)})
+                       Assert.Equal({"8 Rätt   1", "7 Rätt   2", "6 Rätt   0", "5 Rätt   0", "4 Rätt   0", "3 Rätt   1", "2 Rätt   1", "1 Rätt   0", "0 Rätt   0"}, tally())
+
+                       ' Draw 2232 has no result yet (404): no match has a result, no row a sign right.
+                       Module1.kupong_drawnr = 2232
+                       Jallaren.My.MyProject.Forms.Form2.Button7.PerformClick()
+                       Assert.Equal("", Module1.rattresultat(1, 1))
+                       Assert.Equal("0 Rätt   5", tally()(8))
                    End Sub)
     End Sub
 
