@@ -439,8 +439,9 @@ Avbrutet:
         Visa_i_arbetsytan(formular, topp, vanster)
     End Sub
 
-    ' Kupongval
+    ' Kupongval: the coupon list is filled with the open draws before it is shown.
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Form3.laddakupongen()
         Visaformular(Form3, 0, 140)
     End Sub
 
@@ -470,8 +471,10 @@ Avbrutet:
         Visaformular(Form17, 347, 140)
     End Sub
 
-    ' Rättning
+    ' Rättning: the draw's result is fetched and the rows the reduction left are counted against it.
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        Form31.Hamtaresultat()
+        Form3.Laddaform31()
         Visaformular(Form31, 0, 140)
     End Sub
 
