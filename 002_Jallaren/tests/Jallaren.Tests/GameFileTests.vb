@@ -24,6 +24,7 @@ Public Class GameFileTests
 
     Private Shared Sub SvaraOK()
         For Each ruta As Form In Application.OpenForms
+            If ruta.GetType().Name <> "MessageBoxForm" Then Continue For
             For Each knapp As Button In ruta.Controls.OfType(Of Button)()
                 If knapp.Text.Replace("&", "") = "OK" Then knapp.PerformClick() : Return
             Next

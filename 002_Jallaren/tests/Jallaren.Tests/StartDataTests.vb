@@ -92,6 +92,7 @@ Public Class StartDataTests
     ' Clicks Yes on the open message box, if there is one.
     Private Shared Sub SvaraJa()
         For Each ruta As Form In Application.OpenForms
+            If ruta.GetType().Name <> "MessageBoxForm" Then Continue For
             For Each knapp As Button In ruta.Controls.OfType(Of Button)()
                 If knapp.Text.Replace("&", "") = "Yes" Then knapp.PerformClick() : Return
             Next
