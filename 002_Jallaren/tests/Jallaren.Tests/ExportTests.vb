@@ -44,7 +44,7 @@ Public Class ExportTests
             formular.Form2.Button9.PerformClick()
             f30.TextBox2.Text = "Test"
             Using svara As New Timer With {.Interval = 200}
-                AddHandler svara.Tick, Sub() Besvara()
+                AddHandler svara.Tick, Sub() Besvara("Yes", "OK")
                 svara.Start()
                 f30.Button2.PerformClick()
             End Using
@@ -57,17 +57,6 @@ Public Class ExportTests
             If Directory.Exists(Module1.exePath) Then Directory.Delete(Module1.exePath, True)
             Module1.exePath = sparad
         End Try
-    End Sub
-
-    ' Answers the open message box: Yes to the question, OK to the closing note.
-    Private Shared Sub Besvara()
-        For Each ruta As Form In Application.OpenForms
-            If ruta.GetType().Name <> "MessageBoxForm" Then Continue For
-            For Each knapp As Button In ruta.Controls.OfType(Of Button)()
-                Dim text = knapp.Text.Replace("&", "")
-                If text = "Yes" OrElse text = "OK" Then knapp.PerformClick() : Return
-            Next
-        Next
     End Sub
 
 End Class

@@ -16,19 +16,10 @@ Public Class GameFileTests
         f42.TextBox1.Text = namn
         Dim klick = GetType(Form42).GetMethod("Button2_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
         Using svara As New Timer With {.Interval = 200}
-            AddHandler svara.Tick, Sub() SvaraOK()
+            AddHandler svara.Tick, Sub() Besvara("OK")
             svara.Start()
             klick.Invoke(f42, New Object() {f42.Button2, EventArgs.Empty})
         End Using
-    End Sub
-
-    Private Shared Sub SvaraOK()
-        For Each ruta As Form In Application.OpenForms
-            If ruta.GetType().Name <> "MessageBoxForm" Then Continue For
-            For Each knapp As Button In ruta.Controls.OfType(Of Button)()
-                If knapp.Text.Replace("&", "") = "OK" Then knapp.PerformClick() : Return
-            Next
-        Next
     End Sub
 
     <Fact>

@@ -42,7 +42,7 @@ Public Class StartDataTests
             Dim fanga As Threading.ThreadExceptionEventHandler = Sub(o, ev) fel = ev.Exception
             AddHandler Application.ThreadException, fanga
             Using svara As New Timer With {.Interval = 200}
-                AddHandler svara.Tick, Sub() SvaraJa()
+                AddHandler svara.Tick, Sub() Besvara("Yes")
                 svara.Start()
                 login.OK.PerformClick()
             End Using
@@ -87,16 +87,6 @@ Public Class StartDataTests
             GetType(Form).GetEvent("FormClosing").RemoveEventHandler(f1, [Delegate].CreateDelegate(GetType(FormClosingEventHandler), f1, fraga))
             Jallaren.My.MyProject.Forms.Form1 = Nothing
         End Try
-    End Sub
-
-    ' Clicks Yes on the open message box, if there is one.
-    Private Shared Sub SvaraJa()
-        For Each ruta As Form In Application.OpenForms
-            If ruta.GetType().Name <> "MessageBoxForm" Then Continue For
-            For Each knapp As Button In ruta.Controls.OfType(Of Button)()
-                If knapp.Text.Replace("&", "") = "Yes" Then knapp.PerformClick() : Return
-            Next
-        Next
     End Sub
 
     <Fact>
