@@ -104,13 +104,14 @@ Public Class Form2
 
     ''' <summary>
     ''' Writes the game to exePath\spelfiler\NAME.txt with one value per line, in exactly the order
-    ''' Form42.Button2_Click reads it back (Booleans as True/False). NAME is the one Form42 holds in
-    ''' TextBox1; while there is none it is asked for. Form71 shows the save, and its Avbryt
-    ''' (avbryt) stops it and removes the unfinished file.
+    ''' Form42.Button2_Click reads it back (Booleans as True/False). NAME is asked for each time,
+    ''' offering the one Form42 holds in TextBox1; an empty answer or Avbryt saves nothing. Form71
+    ''' shows the save, and its Avbryt (avbryt) stops it and removes the unfinished file.
     ''' </summary>
     Public Sub Sparaspelfilen()
-        If Form42.TextBox1.Text = "" Then Form42.TextBox1.Text = InputBox("Namn på spelfilen:", "Spara spelfil")
-        If Form42.TextBox1.Text = "" Then Exit Sub
+        Dim namn As String = InputBox("Namn på spelfilen:", "Spara spelfil", Form42.TextBox1.Text)
+        If namn = "" Then Exit Sub
+        Form42.TextBox1.Text = namn
         Dim fil As String = exePath & "\spelfiler\" & Form42.TextBox1.Text & ".txt"
         ' The reader takes the output systems 1 to antal_hittade_utgangsrader: the highest one in use.
         antal_hittade_utgangsrader = 0

@@ -116,7 +116,8 @@ klart:
         Next
 
 
-        ' DataGridView6 always gets 13 rows, whatever spelobjekt is.
+        ' DataGridView6 is emptied and gets 13 rows, whatever spelobjekt is.
+        Form31.DataGridView6.Rows.Clear()
         Form31.DataGridView6.Rows.Add(13)
 
 

@@ -22,9 +22,12 @@ Partial Public Class Form42
         ' does not exist.
         FileOpen(1, exePath & "\spelfiler\" & TextBox1.Text & ".txt", OpenMode.Input)
         ' Three single header lines come first, in this order: aktivkupongnamn, spelbolag, omgang.
+        ' The draw number is set from omgang and shown as the coupon load does.
         aktivkupongnamn = LineInput(1)
         spelbolag = LineInput(1)
         omgang = LineInput(1)
+        kupong_drawnr = Val(omgang)
+        Form4.Label1.Text = "Kupong nr: " & kupong_drawnr
         ' Each of the 15 matches takes 17 consecutive lines, so this loop reads 255 lines. Within
         ' a match, SFT, TTT, Odds and FAT are each read as three lines for columns 1 to 3.
         For s As Integer = 1 To 15
@@ -79,6 +82,14 @@ Partial Public Class Form42
                 utgangssystem(s, gram, 1) = LineInput(1)
                 utgangssystem(s, gram, 2) = LineInput(1)
                 utgangssystem(s, gram, 3) = LineInput(1)
+            Next
+        Next
+        ' The systems above the file's count are cleared, so none of the workspace's stays.
+        For s As Integer = antal_hittade_utgangsrader + 1 To UBound(utgangssystem, 1)
+            For gram As Integer = 1 To 14
+                utgangssystem(s, gram, 1) = False
+                utgangssystem(s, gram, 2) = False
+                utgangssystem(s, gram, 3) = False
             Next
         Next
         ' ladda in egetabell konverteringstabell

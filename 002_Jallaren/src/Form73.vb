@@ -75,7 +75,7 @@ Public Class Form73
     End Sub
 
     Private Sub TextBox42_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox42.TextChanged
-        totalvinst = CSng(Val(TextBox42.Text))
+        totalvinst = CDbl(Val(TextBox42.Text))
         Visa_utdelning()
     End Sub
 

@@ -23,10 +23,21 @@ Public Class Form80
     ''' <summary>
     ''' Lists in DataGridView1 the historic draws of the active game, or of both games when the
     ''' active one is neither Stryktipset nor Europatipset (as at the start): game, draw number,
-    ''' week, turnover and the correct row.
+    ''' week, turnover and the correct row. The match and payout grids are emptied, the match
+    ''' numbers kept.
     ''' </summary>
     Public Sub Laddaomgangar()
         DataGridView1.Rows.Clear()
+        For Each rad As DataGridViewRow In DataGridView4.Rows
+            For k As Integer = 1 To rad.Cells.Count - 1
+                rad.Cells(k).Value = Nothing
+            Next
+        Next
+        For Each rad As DataGridViewRow In DataGridView3.Rows
+            For Each cell As DataGridViewCell In rad.Cells
+                cell.Value = Nothing
+            Next
+        Next
         If UCase(aktivkupongnamn) <> "EUROPATIPSET" Then
             Listaomgangar("STRYKTIPSET", statistik_postnr_stryktipset, statistik_vecka_stryktipset, statistik_omsattning_stryktipset, statistik_rattrad_stryktipset)
         End If

@@ -88,11 +88,11 @@ Module Module1
     Public knapptryck As Boolean
     Public knapptryck_u As Boolean
     ''' <summary>
-    ''' These payout figures are Single. Integers above 16,777,216 are no longer exact, so a total
-    ''' of 16,777,217 is stored as 16,777,216. Sums built up in these fields lose their lowest
-    ''' digits once they pass that size.
+    ''' totalvinst is a Double, so a total prize sum keeps every digit. The payout figures below it
+    ''' are Single: integers above 16,777,216 are no longer exact, so 16,777,217 is stored as
+    ''' 16,777,216, and sums built up in them lose their lowest digits once they pass that size.
     ''' </summary>
-    Public totalvinst As Single
+    Public totalvinst As Double
     Public jackpott As Single
     Public turningover As Single
     Public extrapangar As Single

@@ -92,6 +92,10 @@ Public Class CouponTests
                        Assert.Equal("TOPPTIPSET", Module1.aktivkupongnamn)
                        ' The turnover box reads back as the draw's turnover.
                        Assert.Equal(CDbl(dragningen("turnover")), Val(Jallaren.My.MyProject.Forms.Form73.TextBox45.Text))
+                       ' The total prize sum reads back whole when the pane is reloaded.
+                       Dim summa = Val(Jallaren.My.MyProject.Forms.Form73.TextBox42.Text)
+                       Jallaren.My.MyProject.Forms.Form3.Laddaform73()
+                       Assert.Equal(summa, Val(Jallaren.My.MyProject.Forms.Form73.TextBox42.Text))
                    End Sub)
     End Sub
 

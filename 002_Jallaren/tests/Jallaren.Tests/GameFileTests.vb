@@ -4,8 +4,8 @@ Imports Xunit
 Imports Jallaren
 
 ' Game files: Form2.Sparaspelfilen writes exePath\spelfiler\NAME.txt, Form2.Oppnaspelfilen lists
-' them in Form42, and Form42's Öppna (Button2_Click) reads one back. The name is given the way the
-' code holds it, in Form42.TextBox1, so no InputBox is shown; the reader's MsgBox is answered.
+' them in Form42, and Form42's Öppna (Button2_Click) reads one back. The save's InputBox offers the
+' name Form42.TextBox1 holds and is answered OK; the reader's MsgBox is answered.
 Public Class GameFileTests
 
     Private Shared ReadOnly Mapp As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("\"c, "/"c)
@@ -41,7 +41,11 @@ Public Class GameFileTests
         Dim fil = Path.Combine(Mapp, "spelfiler", "Rundtur.txt")
         Try
             Jallaren.My.MyProject.Forms.Form42.TextBox1.Text = "Rundtur"
-            Jallaren.My.MyProject.Forms.Form2.Sparaspelfilen()
+            Using svara As New Timer With {.Interval = 200}
+                AddHandler svara.Tick, Sub() Besvara("OK")
+                svara.Start()
+                Jallaren.My.MyProject.Forms.Form2.Sparaspelfilen()
+            End Using
             Assert.Equal(3, CInt(Module1.antal_hittade_utgangsrader))
             Assert.False(Jallaren.My.MyProject.Forms.Form71.Visible)
 
@@ -56,6 +60,7 @@ Public Class GameFileTests
             Array.Clear(Module1.grundram, 0, Module1.grundram.Length)
             Module1.filter(1) = False : Module1.antalettor_grundram(5) = False
             Array.Clear(Module1.utgangssystem, 0, Module1.utgangssystem.Length)
+            Module1.utgangssystem(5, 1, 1) = True : Module1.kupong_drawnr = 0
             Module1.utgangsfilter(3, 1) = 0 : Module1.aktivt_tvingatfilter(3, 2) = 0
             Module1.egentabell_konvertering(4, 2, 2) = 0 : Module1.tabell_text_konvertering(2) = ""
             Module1.esekvenser_etabell_grundram(2, 1) = "" : Module1.textbox_inverser(8) = ""
@@ -70,6 +75,8 @@ Public Class GameFileTests
             Assert.False(Module1.grundram(1, 2))
             Assert.True(Module1.filter(1) And Module1.antalettor_grundram(5))
             Assert.True(Module1.utgangssystem(3, 1, 1) And Module1.utgangssystem(3, 2, 2))
+            Assert.False(Module1.utgangssystem(5, 1, 1))
+            Assert.Equal(4711, CInt(Module1.kupong_drawnr))
             Assert.Equal(1, CInt(Module1.utgangsfilter(3, 1)))
             Assert.Equal(7, CInt(Module1.aktivt_tvingatfilter(3, 2)))
             Assert.Equal(30, Module1.egentabell_konvertering(4, 2, 2))
