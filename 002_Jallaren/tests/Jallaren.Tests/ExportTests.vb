@@ -43,11 +43,7 @@ Public Class ExportTests
             ' Exportera again: the grid now splits the 3 reduced rows, so the sum check passes.
             formular.Form2.Button9.PerformClick()
             f30.TextBox2.Text = "Test"
-            Using svara As New Timer With {.Interval = 200}
-                AddHandler svara.Tick, Sub() Besvara("Yes", "OK")
-                svara.Start()
-                f30.Button2.PerformClick()
-            End Using
+            Klicka_och_besvara(Sub() f30.Button2.PerformClick(), "Yes", "OK")
 
             Dim fil = Assert.Single(Directory.GetFiles(Path.Combine(Module1.exePath, "egnarader")))
             Assert.Equal("Stryktipset_Test_" & f30.DateTimePicker1.Value.ToShortDateString() & "_Filnr_ 1_Rader_3.txt", Path.GetFileName(fil))

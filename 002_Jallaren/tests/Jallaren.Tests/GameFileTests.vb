@@ -15,11 +15,7 @@ Public Class GameFileTests
         Dim f42 = Jallaren.My.MyProject.Forms.Form42
         f42.TextBox1.Text = namn
         Dim klick = GetType(Form42).GetMethod("Button2_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-        Using svara As New Timer With {.Interval = 200}
-            AddHandler svara.Tick, Sub() Besvara("OK")
-            svara.Start()
-            klick.Invoke(f42, New Object() {f42.Button2, EventArgs.Empty})
-        End Using
+        Klicka_och_besvara(Sub() klick.Invoke(f42, New Object() {f42.Button2, EventArgs.Empty}), "OK")
     End Sub
 
     <Fact>
@@ -41,11 +37,7 @@ Public Class GameFileTests
         Dim fil = Path.Combine(Mapp, "spelfiler", "Rundtur.txt")
         Try
             Jallaren.My.MyProject.Forms.Form42.TextBox1.Text = "Rundtur"
-            Using svara As New Timer With {.Interval = 200}
-                AddHandler svara.Tick, Sub() Besvara("OK")
-                svara.Start()
-                Jallaren.My.MyProject.Forms.Form2.Sparaspelfilen()
-            End Using
+            Klicka_och_besvara(Sub() Jallaren.My.MyProject.Forms.Form2.Sparaspelfilen(), "OK")
             Assert.Equal(3, CInt(Module1.antal_hittade_utgangsrader))
             Assert.False(Jallaren.My.MyProject.Forms.Form71.Visible)
 

@@ -41,11 +41,7 @@ Public Class StartDataTests
             Dim fel As Exception = Nothing
             Dim fanga As Threading.ThreadExceptionEventHandler = Sub(o, ev) fel = ev.Exception
             AddHandler Application.ThreadException, fanga
-            Using svara As New Timer With {.Interval = 200}
-                AddHandler svara.Tick, Sub() Besvara("Yes")
-                svara.Start()
-                login.OK.PerformClick()
-            End Using
+            Klicka_och_besvara(Sub() login.OK.PerformClick(), "Yes")
             RemoveHandler Application.ThreadException, fanga
             Assert.True(fel Is Nothing, If(fel Is Nothing, "", fel.ToString()))
             Assert.Equal("DEMO", formular.Form2.Label33.Text)
