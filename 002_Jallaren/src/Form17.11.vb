@@ -483,8 +483,6 @@ Partial Public Class Form17
         ' the survivors alone.
         antalet_kombinationer_grundram = raknarevarde
 
-        reduceradenkelrad(antalreduceraderader) = filtreradenkelrad(X)
-
         ' Lets both forms repaint row 66 before any following filter starts.
         My.Application.DoEvents()
 
