@@ -117,9 +117,6 @@ Partial Public Class Form17
         ' bound, and the statistics above depend on running before this assignment.
         antalet_kombinationer_grundram = antal_kandidater
 
-        ' Flytta över data m.h.a. en pekare.
-        reduceradenkelrad(antalreduceraderader) = filtreradenkelrad(I)
-
         ' Processes pending window messages so the grid updates become visible before a possibly
         ' long next pass starts.
         My.Application.DoEvents()
@@ -205,9 +202,6 @@ Partial Public Class Form17
         ' next.
         antalet_kombinationer_grundram = antal_kandidater
 
-        ' Flytta över data m.h.a. en pekare.
-        reduceradenkelrad(antalreduceraderader) = filtreradenkelrad(I)
-
         ' Lets the window repaint between passes.
         My.Application.DoEvents()
 
@@ -284,9 +278,6 @@ Partial Public Class Form17
         ' The surviving count becomes the input size for any following pass.
         antalet_kombinationer_grundram = antal_kandidater
 
-        ' Flytta över data m.h.a. en pekare.
-        reduceradenkelrad(antalreduceraderader) = filtreradenkelrad(I)
-
         My.Application.DoEvents()
 
     End Sub
@@ -357,9 +348,6 @@ Partial Public Class Form17
 
         ' The count left here bounds the loop of the next pass.
         antalet_kombinationer_grundram = antal_kandidater
-
-        ' Flytta över data m.h.a. en pekare.
-        reduceradenkelrad(antalreduceraderader) = filtreradenkelrad(I)
 
         My.Application.DoEvents()
 
@@ -434,9 +422,6 @@ Partial Public Class Form17
         ' Shrinks the working set for whatever runs next.
         antalet_kombinationer_grundram = antal_kandidater
 
-        ' Flytta över data m.h.a. en pekare.
-        reduceradenkelrad(antalreduceraderader) = filtreradenkelrad(I)
-
         My.Application.DoEvents()
 
     End Sub
@@ -508,9 +493,6 @@ Partial Public Class Form17
         ' After this, antalet_kombinationer_grundram is the number of rows that survived this
         ' pass.
         antalet_kombinationer_grundram = antal_kandidater
-
-        ' Flytta över data m.h.a. en pekare.
-        reduceradenkelrad(antalreduceraderader) = filtreradenkelrad(I)
 
         ' Processes pending window messages so both grids show row 72 before control returns.
         My.Application.DoEvents()
