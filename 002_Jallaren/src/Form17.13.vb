@@ -95,7 +95,6 @@ Partial Public Class Form17
         ' From here on, later filters loop only over the first testrad_falsk_sanning entries.
         ' Entries past that point stay in the array but are no longer scanned.
         antalet_kombinationer_grundram = testrad_falsk_sanning
-        reduceradenkelrad(antalreduceraderader) = filtreradenkelrad(loop_)
         ' Processes pending window messages so that both grids repaint between filters.
         My.Application.DoEvents()
     End Sub
