@@ -2268,7 +2268,7 @@ Partial Public Class Form17
                 DataGridView1.Rows(128).Visible = False
                 Form89.DataGridView1.Rows(128).Visible = False
             End If
-            Form2.ProgressBar1.Value = 128
+            Form2.ProgressBar1.Value = 129
             If filter(139) = True Then
                 Filtrera_antal_uppkomster_total_grundram_h()
                 My.Application.DoEvents()
@@ -2540,6 +2540,7 @@ Partial Public Class Form17
             ' grundram rather than from the counts, and shows whole percentages truncated with
             ' Int. Row Q - 1 holds match Q because grid rows start at 0. Columns 2 to 4 take the
             ' shares of codes 1, 2 and 3, and columns 6 to 8 the raw counts.
+            If antalet_kombinationer_grundram > 0 Then
             For Q = 1 To spelobjekt
                 If grundram(Q, 1) = True And grundram(Q, 2) = True And grundram(Q, 3) = True Then
                     ' For a match open to all three outcomes, codes 1 and 2 are truncated and code
@@ -2641,6 +2642,7 @@ Partial Public Class Form17
                     Form90.DataGridView2.Rows(Q - 1).Cells(8).Value = delsumma_tvaa(Q)
                 End If
             Next
+            End If
 
         End If
 
