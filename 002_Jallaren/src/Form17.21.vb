@@ -65,16 +65,16 @@ Partial Public Class Form17
         ' These figures read the total left by the previous filter, so they depend on the order in
         ' which the filters run.
         DataGridView1.Rows(1).Cells(1).Value = antalkombinationer_temp_kryss
-        DataGridView1.Rows(1).Cells(2).Value = Int(10000 * antalkombinationer_temp_kryss / antalet_kombinationer_grundram) / 100
+        DataGridView1.Rows(1).Cells(2).Value = If(antalet_kombinationer_grundram = 0, 0, Int(10000 * antalkombinationer_temp_kryss / antalet_kombinationer_grundram) / 100)
         DataGridView1.Rows(1).Cells(3).Value = antalet_kombinationer_grundram - antalkombinationer_temp_kryss
-        DataGridView1.Rows(1).Cells(4).Value = Int(10000 * (antalet_kombinationer_grundram - antalkombinationer_temp_kryss) / antalet_kombinationer_grundram) / 100
+        DataGridView1.Rows(1).Cells(4).Value = If(antalet_kombinationer_grundram = 0, 0, Int(10000 * (antalet_kombinationer_grundram - antalkombinationer_temp_kryss) / antalet_kombinationer_grundram) / 100)
         DataGridView1.Rows(1).Cells(5).Value = Int(10000 * (antalkombinationer_temp_kryss / antalet_kombinationer_grundram_fast)) / 100
 
         Form89.DataGridView1.Rows(1).Cells(0).Value = "Antal kryss"
         Form89.DataGridView1.Rows(1).Cells(1).Value = antalkombinationer_temp_kryss
-        Form89.DataGridView1.Rows(1).Cells(2).Value = Int(10000 * antalkombinationer_temp_kryss / antalet_kombinationer_grundram) / 100
+        Form89.DataGridView1.Rows(1).Cells(2).Value = If(antalet_kombinationer_grundram = 0, 0, Int(10000 * antalkombinationer_temp_kryss / antalet_kombinationer_grundram) / 100)
         Form89.DataGridView1.Rows(1).Cells(3).Value = antalet_kombinationer_grundram - antalkombinationer_temp_kryss
-        Form89.DataGridView1.Rows(1).Cells(4).Value = Int(10000 * (antalet_kombinationer_grundram - antalkombinationer_temp_kryss) / antalet_kombinationer_grundram) / 100
+        Form89.DataGridView1.Rows(1).Cells(4).Value = If(antalet_kombinationer_grundram = 0, 0, Int(10000 * (antalet_kombinationer_grundram - antalkombinationer_temp_kryss) / antalet_kombinationer_grundram) / 100)
         Form89.DataGridView1.Rows(1).Cells(5).Value = Int(10000 * (antalkombinationer_temp_kryss / antalet_kombinationer_grundram_fast)) / 100
 
         ' Passes the reduced total on to the next filter.
@@ -245,7 +245,7 @@ Partial Public Class Form17
         'Grund
         Form4.Opacity = 100
         Form4.Top = 0
-        Form4.Left = 775
+        Form4.Left = 140
         Form5.Hide()
         Form5.Top = 347
         Form5.Left = 775
