@@ -762,6 +762,7 @@ Partial Public Class Form17
 
 
                                 If Hittat_gruppfilter_filtertyp(ax, b) = 22 Then
+                                    grupp_true = 0
                                     If grupp_true = 1 Then sanna_grupp(ax) += 1
                                 End If
 
