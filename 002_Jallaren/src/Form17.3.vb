@@ -119,9 +119,9 @@ Partial Public Class Form17
         ' these writes must stay ahead of that assignment. Int(10000 * x) / 100 truncates to two
         ' decimals: keeping 2 of 3 rows gives Int(6666.67) / 100 = 66.66.
         DataGridView1.Rows(139).Cells(1).Value = stepp5
-        DataGridView1.Rows(139).Cells(2).Value = Int(10000 * stepp5 / antalet_kombinationer_grundram) / 100
+        DataGridView1.Rows(139).Cells(2).Value = If(antalet_kombinationer_grundram > 0, Int(10000 * stepp5 / antalet_kombinationer_grundram) / 100, 0)
         DataGridView1.Rows(139).Cells(3).Value = antalet_kombinationer_grundram - stepp5
-        DataGridView1.Rows(139).Cells(4).Value = Int(10000 * (antalet_kombinationer_grundram - stepp5) / antalet_kombinationer_grundram) / 100
+        DataGridView1.Rows(139).Cells(4).Value = If(antalet_kombinationer_grundram > 0, Int(10000 * (antalet_kombinationer_grundram - stepp5) / antalet_kombinationer_grundram) / 100, 0)
         ' Cell 5 divides by antalet_kombinationer_grundram_fast instead of by the count entering
         ' this filter. For example, 150 survivors against a value of 600 gives 25.
         DataGridView1.Rows(139).Cells(5).Value = Int(10000 * (stepp5 / antalet_kombinationer_grundram_fast)) / 100
