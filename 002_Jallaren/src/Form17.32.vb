@@ -361,11 +361,11 @@ Partial Public Class Form17
                 If kollsumma > max_antal_ettor Then max_antal_ettor = kollsumma
             End If
 
-            ' Only a position with no sign at all in the base row updates the maxima and resets
-            ' every streak. A position that has signs, none of which matches the row's sign, goes
-            ' through none of these blocks and leaves the streaks unchanged.
-            If Not utgangssystem(aktivgrupprad, x, 1) And Not utgangssystem(aktivgrupprad, x, 2) And _
-               Not utgangssystem(aktivgrupprad, x, 3) Then
+            ' A position where the row's sign is not matched in the base row, whether the base row
+            ' is empty there or holds other signs, updates the maxima and resets every streak.
+            If Not (utgangssystem(aktivgrupprad, x, 1) And Mid(aktiv_enkelrad_grupp, x, 1) = "1") And _
+               Not (utgangssystem(aktivgrupprad, x, 2) And Mid(aktiv_enkelrad_grupp, x, 1) = "2") And _
+               Not (utgangssystem(aktivgrupprad, x, 3) And Mid(aktiv_enkelrad_grupp, x, 1) = "3") Then
                 If antal > max_antal Then max_antal = antal
                 If i > max_antal_kryss Then max_antal_kryss = i
                 If kollsumma > max_antal_ettor Then max_antal_ettor = kollsumma
@@ -412,8 +412,8 @@ Partial Public Class Form17
     End Sub
 
     ''' <summary>
-    ''' Finds the longest run of consecutive sign "2" matches against column 2. This loop always
-    ''' covers positions 1 to 13 rather than spelobjekt.
+    ''' Finds the longest run of consecutive sign "2" matches against column 2. This loop covers
+    ''' positions 1 to spelobjekt.
     ''' </summary>
     Public Sub Kontrollera_grupp_teckenföljdkryss()
         Dim antal As Byte, i As Integer
@@ -421,7 +421,7 @@ Partial Public Class Form17
         max_antal = 0
         grupp_true = 0
         antal = 0
-        For i = 1 To 13
+        For i = 1 To spelobjekt
             If utgangssystem(aktivgrupprad, i, 2) And Mid(aktiv_enkelrad_grupp, i, 1) = "2" Then
                 antal += 1
                 If antal > max_antal Then max_antal = antal
