@@ -474,6 +474,7 @@ Partial Public Class Form17
                 End If
 
             Next 'ux
+            antalet_kombinationer_utgangsram = aktuell_antalet_kombinationer_utgangsram
         Next 'i
 
         My.Application.DoEvents()
