@@ -1315,6 +1315,8 @@ Partial Public Class Form17
         ' Unlike usystem_tabell, the Form90 grid picks its case from grundram, the signs allowed
         ' per match in the base frame, not from the counts. Shares are whole percentages truncated
         ' with Int. A match with no allowed sign fits no case and keeps its cells.
+        ' With no rows left, the grid keeps its earlier values, as usystem_tabell does.
+        If antalet_kombinationer_utgangsram > 0 Then
         For zz = 1 To spelobjekt
 
             If grundram(zz, 1) = True And grundram(zz, 2) = True And grundram(zz, 3) = True Then
@@ -1434,6 +1436,7 @@ Partial Public Class Form17
             End If
 
         Next
+        End If
 
         ' Exit Sub stops normal flow from falling into the error handler below.
         Exit Sub
