@@ -120,9 +120,9 @@ Partial Public Class Form17
             ' Divides by the pre-filter row count, so antalet_kombinationer_utgangsram may only be
             ' replaced after these cells are written. Example: 800 of 1000 kept gives 80 here, and
             ' cells 4 and 5 then get 200 and 20.
-            DataGridView2.Rows(antalfilter - 1).Cells(3).Value = Int(10000 * antalet_kombinationer_korrekta / antalet_kombinationer_utgangsram) / 100
+            DataGridView2.Rows(antalfilter - 1).Cells(3).Value = If(antalet_kombinationer_utgangsram = 0, 0, Int(10000 * antalet_kombinationer_korrekta / antalet_kombinationer_utgangsram) / 100)
             DataGridView2.Rows(antalfilter - 1).Cells(4).Value = antalet_kombinationer_utgangsram - antalet_kombinationer_korrekta
-            DataGridView2.Rows(antalfilter - 1).Cells(5).Value = Int(10000 * (antalet_kombinationer_utgangsram - antalet_kombinationer_korrekta) / antalet_kombinationer_utgangsram) / 100
+            DataGridView2.Rows(antalfilter - 1).Cells(5).Value = If(antalet_kombinationer_utgangsram = 0, 0, Int(10000 * (antalet_kombinationer_utgangsram - antalet_kombinationer_korrekta) / antalet_kombinationer_utgangsram) / 100)
 
             ' This is measured against the fixed base count rather than this filter's input, so it
             ' shows the share still left after every filter applied so far.
@@ -221,9 +221,9 @@ Partial Public Class Form17
             DataGridView2.Rows(antalfilter - 1).Cells(2).Value = antalet_kombinationer_korrekta
             ' Uses the row count from before this filter, because it is overwritten only after the
             ' cells are filled.
-            DataGridView2.Rows(antalfilter - 1).Cells(3).Value = Int(10000 * antalet_kombinationer_korrekta / antalet_kombinationer_utgangsram) / 100
+            DataGridView2.Rows(antalfilter - 1).Cells(3).Value = If(antalet_kombinationer_utgangsram = 0, 0, Int(10000 * antalet_kombinationer_korrekta / antalet_kombinationer_utgangsram) / 100)
             DataGridView2.Rows(antalfilter - 1).Cells(4).Value = antalet_kombinationer_utgangsram - antalet_kombinationer_korrekta
-            DataGridView2.Rows(antalfilter - 1).Cells(5).Value = Int(10000 * (antalet_kombinationer_utgangsram - antalet_kombinationer_korrekta) / antalet_kombinationer_utgangsram) / 100
+            DataGridView2.Rows(antalfilter - 1).Cells(5).Value = If(antalet_kombinationer_utgangsram = 0, 0, Int(10000 * (antalet_kombinationer_utgangsram - antalet_kombinationer_korrekta) / antalet_kombinationer_utgangsram) / 100)
 
             DataGridView2.Rows(antalfilter - 1).Cells(6).Value = Int(10000 * (antalet_kombinationer_korrekta / antalet_kombinationer_grundram_fast)) / 100 'ÄNDRAR CELLERNA Procent
             ' The kept count becomes the input size for the next filter.
@@ -313,9 +313,9 @@ Partial Public Class Form17
             DataGridView2.Rows(antalfilter - 1).Cells(0).Value = "U-Serie tripplar FAT-tabell "
             DataGridView2.Rows(antalfilter - 1).Cells(1).Value = aktivt_tvingatfilter(138, x)
             DataGridView2.Rows(antalfilter - 1).Cells(2).Value = antalet_kombinationer_korrekta
-            DataGridView2.Rows(antalfilter - 1).Cells(3).Value = Int(10000 * antalet_kombinationer_korrekta / antalet_kombinationer_utgangsram) / 100
+            DataGridView2.Rows(antalfilter - 1).Cells(3).Value = If(antalet_kombinationer_utgangsram = 0, 0, Int(10000 * antalet_kombinationer_korrekta / antalet_kombinationer_utgangsram) / 100)
             DataGridView2.Rows(antalfilter - 1).Cells(4).Value = antalet_kombinationer_utgangsram - antalet_kombinationer_korrekta
-            DataGridView2.Rows(antalfilter - 1).Cells(5).Value = Int(10000 * (antalet_kombinationer_utgangsram - antalet_kombinationer_korrekta) / antalet_kombinationer_utgangsram) / 100
+            DataGridView2.Rows(antalfilter - 1).Cells(5).Value = If(antalet_kombinationer_utgangsram = 0, 0, Int(10000 * (antalet_kombinationer_utgangsram - antalet_kombinationer_korrekta) / antalet_kombinationer_utgangsram) / 100)
 
             DataGridView2.Rows(antalfilter - 1).Cells(6).Value = Int(10000 * (antalet_kombinationer_korrekta / antalet_kombinationer_grundram_fast)) / 100 'ÄNDRAR CELLERNA Procent
             ' Later filters see only the rows kept here.
@@ -402,9 +402,9 @@ Partial Public Class Form17
             DataGridView2.Rows(antalfilter - 1).Cells(1).Value = aktivt_tvingatfilter(137, x)
             DataGridView2.Rows(antalfilter - 1).Cells(2).Value = antalet_kombinationer_korrekta
             ' The divisor is still the row count that entered this filter.
-            DataGridView2.Rows(antalfilter - 1).Cells(3).Value = Int(10000 * antalet_kombinationer_korrekta / antalet_kombinationer_utgangsram) / 100
+            DataGridView2.Rows(antalfilter - 1).Cells(3).Value = If(antalet_kombinationer_utgangsram = 0, 0, Int(10000 * antalet_kombinationer_korrekta / antalet_kombinationer_utgangsram) / 100)
             DataGridView2.Rows(antalfilter - 1).Cells(4).Value = antalet_kombinationer_utgangsram - antalet_kombinationer_korrekta
-            DataGridView2.Rows(antalfilter - 1).Cells(5).Value = Int(10000 * (antalet_kombinationer_utgangsram - antalet_kombinationer_korrekta) / antalet_kombinationer_utgangsram) / 100
+            DataGridView2.Rows(antalfilter - 1).Cells(5).Value = If(antalet_kombinationer_utgangsram = 0, 0, Int(10000 * (antalet_kombinationer_utgangsram - antalet_kombinationer_korrekta) / antalet_kombinationer_utgangsram) / 100)
 
             DataGridView2.Rows(antalfilter - 1).Cells(6).Value = Int(10000 * (antalet_kombinationer_korrekta / antalet_kombinationer_grundram_fast)) / 100 'ÄNDRAR CELLERNA Procent
             ' Sets the row count for whatever filter runs next.
