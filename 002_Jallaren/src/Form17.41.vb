@@ -260,7 +260,7 @@ Partial Public Class Form17
                 Vektorstring = "----------------"
                 antalettal = 0
                 For j = 1 To spelobjekt
-                    ' For all three signs, enablement is read from utgangssystem column 1. The
+                    ' For each sign, enablement is read from that sign's utgangssystem column. The
                     ' SDTF lookup passes the row's sign with position argument 1, and its result
                     ' is compared as a Boolean to choose "1" or "-".
                     If Mid(filtreradenkelrad_usystem(i), j, 1) = "1" And utgangssystem(aktivt_tvingatfilter(152, tablanr), j, 1) = True Then
@@ -270,14 +270,14 @@ Partial Public Class Form17
                             Vektorstring = Vektorstring & "-"
                         End If
                     End If
-                    If Mid(filtreradenkelrad_usystem(i), j, 1) = "2" And utgangssystem(aktivt_tvingatfilter(152, tablanr), j, 1) = True Then
+                    If Mid(filtreradenkelrad_usystem(i), j, 1) = "2" And utgangssystem(aktivt_tvingatfilter(152, tablanr), j, 2) = True Then
                         If e_tecken_utgangsram_SDTF(aktivt_tvingatfilter(152, tablanr), Mid(filtreradenkelrad_usystem(i), j, 1), 1) = True Then
                             Vektorstring = Vektorstring & "1"
                         Else
                             Vektorstring = Vektorstring & "-"
                         End If
                     End If
-                    If Mid(filtreradenkelrad_usystem(i), j, 1) = "3" And utgangssystem(aktivt_tvingatfilter(152, tablanr), j, 1) = True Then
+                    If Mid(filtreradenkelrad_usystem(i), j, 1) = "3" And utgangssystem(aktivt_tvingatfilter(152, tablanr), j, 3) = True Then
                         If e_tecken_utgangsram_SDTF(aktivt_tvingatfilter(152, tablanr), Mid(filtreradenkelrad_usystem(i), j, 1), 1) = True Then
                             Vektorstring = Vektorstring & "1"
                         Else
