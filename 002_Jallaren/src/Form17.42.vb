@@ -279,12 +279,12 @@ Partial Public Class Form17
                 If stigande(aktivt_tvingatfilter(120, i), 12) = True Then
                     For d = 1 To spelobjekt - 1
                         If ulist(d) = 250 Or ulist(d + 1) = 250 Then
-                            If slutstegnr = 11 Then funnit = funnit + 1
+                            If slutstegnr = 12 Then funnit = funnit + 1
                             slutstegnr = 0
                         ElseIf ulist(d) < ulist(d + 1) Then
                             slutstegnr = slutstegnr + 1
                         Else
-                            If slutstegnr = 11 Then funnit = funnit + 1
+                            If slutstegnr = 12 Then funnit = funnit + 1
                             slutstegnr = 0
                         End If
 
@@ -292,13 +292,13 @@ Partial Public Class Form17
                 Else
                     For d = 1 To spelobjekt - 1
                         If ulist(d) = 250 Or ulist(d + 1) = 250 Then
-                            If slutstegnr = 11 Then funnit = funnit + 1
+                            If slutstegnr = 12 Then funnit = funnit + 1
                             slutstegnr = 0
                         ElseIf ulist(d) > ulist(d + 1) Then
                             slutstegnr = slutstegnr + 1
 
                         Else
-                            If slutstegnr = 11 Then funnit = funnit + 1
+                            If slutstegnr = 12 Then funnit = funnit + 1
                             slutstegnr = 0
                         End If
                     Next
@@ -403,6 +403,7 @@ Partial Public Class Form17
                     Next
                 End If
 
+                If slutstegnr = 11 Then funnit = funnit + 1
                 ' funnit indexes the allowed counts for length 11 to decide whether the row is
                 ' kept.
                 If e_tecken_stigandeval(aktivt_tvingatfilter(119, i), 11, funnit) = True Then
