@@ -26,8 +26,8 @@ Partial Public Class Form17
         ' this order changes the counts and percentages shown.
         For i = 1 To antal_tvingat(118)
             antal_uppfyller_stigande = 0
-            ' When finns_rad rejects a filter, the GoTo jumps past the Next. No later filter in
-            ' this group is applied, and no grid row is written for it.
+            ' When finns_rad rejects a filter, the GoTo jumps to the Next. That filter is skipped,
+            ' and no grid row is written for it.
             If finns_rad(aktivt_tvingatfilter(118, i)) = False Then
                 GoTo nasta_fall4448
             End If
@@ -66,8 +66,8 @@ Partial Public Class Form17
                         ElseIf kontinuerliga(j) < kontinuerliga(j + 1) Then
                             stigande_raknare += 1
                         Else
-                            ' A run that is still open after the last pair is never tallied here,
-                            ' because only a break adds to the tally.
+                            ' A run that is still open after the last pair is tallied after the
+                            ' loop, because only a break adds to the tally here.
                             If stigande_raknare = 10 Then antal_sant_stigande += 1
                             stigande_raknare = 0
                         End If
@@ -87,6 +87,7 @@ Partial Public Class Form17
                         End If
                     Next
                 End If
+                If stigande_raknare = 10 Then antal_sant_stigande += 1
                 ' e_tecken_stigandeval makes the keep decision from the filter, the step length
                 ' and this row's tally of exact-length runs.
                 If e_tecken_stigandeval(aktivt_tvingatfilter(118, i), 10, antal_sant_stigande) = True Then
@@ -126,9 +127,9 @@ Partial Public Class Form17
             ' Lets the form repaint the label and grid between filters, since the whole run
             ' happens on the UI thread.
             My.Application.DoEvents()
-        Next
-' Jump target for a rejected filter. It sits after the loop, so the remaining filters are skipped.
+' Jump target for a rejected filter. It sits before the Next, so only that filter is skipped.
 nasta_fall4448:
+        Next
     End Sub
 
     ''' <summary>
@@ -147,7 +148,7 @@ nasta_fall4448:
 
         For i = 1 To antal_tvingat(117)
             ' The check comes before the kept count is reset. That order makes no difference,
-            ' because the jump leaves the loop anyway.
+            ' because the jump skips the rest of this filter anyway.
             If finns_rad(aktivt_tvingatfilter(117, i)) = False Then GoTo nasta_fall4449
             antal_uppfyller_stigande = 0
             For w = 1 To antalet_kombinationer_utgangsram
@@ -192,6 +193,7 @@ nasta_fall4448:
                         End If
                     Next
                 End If
+                If stigande_raknare = 9 Then antal_sant_stigande += 1
                 ' The tally of exact nine-step runs is passed along with step length 9.
                 If e_tecken_stigandeval(aktivt_tvingatfilter(117, i), 9, antal_sant_stigande) = True Then
                     antal_uppfyller_stigande += 1
@@ -224,8 +226,8 @@ nasta_fall4448:
             ' Later filters work only on the rows this filter kept.
             antalet_kombinationer_utgangsram = antal_uppfyller_stigande
             My.Application.DoEvents()
-        Next
 nasta_fall4449:
+        Next
     End Sub
 
     ''' <summary>
@@ -244,8 +246,8 @@ nasta_fall4449:
 
         For i = 1 To antal_tvingat(116)
             antal_uppfyller_stigande = 0
-            ' A rejected filter ends the whole group here: nothing more is filtered or written to
-            ' the grid.
+            ' A rejected filter is skipped here: nothing is filtered or written to the grid for
+            ' it.
             If finns_rad(aktivt_tvingatfilter(116, i)) = False Then
                 GoTo nasta_fall4450
             End If
@@ -291,6 +293,7 @@ nasta_fall4449:
                         End If
                     Next
                 End If
+                If stigande_raknare = 8 Then antal_sant_stigande += 1
                 ' The keep decision gets the tally for step length 8.
                 If e_tecken_stigandeval(aktivt_tvingatfilter(116, i), 8, antal_sant_stigande) = True Then
                     antal_uppfyller_stigande += 1
@@ -321,8 +324,8 @@ nasta_fall4449:
             ' This count now bounds the row loop of the next filter.
             antalet_kombinationer_utgangsram = antal_uppfyller_stigande
             My.Application.DoEvents()
-        Next
 nasta_fall4450:
+        Next
     End Sub
 
     ''' <summary>
@@ -341,7 +344,7 @@ nasta_fall4450:
 
         For i = 1 To antal_tvingat(115)
             antal_uppfyller_stigande = 0
-            ' Stops at the first filter that finns_rad rejects, with no grid row written for it.
+            ' Skips any filter that finns_rad rejects, with no grid row written for it.
             If finns_rad(aktivt_tvingatfilter(115, i)) = False Then
                 GoTo nasta_fall4451
             End If
@@ -388,6 +391,7 @@ nasta_fall4450:
                         End If
                     Next
                 End If
+                If stigande_raknare = 7 Then antal_sant_stigande += 1
                 ' The keep decision gets the tally for step length 7.
                 If e_tecken_stigandeval(aktivt_tvingatfilter(115, i), 7, antal_sant_stigande) = True Then
                     antal_uppfyller_stigande += 1
@@ -416,8 +420,8 @@ nasta_fall4450:
             ' Hands the narrowed row count on to whatever filtering runs next.
             antalet_kombinationer_utgangsram = antal_uppfyller_stigande
             My.Application.DoEvents()
-        Next
 nasta_fall4451:
+        Next
     End Sub
 
 End Class
