@@ -251,7 +251,8 @@ Partial Public Class Form17
                 For spalt = 1 To spelobjekt
                     antal = 0
                     ' A rank is written into dessa only for columns the filter covers for the
-                    ' row's character.
+                    ' row's character. 250 marks a column that is not covered.
+                    dessa(spalt) = 250
                     If utgangssystem(aktivt_tvingatfilter(108, tal), spalt, 1) And Mid$(filtreradenkelrad_usystem(antalet_testade_rader), spalt, 1) = "1" Then dessa(spalt) = stigande_utgangsram(aktivt_tvingatfilter(108, tal), 1, spalt)
                     If utgangssystem(aktivt_tvingatfilter(108, tal), spalt, 2) And Mid$(filtreradenkelrad_usystem(antalet_testade_rader), spalt, 1) = "2" Then dessa(spalt) = stigande_utgangsram(aktivt_tvingatfilter(108, tal), 2, spalt)
                     If utgangssystem(aktivt_tvingatfilter(108, tal), spalt, 3) And Mid$(filtreradenkelrad_usystem(antalet_testade_rader), spalt, 1) = "3" Then dessa(spalt) = stigande_utgangsram(aktivt_tvingatfilter(108, tal), 3, spalt)
@@ -263,11 +264,11 @@ Partial Public Class Form17
                 ' column 4, giving -LL- and a count of 1. Three rising ranks such as 2,4,6 mark
                 ' LLL, which the pattern does not match.
                 For tal2 = 1 To spelobjekt
-                    If dessa(tal2) < dessa(tal2 + 1) Then
-                        Mid$(Raden, tal2, 1) = "L"
+                    If dessa(tal2) <> 250 And dessa(tal2 + 1) <> 250 And dessa(tal2) < dessa(tal2 + 1) Then
                         Mid$(Raden, tal2 + 1, 1) = "L"
+                        Mid$(Raden, tal2 + 2, 1) = "L"
                     Else
-                        Mid$(Raden, tal2 + 1, 1) = "-"
+                        Mid$(Raden, tal2 + 2, 1) = "-"
                     End If
                 Next tal2
                 ' antal is the number of -LL- patterns that StrCount reports in the marked line.
@@ -337,7 +338,7 @@ Partial Public Class Form17
                 Raden = Raden & "-"
                 ' Because the pattern has dashes on both ends, it matches only runs of exactly
                 ' that many X. A longer run has an X where the pattern needs a dash.
-                tal3 = tal3 + XAPI2000.StrCount(Raden, "-XXXXXXXXXXXXXXX-")
+                tal3 = tal3 + XAPI2000.StrCount(Raden, "-XXXXXXXXXXXXX-")
                 ' Surviving rows are compacted to the front, using the local counter as the write
                 ' index; it never passes the read index.
                 If antal_serie_1x2_uradtrettlingar_utgangssystem(aktivt_tvingatfilter(107, tal), tal3) Then
