@@ -392,7 +392,7 @@ Partial Public Class Form17
                 ' then resets the other two runs. So a run of one sign ends where another marked
                 ' sign appears. Row 11213 with everything marked gives maxima 2, 1 and 1.
                 For tecken = 1 To spelobjekt
-                    If utgangssystem(aktivt_tvingatfilter(30, fil), tecken, 1) And (Mid(filtreradenkelrad(rad), tecken, 1) = "1") Then
+                    If utgangssystem(aktivt_tvingatfilter(30, fil), tecken, 1) And (Mid(filtreradenkelrad_usystem(rad), tecken, 1) = "1") Then
                         antalerad += 1
                         If antalerad > maxantalerad Then maxantalerad = antalerad
                         If antalertvaa > maxantalertvaa Then maxantalertvaa = antalertvaa
@@ -400,7 +400,7 @@ Partial Public Class Form17
                         antalertvaa = 0
                         antalertre = 0
                     End If
-                    If utgangssystem(aktivt_tvingatfilter(30, fil), tecken, 2) And (Mid(filtreradenkelrad(rad), tecken, 1) = "2") Then
+                    If utgangssystem(aktivt_tvingatfilter(30, fil), tecken, 2) And (Mid(filtreradenkelrad_usystem(rad), tecken, 1) = "2") Then
                         antalertvaa += 1
                         If antalerad > maxantalerad Then maxantalerad = antalerad
                         If antalertvaa > maxantalertvaa Then maxantalertvaa = antalertvaa
@@ -408,7 +408,7 @@ Partial Public Class Form17
                         antalerad = 0
                         antalertre = 0
                     End If
-                    If utgangssystem(aktivt_tvingatfilter(30, fil), tecken, 3) And (Mid(filtreradenkelrad(rad), tecken, 1) = "3") Then
+                    If utgangssystem(aktivt_tvingatfilter(30, fil), tecken, 3) And (Mid(filtreradenkelrad_usystem(rad), tecken, 1) = "3") Then
                         antalertre += 1
                         If antalerad > maxantalerad Then maxantalerad = antalerad
                         If antalertvaa > maxantalertvaa Then maxantalertvaa = antalertvaa
