@@ -100,7 +100,7 @@ Partial Public Class Form17
                 ' like any other run.
                 ar_001 = "-" & filtreradenkelrad_usystem(Utgangsrad_plats_tvingat)
 
-                For i = 1 To spelobjekt + 1
+                For i = 1 To spelobjekt
 
                     ' A position where the system allows no sign at all is cleared first, so the
                     ' sign tests below never match there.
