@@ -140,8 +140,8 @@ Partial Public Class Form17
 
     ''' <summary>
     ''' Group 31 version of the run test. The run counts positions whose sign is 2 or 3 and is
-    ''' marked in the filter's system, and is checked against antallucka_utgangssystem_ettor. Unlike
-    ''' the twos and crosses routines, grundram is not consulted here.
+    ''' marked in the filter's system, and is checked against antallucka_utgangssystem_ettor. As in
+    ''' the twos and crosses routines, the sign must also be allowed by grundram.
     ''' </summary>
     Sub Kontrollera_antal_luckorettor_aktiva()
         Dim A As Single
@@ -156,10 +156,10 @@ Partial Public Class Form17
                     O = 0
                     Z = 0
                     If Mid(filtreradenkelrad_usystem(A), S, 1) <> "1" Then
-                        ' Only the filter's marks decide O here, so a sign excluded by grundram
-                        ' can still extend the run.
-                        If Mid(filtreradenkelrad_usystem(A), S, 1) = "2" And utgangssystem(aktivt_tvingatfilter(31, I), S, 2) Then O = 1
-                        If Mid(filtreradenkelrad_usystem(A), S, 1) = "3" And utgangssystem(aktivt_tvingatfilter(31, I), S, 3) Then O = 1
+                        ' The filter's marks and grundram decide O here, so a sign excluded by
+                        ' grundram breaks the run.
+                        If Mid(filtreradenkelrad_usystem(A), S, 1) = "2" And utgangssystem(aktivt_tvingatfilter(31, I), S, 2) And grundram(S, 2) Then O = 1
+                        If Mid(filtreradenkelrad_usystem(A), S, 1) = "3" And utgangssystem(aktivt_tvingatfilter(31, I), S, 3) And grundram(S, 3) Then O = 1
                     End If
                     If utgangssystem(aktivt_tvingatfilter(31, I), S, 1) = False And utgangssystem(aktivt_tvingatfilter(31, I), S, 2) = False And utgangssystem(aktivt_tvingatfilter(31, I), S, 3) = False Then Z = 1
                     If O = 1 And Z = 0 Then
