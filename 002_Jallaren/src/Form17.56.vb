@@ -11,10 +11,11 @@ Partial Public Class Form17
         Form90.DataGridView5.Rows.Clear()
 
 
-        Form90.DataGridView6.Rows.Clear()
+        Form90.DataGridView2.Rows.Clear()
         ' Passing the match count to Rows.Add creates that many empty rows in one call, and the
         ' loop below then fills in the team names.
         Form90.DataGridView1.Rows.Add(spelobjekt)
+        Form90.DataGridView2.Rows.Add(spelobjekt)
         Form90.DataGridView3.Rows.Add(spelobjekt)
         Form90.DataGridView4.Rows.Add(spelobjekt)
         Form90.DataGridView5.Rows.Add(spelobjekt)
