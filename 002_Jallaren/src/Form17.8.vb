@@ -313,16 +313,16 @@ Partial Public Class Form17
             '---------------------------------------------------
 
             '----------
-            sst = "---"
+            sst = ""
             '----------
 
             For rad = 1 To spelobjekt
                 '-------------------
                 If Mid(filtreradenkelrad(D), rad, 1) = "1" Then sst = sst + "-" + CStr(antal_Etecken_inverstyp_tabell_grundram(rad, 1, 2))
-                ' sst starts as "---" here, so after the padding below, values 4 and 7 give
-                ' "-------4-7---", with seven dashes before the first value instead of four.
-                ' Because patterns are wrapped in asterisks, the extra dashes never stop a match
-                ' that four dashes would allow.
+                ' sst starts empty here, so after the padding below, values 4 and 7 give
+                ' "----4-7---", with four dashes before the first value as in the other layers.
+                ' Because patterns are wrapped in asterisks, a match may start anywhere in the
+                ' string.
                 If Mid(filtreradenkelrad(D), rad, 1) = "2" Then sst = sst + "-" + CStr(antal_Etecken_inverstyp_tabell_grundram(rad, 2, 2))
                 If Mid(filtreradenkelrad(D), rad, 1) = "3" Then sst = sst + "-" + CStr(antal_Etecken_inverstyp_tabell_grundram(rad, 3, 2))
                 '-------------------
