@@ -97,7 +97,6 @@ Partial Public Class Form17
         ' För kopiering till den andra skärmen ############################################################
 
         antalet_kombinationer_grundram = rest
-        reduceradenkelrad(antalreduceraderader) = filtreradenkelrad(r2)
         ' Processes pending window messages so both grids can repaint before control returns to
         ' the caller.
         My.Application.DoEvents()
@@ -173,7 +172,6 @@ Partial Public Class Form17
         ' För kopiering till den andra skärmen ############################################################
 
         antalet_kombinationer_grundram = rest
-        reduceradenkelrad(antalreduceraderader) = filtreradenkelrad(r2)
         My.Application.DoEvents()
 
     End Sub
@@ -241,7 +239,6 @@ Partial Public Class Form17
         ' För kopiering till den andra skärmen ############################################################
 
         antalet_kombinationer_grundram = rest
-        reduceradenkelrad(antalreduceraderader) = filtreradenkelrad(r2)
         My.Application.DoEvents()
 
     End Sub
@@ -309,7 +306,6 @@ Partial Public Class Form17
         ' För kopiering till den andra skärmen ############################################################
 
         antalet_kombinationer_grundram = rest
-        reduceradenkelrad(antalreduceraderader) = filtreradenkelrad(r2)
         My.Application.DoEvents()
 
     End Sub
