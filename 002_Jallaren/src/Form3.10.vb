@@ -77,7 +77,7 @@ Partial Public Class Form3
             Form7.DataGridView1.Rows(0).Cells(fg).Style.BackColor = Color.Beige
             Form7.DataGridView1.Rows(1).Cells(fg).Style.BackColor = Color.Beige
             Form7.DataGridView1.Rows(2).Cells(fg).Style.BackColor = Color.Beige
-            If spelobjekt > 3 Then
+            If spelobjekt > 6 Then
                 Form7.DataGridView1.Rows(6).Cells(fg).Style.BackColor = Color.Beige
             End If
             If spelobjekt > 7 Then
