@@ -25,6 +25,7 @@ Partial Public Class Form3
         ' already holds.
         Form19.DataGridView1.Rows.Clear()
         Form19.DataGridView2.Rows.Clear()
+        Form19.DataGridView5.Rows.Clear()
         Form90.DataGridView6.Rows.Clear()
         Form90.DataGridView1.Rows.Clear()
         Form90.DataGridView2.Rows.Clear()
@@ -65,15 +66,15 @@ Partial Public Class Form3
         ' raise errors that are skipped. DataGridView6 gets no height or font here.
         For x = 0 To 13
             Form90.DataGridView1.Rows(x).Height = 30
-            Form90.DataGridView1.defaultCellStyle.Font = New Font("Ariel", 12)
+            Form90.DataGridView1.defaultCellStyle.Font = New Font("Arial", 12)
             Form90.DataGridView2.Rows(x).Height = 30
-            Form90.DataGridView2.defaultCellStyle.Font = New Font("Ariel", 12)
+            Form90.DataGridView2.defaultCellStyle.Font = New Font("Arial", 12)
             Form90.DataGridView3.Rows(x).Height = 30
-            Form90.DataGridView3.defaultCellStyle.Font = New Font("Ariel", 12)
+            Form90.DataGridView3.defaultCellStyle.Font = New Font("Arial", 12)
             Form90.DataGridView4.Rows(x).Height = 30
-            Form90.DataGridView4.defaultCellStyle.Font = New Font("Ariel", 12)
+            Form90.DataGridView4.defaultCellStyle.Font = New Font("Arial", 12)
             Form90.DataGridView5.Rows(x).Height = 30
-            Form90.DataGridView5.defaultCellStyle.Font = New Font("Ariel", 12)
+            Form90.DataGridView5.defaultCellStyle.Font = New Font("Arial", 12)
         Next
         Dim Teckenf As Integer
 
