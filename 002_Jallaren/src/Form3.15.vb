@@ -217,7 +217,7 @@ Partial Public Class Form3
         ' change in the other.
         Form94.DataGridView3.AllowUserToAddRows = True
         Form94.DataGridView3.Rows.Clear()
-        Form94.DataGridView3.ColumnCount = 22
+        Form94.DataGridView3.ColumnCount = 25
 
         Form94.DataGridView3.Rows.Add(spelobjekt)
 
