@@ -17,7 +17,7 @@ Partial Public Class Form3
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' For each match, i and o keep the index of that match's RADF and ODDS header lines. A
         ' zero in o means no ODDS header was found, so that match's odds stay zero.
-        Dim i(13), o(13) As Byte
+        Dim i(13), o(13) As Integer
         Dim aktivkol As Byte
         aktivkupongnamn = "MGM Tipset"
         spelobjekt = 0
@@ -53,7 +53,7 @@ Partial Public Class Form3
             ' START is matched in any letter case because of UCase. Mid on a line shorter than
             ' five characters returns the shorter text and does not fail. The guard lets the count
             ' reach 14 at most, and 14 then fails the match-count check below.
-            If UCase(Mid(lines(g), 1, 5)) = "START" And aktivkol < 14 Then
+            If UCase(Mid(lines(g), 1, 5)) = "START" And aktivkol < 14 And g >= 2 Then
                 aktivkol = aktivkol + 1
                 hemmalag(aktivkol) = lines(g - 2)
                 bortalag(aktivkol) = lines(g - 1)
@@ -94,10 +94,16 @@ Partial Public Class Form3
         ' Only the first aktivkol rows are filled, so on an 8-match coupon rows 9 to 13 keep
         ' whatever they held before.
         For msp1 As Integer = 1 To aktivkol
-            SFT(msp1, 1) = Val(lines(i(msp1) + 1))
-            SFT(msp1, 2) = Val(lines(i(msp1) + 2))
-            SFT(msp1, 3) = Val(lines(i(msp1) + 3))
-            SFT(msp1, 2) = 100 - Val(lines(i(msp1) + 1)) - Val(lines(i(msp1) + 3))
+            If i(msp1) > 0 Then
+                SFT(msp1, 1) = Val(lines(i(msp1) + 1))
+                SFT(msp1, 2) = Val(lines(i(msp1) + 2))
+                SFT(msp1, 3) = Val(lines(i(msp1) + 3))
+                SFT(msp1, 2) = 100 - Val(lines(i(msp1) + 1)) - Val(lines(i(msp1) + 3))
+            Else
+                SFT(msp1, 1) = 0
+                SFT(msp1, 2) = 0
+                SFT(msp1, 3) = 0
+            End If
             ' The odds text is converted to Double through implicit conversion, which uses the
             ' current culture's decimal separator. Multiplying and dividing by 10000 returns that
             ' numeric value, so "2.15" becomes 2.15.
