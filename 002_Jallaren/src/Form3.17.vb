@@ -37,7 +37,7 @@ Partial Public Class Form3
         ' The parsed outcome figures are cleared before any branch writes new ones, so a
         ' description without hyphens does not show the previous coupon's figures in the rows
         ' cleared here.
-        For rad = 1 To 12
+        For rad = 1 To 13
             For i = 1 To 3
                 lottade(rad, i) = 0
             Next
@@ -471,7 +471,7 @@ Partial Public Class Form3
             '###########################################################################################################
 
             'matchinfo översta play
-            tipset_tillganligt = JsonHandler.GetJsonSection(jObj, $"draws[{0}].drawState")
+            tipset_tillganligt = JsonHandler.GetJsonSection(jObj, $"draw.drawState")
             ' Turnover, rollover and extra money come from the single draw and its fund;
             ' rolloverIn and extraMoney always use slot 1.
             omsattning_hamta = CSng(JsonHandler.GetJsonSection(jObj, $"draw.turnover"))
@@ -958,7 +958,7 @@ Partial Public Class Form3
             omgang = kupong_drawnr
             '###########################################################################################################
             'matchinfo översta play
-            tipset_tillganligt = JsonHandler.GetJsonSection(jObj, $"draws[{0}].drawState")
+            tipset_tillganligt = JsonHandler.GetJsonSection(jObj, $"draw.drawState")
             ' Turnover, rollover and extra money come from the single draw, as in the per-draw
             ' branch above.
             omsattning_hamta = CSng(JsonHandler.GetJsonSection(jObj, $"draw.turnover"))
