@@ -37,9 +37,9 @@ Partial Public Class Form3
         On Error Resume Next
 
 
-        ' Clears lottade for slots 1 to 12 and columns 1 to 3 before new values are cut from
+        ' Clears lottade for slots 1 to 13 and columns 1 to 3 before new values are cut from
         ' eventTypeDescription further down.
-        For x = 1 To 12
+        For x = 1 To 13
             For y = 1 To 3
                 lottade(x, y) = 0
             Next
@@ -104,7 +104,7 @@ Partial Public Class Form3
             Form2.Label8.Text = starttid
             omgang = kupong_drawnr
             omsattning_hamta = JsonHandler.GetJsonSection(obj, $"draws[0].turnover")
-            jackpotItems_hamta = omsattning_hamta = JsonHandler.GetJsonSection(obj, $"draws[0].jackpotitems")
+            jackpotItems_hamta = JsonHandler.GetJsonSection(obj, $"draws[0].jackpotitems")
             Form73.TextBox45.Text = omsattning_hamta
             omsattning = omsattning_hamta
             ' The interpolation {0} inserts a literal zero, so this path is the same draws[0] used
@@ -177,7 +177,7 @@ Partial Public Class Form3
                 Dim bokstav As Byte = 0
                 ' Scans eventTypeDescription for hyphens and cuts pieces around the first two.
                 ' With "xx-yy-zz" the first hyphen is at 3, so lottade(n,1) = Mid(s,1,2) = "xx".
-                ' The second is at 6, giving lottade(n,2) = Mid(s,4,3) = "yy-" and lottade(n,3) =
+                ' The second is at 6, giving lottade(n,2) = Mid(s,4,2) = "yy" and lottade(n,3) =
                 ' Mid(s,7,2) = "zz". Later hyphens only raise bokstav. A hyphen at position 1 or 2
                 ' gives Mid a start below 1, and the error is skipped. An empty value has length
                 ' 0, so the loop body does not run.
@@ -186,7 +186,7 @@ Partial Public Class Form3
                         bokstav += 1
                         If bokstav = 1 Then lottade(matchnamn + 1, bokstav) = Mid(matchdata(19, matchnamn), ordlängd - 2, 2)
                         If bokstav = 2 Then
-                            lottade(matchnamn + 1, 2) = Mid(matchdata(19, matchnamn), ordlängd - 2, 3)
+                            lottade(matchnamn + 1, 2) = Mid(matchdata(19, matchnamn), ordlängd - 2, 2)
                             lottade(matchnamn + 1, 3) = Mid(matchdata(19, matchnamn), ordlängd + 1, 2)
                         End If
                     End If
@@ -224,6 +224,7 @@ Partial Public Class Form3
             End If
 
             Form73.TextBox45.Text = omsattning & " kr:"
+            Form73.TextBox42.Text = Int(Val(Form73.TextBox45.Text) * 0.65) + Val(Form73.TextBox43.Text) & " kr:"
 
 
         End If
@@ -245,7 +246,7 @@ Partial Public Class Form3
             Form2.Label8.Text = starttid
             omgang = kupong_drawnr
             omsattning_hamta = JsonHandler.GetJsonSection(obj, $"draws[0].turnover")
-            jackpotItems_hamta = omsattning_hamta = JsonHandler.GetJsonSection(obj, $"draws[0].jackpotitems")
+            jackpotItems_hamta = JsonHandler.GetJsonSection(obj, $"draws[0].jackpotitems")
             tipset_tillganligt = JsonHandler.GetJsonSection(obj, $"draws[{0}].drawState")
             If kupong_drawnr > 4760 Then
 
@@ -307,7 +308,7 @@ Partial Public Class Form3
                         bokstav += 1
                         If bokstav = 1 Then lottade(matchnamn + 1, bokstav) = Mid(matchdata(19, matchnamn), ordlängd - 2, 2)
                         If bokstav = 2 Then
-                            lottade(matchnamn + 1, 2) = Mid(matchdata(19, matchnamn), ordlängd - 2, 3)
+                            lottade(matchnamn + 1, 2) = Mid(matchdata(19, matchnamn), ordlängd - 2, 2)
                             lottade(matchnamn + 1, 3) = Mid(matchdata(19, matchnamn), ordlängd + 1, 2)
                         End If
                     End If
@@ -375,7 +376,7 @@ Partial Public Class Form3
             starttid = JsonHandler.GetJsonSection(obj, $"draw.closeTime")
             Form2.Label8.Text = starttid
             omgang = kupong_drawnr
-            tipset_tillganligt = JsonHandler.GetJsonSection(obj, $"draws[{0}].drawState")
+            tipset_tillganligt = JsonHandler.GetJsonSection(obj, $"draw.drawState")
             omsattning_hamta = JsonHandler.GetJsonSection(obj, $"draw.turnover")
 
             ' The fund values go into slot 1 of rolloverIn and extraMoney. They feed both the
@@ -443,7 +444,7 @@ Partial Public Class Form3
                         bokstav += 1
                         If bokstav = 1 Then lottade(matchnamn + 1, bokstav) = Mid(matchdata(19, matchnamn), ordlängd - 2, 2)
                         If bokstav = 2 Then
-                            lottade(matchnamn + 1, 2) = Mid(matchdata(19, matchnamn), ordlängd - 2, 3)
+                            lottade(matchnamn + 1, 2) = Mid(matchdata(19, matchnamn), ordlängd - 2, 2)
                             lottade(matchnamn + 1, 3) = Mid(matchdata(19, matchnamn), ordlängd + 1, 2)
                         End If
                     End If
@@ -491,7 +492,7 @@ Partial Public Class Form3
             Form2.Label8.Text = starttid
             omgang = kupong_drawnr
             omsattning_hamta = JsonHandler.GetJsonSection(obj, $"draws[0].turnover")
-            jackpotItems_hamta = omsattning_hamta = JsonHandler.GetJsonSection(obj, $"draws[0].jackpotitems")
+            jackpotItems_hamta = JsonHandler.GetJsonSection(obj, $"draws[0].jackpotitems")
             ' Both boxes are written here and again after the dash test below, so the later values
             ' are the ones shown.
             Form73.TextBox45.Text = omsattning_hamta
@@ -561,7 +562,7 @@ Partial Public Class Form3
                         bokstav += 1
                         If bokstav = 1 Then lottade(matchnamn + 1, bokstav) = Mid(matchdata(19, matchnamn), ordlängd - 2, 2)
                         If bokstav = 2 Then
-                            lottade(matchnamn + 1, 2) = Mid(matchdata(19, matchnamn), ordlängd - 2, 3)
+                            lottade(matchnamn + 1, 2) = Mid(matchdata(19, matchnamn), ordlängd - 2, 2)
                             lottade(matchnamn + 1, 3) = Mid(matchdata(19, matchnamn), ordlängd + 1, 2)
                         End If
                     End If
@@ -607,7 +608,7 @@ Partial Public Class Form3
             Form2.Label8.Text = starttid
             omgang = kupong_drawnr
             omsattning_hamta = JsonHandler.GetJsonSection(obj, $"draws[0].turnover")
-            jackpotItems_hamta = omsattning_hamta = JsonHandler.GetJsonSection(obj, $"draws[0].jackpotitems")
+            jackpotItems_hamta = JsonHandler.GetJsonSection(obj, $"draws[0].jackpotitems")
 
 
             Form73.TextBox45.Text = omsattning_hamta
@@ -677,7 +678,7 @@ Partial Public Class Form3
                         bokstav += 1
                         If bokstav = 1 Then lottade(matchnamn + 1, bokstav) = Mid(matchdata(19, matchnamn), ordlängd - 2, 2)
                         If bokstav = 2 Then
-                            lottade(matchnamn + 1, 2) = Mid(matchdata(19, matchnamn), ordlängd - 2, 3)
+                            lottade(matchnamn + 1, 2) = Mid(matchdata(19, matchnamn), ordlängd - 2, 2)
                             lottade(matchnamn + 1, 3) = Mid(matchdata(19, matchnamn), ordlängd + 1, 2)
                         End If
                     End If
@@ -728,7 +729,7 @@ Partial Public Class Form3
             omgang = kupong_drawnr
             omsattning_hamta = JsonHandler.GetJsonSection(obj, $"draws[0].turnover")
 
-            jackpotItems_hamta = omsattning_hamta = JsonHandler.GetJsonSection(obj, $"draws[0].jackpotitems")
+            jackpotItems_hamta = JsonHandler.GetJsonSection(obj, $"draws[0].jackpotitems")
 
             ' Eight events, index 0 to 7, with progress rising by 5 per event.
             For index = 0 To 7
@@ -774,7 +775,7 @@ Partial Public Class Form3
                         bokstav += 1
                         If bokstav = 1 Then lottade(matchnamn + 1, bokstav) = Mid(matchdata(19, matchnamn), ordlängd - 2, 2)
                         If bokstav = 2 Then
-                            lottade(matchnamn + 1, 2) = Mid(matchdata(19, matchnamn), ordlängd - 2, 3)
+                            lottade(matchnamn + 1, 2) = Mid(matchdata(19, matchnamn), ordlängd - 2, 2)
                             lottade(matchnamn + 1, 3) = Mid(matchdata(19, matchnamn), ordlängd + 1, 2)
                         End If
                     End If
