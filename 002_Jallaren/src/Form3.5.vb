@@ -200,7 +200,7 @@ Form31.DataGridView1.Columns(27).Width = 25
 
 
 ' Rows 0-2 and 6-8 are tinted beige, so the matches appear in alternating bands of three; rows 6,
-' 7, 8 and 13 are tinted only when that many matches exist.
+' 7, 8 and 12 are tinted only when that many matches exist.
 For k As Integer = 0 To 29
     Form31.DataGridView1.Rows(0).Cells(k).Style.BackColor = Color.Beige
     Form31.DataGridView1.Rows(1).Cells(k).Style.BackColor = Color.Beige
@@ -208,7 +208,7 @@ For k As Integer = 0 To 29
     If spelobjekt > 6 Then Form31.DataGridView1.Rows(6).Cells(k).Style.BackColor = Color.Beige
     If spelobjekt > 7 Then Form31.DataGridView1.Rows(7).Cells(k).Style.BackColor = Color.Beige
     If spelobjekt > 8 Then Form31.DataGridView1.Rows(8).Cells(k).Style.BackColor = Color.Beige
-    If spelobjekt > 13 Then Form31.DataGridView1.Rows(13).Cells(k).Style.BackColor = Color.Beige
+    If spelobjekt > 12 Then Form31.DataGridView1.Rows(12).Cells(k).Style.BackColor = Color.Beige
 Next
 
 ' On DataGridView2 the tint covers columns 0 to 30, leaving the last column untinted.
