@@ -165,10 +165,10 @@ Partial Public Class Form30
 
 
             ' With CheckBox1 ticked, the chosen game date is added to the name in the current
-            ' culture's short date format, so the characters in the name depend on the Windows
-            ' regional settings.
+            ' culture's short date format, with any slash replaced by a hyphen, so the characters
+            ' in the name depend on the Windows regional settings.
             If CheckBox1.Checked = True Then
-                xradrad = TextBox2.Text + "_" + DateTimePicker1.Value.ToShortDateString
+                xradrad = TextBox2.Text + "_" + DateTimePicker1.Value.ToShortDateString.Replace("/", "-")
             Else
                 xradrad = TextBox2.Text
             End If
@@ -287,6 +287,7 @@ Partial Public Class Form30
         ' match appends a comma and a sign, so "132" becomes "1,2,X". PrintLine writes to file
         ' number 1 for every reduced row, with no split by grid row.
         If aktivkupongnamn = "VEIKKAUS" Then
+            FileOpen(1, exePath + "\egnarader\" + TextBox2.Text + ".txt", OpenMode.Output)
             For yi = 1 To antalreduceraderader
                 xradk = ""
                 For ingangxi = 1 To spelobjekt
@@ -317,6 +318,7 @@ Partial Public Class Form30
         ' Same layout as the branch above, but with hyphens between the signs, so "132" becomes
         ' "1-2-X".
         If aktivkupongnamn = "EGET" Then
+            FileOpen(1, exePath + "\egnarader\" + TextBox2.Text + ".txt", OpenMode.Output)
             For yi = 1 To antalreduceraderader
                 xradk = ""
                 For ingangxi = 1 To spelobjekt
@@ -346,6 +348,7 @@ Partial Public Class Form30
         ' Same comma-separated layout without a prefix as the VEIKKAUS branch, so "132" becomes
         ' "1,2,X".
         If aktivkupongnamn = "SUPERTOTO" Then
+            FileOpen(1, exePath + "\egnarader\" + TextBox2.Text + ".txt", OpenMode.Output)
             For yi = 1 To antalreduceraderader
                 xradk = ""
                 For ingangxi = 1 To spelobjekt
@@ -1419,6 +1422,7 @@ Partial Public Class Form30
 
         ' Same comma-separated layout without a prefix as the VEIKKAUS branch in Button2_Click.
         If aktivkupongnamn = "VEIKKAUS" Then
+            FileOpen(1, exePath + "\egnarader\" + TextBox2.Text + ".txt", OpenMode.Output)
             For yi = 1 To antalreduceraderader
                 xradk = ""
                 For ingangxi = 1 To spelobjekt
@@ -1447,6 +1451,7 @@ Partial Public Class Form30
         End If
 
         If aktivkupongnamn = "EGET" Then
+            FileOpen(1, exePath + "\egnarader\" + TextBox2.Text + ".txt", OpenMode.Output)
             For yi = 1 To antalreduceraderader
                 xradk = ""
                 For ingangxi = 1 To spelobjekt
@@ -1474,6 +1479,7 @@ Partial Public Class Form30
 
         End If
         If aktivkupongnamn = "SUPERTOTO" Then
+            FileOpen(1, exePath + "\egnarader\" + TextBox2.Text + ".txt", OpenMode.Output)
             For yi = 1 To antalreduceraderader
                 xradk = ""
                 For ingangxi = 1 To spelobjekt
@@ -1853,9 +1859,9 @@ Partial Public Class Form30
                 xradrad = TextBox2.Text
             End If
             For i = 1 To antalloperander
-                ' The path depends only on the name and the optional date, not on the file number.
-                ' Each FileOpen in Output mode replaces the file with the same name.
-                FileOpen(1, exePath + "\egnarader\MGM" + xradrad + ".txt", OpenMode.Output)
+                ' The path depends on the name and the optional date, and with several files also
+                ' on the file number, so each FileOpen in Output mode writes its own file.
+                FileOpen(1, exePath + "\egnarader\MGM" + xradrad + CStr(IIf(antalloperander > 1, "_Filnr_" + CStr(i), "")) + ".txt", OpenMode.Output)
                 PrintLine(1, sftiporderproduktid)
 
                 If antalloperander = 1 And utfoll = True Then
