@@ -320,8 +320,7 @@ slut:
 
     ''' <summary>
     ''' Shows the grid's file name, without its extension, whenever a cell is entered. It reads
-    ''' column 2 of the row above the current one, clamped to row 0. For example, entering row 3
-    ''' reads row 2, and entering row 0 or row 1 both read row 0.
+    ''' column 2 of the current row. For example, entering row 3 reads row 3.
     ''' </summary>
     Private Sub DataGridView1_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellEnter
         ' Every failure below is skipped rather than reported. If CurrentRow is Nothing, r stays
@@ -331,9 +330,8 @@ slut:
         Dim t As Integer
         Dim s As String
         r = DataGridView1.CurrentRow.Index
-        t = r - 1
-        ' The clamp keeps the index at 0 or more. Without it, entering row 0 would ask Item for
-        ' row -1.
+        t = r
+        ' The clamp keeps the index at 0 or more, so Item is never asked for a negative row.
         If t < 0 Then t = 0
         ' If the cell is empty, ToString fails and s keeps its initial value of Nothing.
         s = DataGridView1.Item(2, t).Value.ToString
