@@ -685,6 +685,17 @@ Public Class Form49
     ''' then refreshes the colours and clears the done flag and the Form2.Button6 colour.
     ''' </summary>
     Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
+        Dim ok As Byte
+
+        For i As Byte = 1 To spelobjekt
+            If utgangssystem(aktivtutgangssystem, i, 1) = True Or utgangssystem(aktivtutgangssystem, i, 2) = True Or utgangssystem(aktivtutgangssystem, i, 3) = True Then
+                ok = 1
+            End If
+        Next
+        If ok = 0 Then
+            MsgBox("Det finns ingen utgångsram", MsgBoxStyle.Exclamation, "Avsaknad av utgångsram")
+            Exit Sub
+        End If
         If antaluppkomster_utgangssystem(aktivtutgangssystem, 14) = False Then
             antaluppkomster_utgangssystem(aktivtutgangssystem, 14) = True
             Button15.BackColor = Color.Gold
@@ -700,6 +711,8 @@ Public Class Form49
         check_knappar_farg()
         utgangsramsreduceringklar = False
         Form2.Button6.BackColor = Color.White
+
+        Form2.Stopparedutgang()
     End Sub
 
     ''' <summary>
