@@ -1467,6 +1467,7 @@ Public Class Form51
         Dim radstring As String
 
         radstring = ListBox1.SelectedIndex
+        If ListBox1.SelectedIndex < 0 Then Exit Sub
 
         ' The prompt quotes the text of the selected item.
         If MsgBox("Vill du radera " & ListBox1.Items.Item(ListBox1.SelectedIndex) & " ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, Title:="Radera markerad") = MsgBoxResult.Yes Then
@@ -1638,8 +1639,8 @@ L0:
         ' File number 1 is closed first so that FileOpen with the same number does not clash with
         ' a file still open from an earlier run.
         FileClose(1)
-        ' Errors resume at the next statement, so a failed write still reaches the closing
-        ' FileClose(1).
+        ' Errors before the file is opened resume at the next statement; open and write errors
+        ' close file number 1 and show a message.
         On Error GoTo felaktigfil
         Dim VariabelT2 As Byte
 
@@ -1655,6 +1656,7 @@ L0:
         If SaveFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
 
             ' OpenMode.Output replaces any existing file of that name.
+            On Error GoTo skrivfel
             FileOpen(1, SaveFileDialog1.FileName, OpenMode.Output)
             PrintLine(1, ListBox1.Items.Count)
             ' VariabelT2 is a Byte, which is large enough for the at most 50 entries the add paths
@@ -1670,6 +1672,10 @@ felaktigfil:
         Resume Next
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then OpenFileDialog1.Dispose()
         FileClose(1)
+        Exit Sub
+skrivfel:
+        FileClose(1)
+        MsgBox("Filen kunde inte sparas", MsgBoxStyle.Exclamation, Title:="Fel")
     End Sub
 
     ''' <summary>
@@ -1692,18 +1698,19 @@ felaktigfil:
 
         If OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
 
+            On Error GoTo lasfel
             FileOpen(1, OpenFileDialog1.FileName, OpenMode.Input)
 
-            ' antal is a Byte; a count line that does not convert leaves antal at 0 under the
-            ' error handler, so no lines are read.
+            ' antal is a Byte; a count line that does not convert, or a missing line, ends the
+            ' load with a message.
             antal = LineInput(1)
             ' Set to the file's count before duplicates are dropped; check_filtertyp at the end
             ' replaces it with the list's real Count.
             antal_filtertyp_utgangsram(aktivtutgangssystem) = antal
             For VariabelT2 = 1 To antal
-                ' Checked before each read: once the list holds more than 50 entries, the load
-                ' stops with a message and closes the file.
-                If ListBox1.Items.Count > 50 Then
+                ' Checked before each read: once the list holds 50 entries, the load stops with
+                ' a message and closes the file.
+                If ListBox1.Items.Count > 49 Then
                     MsgBox("Progammet kan hantera max 50 olika filtertyper för grundramen", MsgBoxStyle.Exclamation, Title:="Maxvärde nådd")
                     FileClose(1)
                     Exit Sub
@@ -1717,11 +1724,10 @@ felaktigfil:
                     If filtertyp_utgangsram(aktivtutgangssystem, VariabelT3) = sekvenstyp Then minnesfinns = 1
                 Next
                 If minnesfinns = 0 Then
-                    ' The slot number is the line's position in the file, not the list's Count;
-                    ' check_filtertyp at the end renumbers the slots from the list, which closes
-                    ' any gaps left by skipped duplicates.
-                    filtertyp_utgangsram(aktivtutgangssystem, VariabelT2) = sekvenstyp
-                    ListBox1.Items.Add(UCase(filtertyp_utgangsram(aktivtutgangssystem, VariabelT2)))
+                    ' The slot number is the next one after the list's Count, so stored entries
+                    ' are kept; check_filtertyp at the end renumbers the slots from the list.
+                    filtertyp_utgangsram(aktivtutgangssystem, ListBox1.Items.Count + 1) = sekvenstyp
+                    ListBox1.Items.Add(UCase(sekvenstyp))
                 End If
             Next
             Form2.Stopparedutgang()
@@ -1733,6 +1739,12 @@ felaktigfil:
         Resume Next
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then OpenFileDialog1.Dispose()
         FileClose(1)
+        Exit Sub
+lasfel:
+        FileClose(1)
+        Form2.Stopparedutgang()
+        check_filtertyp()
+        MsgBox("Filen kunde inte läsas", MsgBoxStyle.Exclamation, Title:="Fel")
     End Sub
 
     Private Sub RadioButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton5.Click
