@@ -1539,7 +1539,7 @@ Public Class Form55
 
     ''' <summary>
     ''' Full reset for the active system. It clears sign flags from row totalt_antal_grundramsfilter
-    ''' through 13 and difference flags 1 to 29, whitens all 71 grid buttons and sets the mode to 0.
+    ''' through 13 and difference flags 0 to 29, whitens all 71 grid buttons and sets the mode to 0.
     ''' It then refreshes through check_knappar_farg and calls Stopparedutgang last.
     ''' </summary>
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
@@ -1552,9 +1552,8 @@ Public Class Form55
             diff_grundram_utgangsram(aktivtutgangssystem, k, 3) = False
 
         Next
-        ' Index 0, toggled by Button16, is outside this range and keeps its value. If it is set,
-        ' check_filter_ok still finds it and keeps the mode controls enabled.
-        For k = 1 To 29
+        ' Index 0, toggled by Button16, is inside this range and is cleared with the others.
+        For k = 0 To 29
             diff_diff(aktivtutgangssystem, k) = False
         Next
         ' Every grid button is whitened, whatever rows the loops above covered.
@@ -1639,15 +1638,15 @@ Public Class Form55
     End Sub
 
     ''' <summary>
-    ''' Clears only the difference selection: diff_diff indices 1 to 29 and the Panel1 colors. Sign
+    ''' Clears only the difference selection: diff_diff indices 0 to 29 and the Panel1 colors. Sign
     ''' flags in diff_grundram_utgangsram and the Panel2 button colors are left untouched.
     ''' </summary>
     Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click
         ' Called first here, before any state changes, unlike the other handlers on this form.
         Form2.Stopparedutgang()
         Dim k As Integer
-        ' Same 1 to 29 range as PictureBox1_Click, so index 0 again keeps its value.
-        For k = 1 To 29
+        ' Same 0 to 29 range as PictureBox1_Click, so index 0 is cleared as well.
+        For k = 0 To 29
             diff_diff(aktivtutgangssystem, k) = False
         Next
         Button1.BackColor = Color.White
@@ -1684,8 +1683,8 @@ Public Class Form55
         DomainUpDown1.BackColor = Color.Tomato
         utgangsfilter(aktivtutgangssystem, 16) = 0
 
-        ' With indices 1 to 29 cleared, check_filter_ok disables the mode controls and resets the
-        ' text, unless index 0 is still set.
+        ' With indices 0 to 29 cleared, check_filter_ok disables the mode controls and resets the
+        ' text.
         check_knappar_farg()
     End Sub
 End Class
