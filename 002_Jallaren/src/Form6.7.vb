@@ -180,7 +180,7 @@ Partial Public Class Form6
                     ' Me is this form, so when its own flag is set it hides itself along with the
                     ' others.
                     If aktivtformular(6) Then Me.Hide() : aktivtformular(6) = False
-                    If aktivtformular(7) Then Form5.Hide() : aktivtformular(7) = False
+                    If aktivtformular(7) Then Form7.Hide() : aktivtformular(7) = False
                     If aktivtformular(8) Then Form8.Hide() : aktivtformular(8) = False
 
                     If aktivtformular(9) Then Form9.Hide() : aktivtformular(9) = False
