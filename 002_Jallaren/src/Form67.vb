@@ -78,7 +78,7 @@ Public Class Form67
             ' aktivtutgangssystem + 1. Example: aktivtutgangssystem = 4 leaves column index 5 of
             ' the next row unselected. The step is skipped on the last match, where there is no
             ' next row.
-            For raknare99 = 1 To 200
+            For raknare99 = 1 To 252
                 If aktivtspelobjekt < spelobjekt Then
                     Form7.DataGridView1.Rows(aktivtspelobjekt - 1).Cells(raknare99 - 1).Selected = False
                     If aktivtutgangssystem <> raknare99 - 2 Then
@@ -1184,9 +1184,9 @@ Public Class Form67
         For raknare = 0 To 2
             antal_serie_1x2_femlingar_utgangssystem(aktivtutgangssystem, raknare) = False
             antal_serie_1x2_sexlingar_utgangssystem(aktivtutgangssystem, raknare) = False
-            antal_serie_1x2_uradfyrlingar_utgangssystem(aktivtutgangssystem, raknare) = True
-            antal_serie_1x2_uradfemlingar_utgangssystem(aktivtutgangssystem, raknare) = True
-            antal_serie_1x2_uradsexlingar_utgangssystem(aktivtutgangssystem, raknare) = True
+            antal_serie_1x2_uradfyrlingar_utgangssystem(aktivtutgangssystem, raknare) = False
+            antal_serie_1x2_uradfemlingar_utgangssystem(aktivtutgangssystem, raknare) = False
+            antal_serie_1x2_uradsexlingar_utgangssystem(aktivtutgangssystem, raknare) = False
         Next
         For raknare = 0 To 1
             antal_serie_1x2_sjulingar_utgangssystem(aktivtutgangssystem, raknare) = False
