@@ -43,7 +43,7 @@ Partial Public Class Form69
         If rader_mall_golay > 0 And rader_mall_fil > 0 Then
             ' Each Exit Sub here leaves the array at the all-"1" state from the reset above. It
             ' also skips the header and colour pass at the end of the method.
-            If rader_mall_golay > 32000 Then Exit Sub
+            If CLng(rader_mall_golay) * rader_mall_fil > 32000 Then Exit Sub
             If filgarderingar > spelobjekt Then Exit Sub
             If mallgarderingar + filgarderingar > spelobjekt Then Exit Sub
 
@@ -150,8 +150,8 @@ Partial Public Class Form69
         ' columns 1 to 40.
         For matchnummer = ((HScrollBar1.Value * 40) - 39) To (HScrollBar1.Value * 40)
 
-            ' Rows past the total count are skipped, and matchnummerkol advances only for shown
-            ' rows, so columns fill from 1 without gaps.
+            ' Shown rows fill columns from 1 without gaps; columns past the total count are
+            ' emptied so nothing from an earlier page remains.
             If rader_mall_matte >= matchnummer Then
 
 
@@ -213,6 +213,12 @@ Partial Public Class Form69
                 Next
 
 
+            Else
+                matchnummerkol = matchnummerkol + 1
+                DataGridView1.Columns(matchnummerkol).HeaderText = ""
+                For dataradnummer = 0 To 12
+                    DataGridView1.Rows(dataradnummer).Cells(matchnummerkol).Value = ""
+                Next
             End If
 
         Next
