@@ -54,7 +54,11 @@ Partial Public Class Form69
 
         ' The count goes to the label as text, and the label also stores it, since later steps
         ' read it back with Val.
-        Label172.Text = n / (k * n_k)
+        If NumericUpDown10.Value > NumericUpDown9.Value Then
+            Label172.Text = "0"
+        Else
+            Label172.Text = n / (k * n_k)
+        End If
 
         ' The label has already been updated before this point, so a zero row count still shows a
         ' result while the grid is left untouched.
