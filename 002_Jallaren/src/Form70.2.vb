@@ -19,6 +19,7 @@ Partial Public Class Form70
             ' Checked is set explicitly so the box agrees with the array, whatever the click
             ' itself did to the box.
             CheckBox11.Checked = False
+            Form2.Stopparedutgang()
             Exit Sub
         Else
             ' LightGreen marks an active filter in both groups. The colour and Checked are set in
@@ -40,6 +41,7 @@ Partial Public Class Form70
             CheckBox12.BackColor = Color.Lavender
             flytande_gruppfilter(1, 8) = False
             CheckBox12.Checked = False
+            Form2.Stopparedutgang()
             Exit Sub
         Else
             CheckBox12.BackColor = Color.LightGreen
@@ -57,6 +59,7 @@ Partial Public Class Form70
             CheckBox13.BackColor = Color.Lavender
             flytande_gruppfilter(1, 9) = False
             CheckBox13.Checked = False
+            Form2.Stopparedutgang()
             Exit Sub
         Else
             CheckBox13.BackColor = Color.LightGreen
@@ -74,6 +77,7 @@ Partial Public Class Form70
             CheckBox14.BackColor = Color.Lavender
             flytande_gruppfilter(1, 10) = False
             CheckBox14.Checked = False
+            Form2.Stopparedutgang()
             Exit Sub
         Else
             CheckBox14.BackColor = Color.LightGreen
