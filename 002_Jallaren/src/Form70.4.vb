@@ -22,6 +22,7 @@ Partial Public Class Form70
             flytande_gruppfilter(4, 10) = True
             CheckBox115.Checked = True
         End If
+        Form2.Stopparedutgang()
     End Sub
 
     ''' <summary>
