@@ -384,6 +384,7 @@ Partial Public Class Form70
             CheckBox8.BackColor = Color.Lavender
             flytande_gruppfilter(1, 4) = False
             CheckBox8.Checked = False
+            Jallaren.Form2.Stopparedutgang()
             Exit Sub
         Else
             ' If the flag was False, including before anything has been stored in it, this branch
@@ -402,6 +403,7 @@ Partial Public Class Form70
             CheckBox9.BackColor = Color.Lavender
             flytande_gruppfilter(1, 5) = False
             CheckBox9.Checked = False
+            Jallaren.Form2.Stopparedutgang()
             Exit Sub
         Else
             CheckBox9.BackColor = Color.LightGreen
@@ -419,6 +421,7 @@ Partial Public Class Form70
             CheckBox10.BackColor = Color.Lavender
             flytande_gruppfilter(1, 6) = False
             CheckBox10.Checked = False
+            Jallaren.Form2.Stopparedutgang()
             Exit Sub
         Else
             CheckBox10.BackColor = Color.LightGreen
