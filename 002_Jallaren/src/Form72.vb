@@ -500,7 +500,8 @@ Public Class Form72
 
             ' Copies the entries 1 to 30 of tabell_text_konvertering into Form57.ComboBox1,
             ' skipping any entry whose first character is empty, meaning an empty string. The list
-            ' is not cleared first, so each click on row 64 appends the same entries again.
+            ' is cleared first, so each click on row 64 leaves one copy of the entries.
+            Form57.ComboBox1.Items.Clear()
             For i = 1 To 30
                 If Mid(tabell_text_konvertering(i), 1, 1) = "" Then
                 Else
