@@ -127,12 +127,12 @@ Public Class Form95
         Next
 
         ' pi_vektor(1) is the mean payout of the kept entries, pi_vektor(3) divides it by the
-        ' range width (high minus low), and pi_vektor(4) scales the result by the fraction of the
+        ' range width (high minus low, at least 1), and pi_vektor(4) scales the result by the fraction of the
         ' 84 entries kept. Example: 3 kept entries whose payouts sum to 300000, over the range 1
         ' to 100001, give 100000 / 100000 = 1, and then 1 × 3/84 ≈ 0.0357. With no kept entry the
         ' Single division is 0/0, which gives NaN, and NaN fails the > 1 test below.
         pi_vektor(1) = summamax / antal_intervall
-        pi_vektor(2) = NumericUpDown3.Value - NumericUpDown4.Value
+        pi_vektor(2) = Math.Max(1D, NumericUpDown3.Value - NumericUpDown4.Value)
         pi_vektor(3) = pi_vektor(1) / pi_vektor(2)
         pi_vektor(4) = pi_vektor(3) * (antal_intervall / 84)
         Label3.Text = pi_vektor(4)
@@ -271,8 +271,8 @@ Public Class Form95
         If utdelningwinmin < 1 Then Label25.Text = 0
         If Val(Label25.Text) >= 10000000 Then Label25.Text = "Ensam"
         If Val(Label26.Text) >= 10000000 Then Label26.Text = "Ensam"
-        If NumericUpDown4.Value < rad_sannolikheteuropatipset(1) Then Label25.Text = rad_sannolikhetstryktipset(1)
-        If NumericUpDown3.Value < rad_sannolikheteuropatipset(1) Then Label26.Text = rad_sannolikhetstryktipset(1)
+        If NumericUpDown4.Value < rad_sannolikheteuropatipset(1) Then Label25.Text = rad_sannolikheteuropatipset(1)
+        If NumericUpDown3.Value < rad_sannolikheteuropatipset(1) Then Label26.Text = rad_sannolikheteuropatipset(1)
 
         ' Example: 23 of 253 kept entries give 0.090909, so the label reads 9.09 %.
         Label21.Text = Int((antal_intervall / 253) * 10000) / 100 & " %"
@@ -764,8 +764,8 @@ Public Class Form95
         Label26.Text = utdelningwinmax
         If Val(Label25.Text) >= 10000000 Then Label25.Text = "Ensam"
         If Val(Label26.Text) >= 10000000 Then Label26.Text = "Ensam"
-        If NumericUpDown4.Value < rad_sannolikheteuropatipset(1) Then Label25.Text = rad_sannolikhetstryktipset(1)
-        If NumericUpDown3.Value < rad_sannolikheteuropatipset(1) Then Label26.Text = rad_sannolikhetstryktipset(1)
+        If NumericUpDown4.Value < rad_sannolikheteuropatipset(1) Then Label25.Text = rad_sannolikheteuropatipset(1)
+        If NumericUpDown3.Value < rad_sannolikheteuropatipset(1) Then Label26.Text = rad_sannolikheteuropatipset(1)
 
         Label21.Text = Int((antal_intervall / 253) * 10000) / 100 & " %"
 
