@@ -173,7 +173,7 @@ Partial Class Form96
         Me.DataGridView5.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.DataGridView5.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.DisableResizing
         Me.DataGridView5.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn21, Me.DataGridViewTextBoxColumn22, Me.DataGridViewTextBoxColumn23, Me.DataGridViewTextBoxColumn24, Me.DataGridViewTextBoxColumn25})
-        Me.DataGridView5.Location = New System.Drawing.Point(1353, 60)
+        Me.DataGridView5.Location = New System.Drawing.Point(469, 420)
         Me.DataGridView5.Name = "DataGridView5"
         Me.DataGridView5.ScrollBars = System.Windows.Forms.ScrollBars.None
         Me.DataGridView5.Size = New System.Drawing.Size(353, 314)
@@ -227,7 +227,7 @@ Partial Class Form96
         Me.DataGridView6.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.DataGridView6.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.DisableResizing
         Me.DataGridView6.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn26, Me.DataGridViewTextBoxColumn27, Me.DataGridViewTextBoxColumn28, Me.DataGridViewTextBoxColumn29, Me.DataGridViewTextBoxColumn30})
-        Me.DataGridView6.Location = New System.Drawing.Point(915, 60)
+        Me.DataGridView6.Location = New System.Drawing.Point(21, 420)
         Me.DataGridView6.Name = "DataGridView6"
         Me.DataGridView6.ScrollBars = System.Windows.Forms.ScrollBars.None
         Me.DataGridView6.Size = New System.Drawing.Size(353, 314)
