@@ -66,17 +66,18 @@ Public Class JsonHandler
             response = request.GetResponse()
         Catch ex As WebException
             MsgBox(ex.ToString)
-        Finally
-            ' The Finally block always sends the request again, so the response read below comes
-            ' from this call.
-            response = request.GetResponse()
+            Return actualOrders
         End Try
 
         Dim respStream As New StreamReader(response.GetResponseStream())
-        jsonString = respStream.ReadToEnd()
-        ' Parse throws if the body is not a JSON object, for example a top-level array.
-        actualOrders = JObject.Parse(jsonString)
-        response.Close()
+        Try
+            jsonString = respStream.ReadToEnd()
+            ' Parse throws if the body is not a JSON object, for example a top-level array.
+            actualOrders = JObject.Parse(jsonString)
+        Finally
+            respStream.Close()
+            response.Close()
+        End Try
         Return actualOrders
     End Function
 
