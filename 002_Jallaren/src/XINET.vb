@@ -125,12 +125,12 @@ Module XINET
     Public Declare Function MailSend_x Lib "XINET.DLL" Alias "MailSend" (ByVal sTo As String, ByVal sCC As String, ByVal BCC As String, ByVal sSubject As String, ByVal sBody As String, ByVal sAttachment As String) As Boolean
 
     Public Declare Function OEGetActivePOP3Server_x Lib "XINET.DLL" Alias "OEGetActivePOP3Server" (ByVal sPOP3Server As String) As Boolean
-    Public Declare Function OEGetActivePOP3Port Lib "XINET.DLL" () As Long
+    Public Declare Function OEGetActivePOP3Port Lib "XINET.DLL" () As Integer
     Public Declare Function OEGetActiveSMTPDisplayName_x Lib "XINET.DLL" Alias "OEGetActiveSMTPDisplayName" (ByVal sSMTPDisplayName As String) As Boolean
     Public Declare Function OEGetActiveSMTPEmailAddress_x Lib "XINET.DLL" Alias "OEGetActiveSMTPEmailAddress" (ByVal sSMTPEmailAddress As String) As Boolean
     Public Declare Function OEGetActiveSMTPReplyAddress_x Lib "XINET.DLL" Alias "OEGetActiveSMTPReplyAddress" (ByVal sSMTPReplyAddress As String) As Boolean
     Public Declare Function OEGetActiveSMTPServer_x Lib "XINET.DLL" Alias "OEGetActiveSMTPServer" (ByVal sSMTPServer As String) As Boolean
-    Public Declare Function OEGetActiveSMTPPort Lib "XINET.DLL" () As Long
+    Public Declare Function OEGetActiveSMTPPort Lib "XINET.DLL" () As Integer
 
     Public Declare Function OpenInternetConnection Lib "XINET.DLL" () As Boolean
 
@@ -232,7 +232,7 @@ Module XINET
     ''' the native side stays within that limit, at least 96 nulls remain at the end for the trim
     ''' step to find.
     ''' </summary>
-    Public Function FTPListDir(ByVal FtpHandle As Integer, ByVal Directory As String, ByVal FileSpec As String, ByVal Buffer As String) As Boolean
+    Public Function FTPListDir(ByVal FtpHandle As Integer, ByVal Directory As String, ByVal FileSpec As String, ByRef Buffer As String) As Boolean
         Dim Buf As String
         Buf = New String(Chr(0), 4096)
         If FTPListDir_x(FtpHandle, Directory, FileSpec, Buf, 4000) Then
