@@ -129,9 +129,9 @@ Partial Public Class Form17
         ' The same five figures go to row 139 of Form89's grid, so that grid needs the same row
         ' layout.
         Form89.DataGridView1.Rows(139).Cells(1).Value = stepp5
-        Form89.DataGridView1.Rows(139).Cells(2).Value = Int(10000 * stepp5 / antalet_kombinationer_grundram) / 100
+        Form89.DataGridView1.Rows(139).Cells(2).Value = If(antalet_kombinationer_grundram > 0, Int(10000 * stepp5 / antalet_kombinationer_grundram) / 100, 0)
         Form89.DataGridView1.Rows(139).Cells(3).Value = antalet_kombinationer_grundram - stepp5
-        Form89.DataGridView1.Rows(139).Cells(4).Value = Int(10000 * (antalet_kombinationer_grundram - stepp5) / antalet_kombinationer_grundram) / 100
+        Form89.DataGridView1.Rows(139).Cells(4).Value = If(antalet_kombinationer_grundram > 0, Int(10000 * (antalet_kombinationer_grundram - stepp5) / antalet_kombinationer_grundram) / 100, 0)
         Form89.DataGridView1.Rows(139).Cells(5).Value = Int(10000 * (stepp5 / antalet_kombinationer_grundram_fast)) / 100
 
 
@@ -214,9 +214,9 @@ Partial Public Class Form17
         End If
         ' Row 140 is written only here, and Form89's grid is not updated by this variant.
         DataGridView1.Rows(140).Cells(1).Value = stepp5
-        DataGridView1.Rows(140).Cells(2).Value = Int(10000 * stepp5 / antalet_kombinationer_grundram) / 100
+        DataGridView1.Rows(140).Cells(2).Value = If(antalet_kombinationer_grundram > 0, Int(10000 * stepp5 / antalet_kombinationer_grundram) / 100, 0)
         DataGridView1.Rows(140).Cells(3).Value = antalet_kombinationer_grundram - stepp5
-        DataGridView1.Rows(140).Cells(4).Value = Int(10000 * (antalet_kombinationer_grundram - stepp5) / antalet_kombinationer_grundram) / 100
+        DataGridView1.Rows(140).Cells(4).Value = If(antalet_kombinationer_grundram > 0, Int(10000 * (antalet_kombinationer_grundram - stepp5) / antalet_kombinationer_grundram) / 100, 0)
         DataGridView1.Rows(140).Cells(5).Value = Int(10000 * (stepp5 / antalet_kombinationer_grundram_fast)) / 100
 
 
@@ -491,15 +491,15 @@ Partial Public Class Form17
         ' before the count is reduced, so the percentages are taken against the number of rows
         ' that entered this filter.
         DataGridView1.Rows(138).Cells(1).Value = stepp5
-        DataGridView1.Rows(138).Cells(2).Value = Int(10000 * stepp5 / antalet_kombinationer_grundram) / 100
+        DataGridView1.Rows(138).Cells(2).Value = If(antalet_kombinationer_grundram > 0, Int(10000 * stepp5 / antalet_kombinationer_grundram) / 100, 0)
         DataGridView1.Rows(138).Cells(3).Value = antalet_kombinationer_grundram - stepp5
-        DataGridView1.Rows(138).Cells(4).Value = Int(10000 * (antalet_kombinationer_grundram - stepp5) / antalet_kombinationer_grundram) / 100
+        DataGridView1.Rows(138).Cells(4).Value = If(antalet_kombinationer_grundram > 0, Int(10000 * (antalet_kombinationer_grundram - stepp5) / antalet_kombinationer_grundram) / 100, 0)
         DataGridView1.Rows(138).Cells(5).Value = Int(10000 * (stepp5 / antalet_kombinationer_grundram_fast)) / 100
 
         Form89.DataGridView1.Rows(138).Cells(1).Value = stepp5
-        Form89.DataGridView1.Rows(138).Cells(2).Value = Int(10000 * stepp5 / antalet_kombinationer_grundram) / 100
+        Form89.DataGridView1.Rows(138).Cells(2).Value = If(antalet_kombinationer_grundram > 0, Int(10000 * stepp5 / antalet_kombinationer_grundram) / 100, 0)
         Form89.DataGridView1.Rows(138).Cells(3).Value = antalet_kombinationer_grundram - stepp5
-        Form89.DataGridView1.Rows(138).Cells(4).Value = Int(10000 * (antalet_kombinationer_grundram - stepp5) / antalet_kombinationer_grundram) / 100
+        Form89.DataGridView1.Rows(138).Cells(4).Value = If(antalet_kombinationer_grundram > 0, Int(10000 * (antalet_kombinationer_grundram - stepp5) / antalet_kombinationer_grundram) / 100, 0)
         Form89.DataGridView1.Rows(138).Cells(5).Value = Int(10000 * (stepp5 / antalet_kombinationer_grundram_fast)) / 100
 
         ' The reduced count is what the next filter loops over; rows beyond it are ignored, not
