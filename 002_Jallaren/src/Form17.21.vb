@@ -24,9 +24,9 @@ Partial Public Class Form17
         DataGridView1.Rows(0).Cells(1).Value = antalkombinationer_temp_ettor
         ' The share kept is truncated to two decimals, not rounded. For example, 1594 kept of 6561
         ' gives 10000*1594/6561 = 2429.5…, Int gives 2429, and dividing by 100 gives 24.29.
-        DataGridView1.Rows(0).Cells(2).Value = Int(10000 * antalkombinationer_temp_ettor / antalet_kombinationer_grundram) / 100
+        DataGridView1.Rows(0).Cells(2).Value = If(antalet_kombinationer_grundram = 0, 0, Int(10000 * antalkombinationer_temp_ettor / antalet_kombinationer_grundram) / 100)
         DataGridView1.Rows(0).Cells(3).Value = antalet_kombinationer_grundram - antalkombinationer_temp_ettor
-        DataGridView1.Rows(0).Cells(4).Value = Int(10000 * (antalet_kombinationer_grundram - antalkombinationer_temp_ettor) / antalet_kombinationer_grundram) / 100
+        DataGridView1.Rows(0).Cells(4).Value = If(antalet_kombinationer_grundram = 0, 0, Int(10000 * (antalet_kombinationer_grundram - antalkombinationer_temp_ettor) / antalet_kombinationer_grundram) / 100)
         ' Unlike cell 2, this divides by antalet_kombinationer_grundram_fast, so it shows what is
         ' left as a share of the full set rather than of the rows this filter received.
         DataGridView1.Rows(0).Cells(5).Value = Int(10000 * (antalkombinationer_temp_ettor / antalet_kombinationer_grundram_fast)) / 100
@@ -35,9 +35,9 @@ Partial Public Class Form17
         ' position as this form's grid.
         Form89.DataGridView1.Rows(0).Cells(0).Value = "Antal ettor"
         Form89.DataGridView1.Rows(0).Cells(1).Value = antalkombinationer_temp_ettor
-        Form89.DataGridView1.Rows(0).Cells(2).Value = Int(10000 * antalkombinationer_temp_ettor / antalet_kombinationer_grundram) / 100
+        Form89.DataGridView1.Rows(0).Cells(2).Value = If(antalet_kombinationer_grundram = 0, 0, Int(10000 * antalkombinationer_temp_ettor / antalet_kombinationer_grundram) / 100)
         Form89.DataGridView1.Rows(0).Cells(3).Value = antalet_kombinationer_grundram - antalkombinationer_temp_ettor
-        Form89.DataGridView1.Rows(0).Cells(4).Value = Int(10000 * (antalet_kombinationer_grundram - antalkombinationer_temp_ettor) / antalet_kombinationer_grundram) / 100
+        Form89.DataGridView1.Rows(0).Cells(4).Value = If(antalet_kombinationer_grundram = 0, 0, Int(10000 * (antalet_kombinationer_grundram - antalkombinationer_temp_ettor) / antalet_kombinationer_grundram) / 100)
         Form89.DataGridView1.Rows(0).Cells(5).Value = Int(10000 * (antalkombinationer_temp_ettor / antalet_kombinationer_grundram_fast)) / 100
 
         ' Shrinking the shared total is what chains the filters: the next filter scans only the
@@ -97,16 +97,16 @@ Partial Public Class Form17
             End If
         Next j
         DataGridView1.Rows(2).Cells(1).Value = antalkombinationer_temp_tvaor
-        DataGridView1.Rows(2).Cells(2).Value = Int(10000 * antalkombinationer_temp_tvaor / antalet_kombinationer_grundram) / 100
+        DataGridView1.Rows(2).Cells(2).Value = If(antalet_kombinationer_grundram = 0, 0, Int(10000 * antalkombinationer_temp_tvaor / antalet_kombinationer_grundram) / 100)
         DataGridView1.Rows(2).Cells(3).Value = antalet_kombinationer_grundram - antalkombinationer_temp_tvaor
-        DataGridView1.Rows(2).Cells(4).Value = Int(10000 * (antalet_kombinationer_grundram - antalkombinationer_temp_tvaor) / antalet_kombinationer_grundram) / 100
+        DataGridView1.Rows(2).Cells(4).Value = If(antalet_kombinationer_grundram = 0, 0, Int(10000 * (antalet_kombinationer_grundram - antalkombinationer_temp_tvaor) / antalet_kombinationer_grundram) / 100)
         DataGridView1.Rows(2).Cells(5).Value = Int(10000 * (antalkombinationer_temp_tvaor / antalet_kombinationer_grundram_fast)) / 100
 
         Form89.DataGridView1.Rows(2).Cells(0).Value = "Antal tvåor"
         Form89.DataGridView1.Rows(2).Cells(1).Value = antalkombinationer_temp_tvaor
-        Form89.DataGridView1.Rows(2).Cells(2).Value = Int(10000 * antalkombinationer_temp_tvaor / antalet_kombinationer_grundram) / 100
+        Form89.DataGridView1.Rows(2).Cells(2).Value = If(antalet_kombinationer_grundram = 0, 0, Int(10000 * antalkombinationer_temp_tvaor / antalet_kombinationer_grundram) / 100)
         Form89.DataGridView1.Rows(2).Cells(3).Value = antalet_kombinationer_grundram - antalkombinationer_temp_tvaor
-        Form89.DataGridView1.Rows(2).Cells(4).Value = Int(10000 * (antalet_kombinationer_grundram - antalkombinationer_temp_tvaor) / antalet_kombinationer_grundram) / 100
+        Form89.DataGridView1.Rows(2).Cells(4).Value = If(antalet_kombinationer_grundram = 0, 0, Int(10000 * (antalet_kombinationer_grundram - antalkombinationer_temp_tvaor) / antalet_kombinationer_grundram) / 100)
         Form89.DataGridView1.Rows(2).Cells(5).Value = Int(10000 * (antalkombinationer_temp_tvaor / antalet_kombinationer_grundram_fast)) / 100
 
         ' After all three filters have run, the total holds the rows that passed every count rule.
