@@ -172,4 +172,24 @@ Public Class EngineTests
         Assert.Equal("2", CStr(F17().DataGridView1.Rows(107).Cells(1).Value))
     End Sub
 
+    <Fact>
+    Public Sub ABaseFilterPassLeavesTheRowsHandedToTheExportAlone()
+        ' The rows of the last reduction, as Spelfilstart hands them to Form30's export.
+        Module1.filtreradenkelrad_usystem(1) = "111"
+        Module1.filtreradenkelrad_usystem(2) = "222"
+        Module1.antalet_kombinationer_utgangsram = 2
+        F17().Spelfilstart()
+        ' A new base-frame pass: the table-5 inverse-type filter with no patterns keeps all rows.
+        Jallaren.My.MyProject.Forms.Form3.Laddaform17()
+        Module1.spelobjekt = 3
+        Module1.antal_etabell_inverstyp_grundram(5) = 0
+        Module1.antal_etabell_inverstyper_grundram(0, 5) = True
+        Basrader("121", "212", "333")
+
+        F17().Filtrera_etecken_poang_inverstyp_e()
+
+        Assert.Equal(3.0F, Module1.antalet_kombinationer_grundram)
+        Assert.Equal({"111", "222"}, {Module1.reduceradenkelrad(1), Module1.reduceradenkelrad(2)})
+    End Sub
+
 End Class
