@@ -25,9 +25,9 @@ Partial Public Class Form17
 		
 		For rad = 1 To antal_tvingat(114)
 			antal_stigande_minst_1 = 0
-			' When finns_rad is false, the whole method returns, so the later filters of group 114
-			' are neither applied nor shown in the grid.
-			If Not finns_rad(aktivt_tvingatfilter(114, CInt(rad))) Then Exit Sub
+			' When finns_rad is false, only this filter is skipped: it is neither applied nor shown
+			' in the grid, and the later filters of group 114 still run.
+			If Not finns_rad(aktivt_tvingatfilter(114, CInt(rad))) Then Continue For
 			For ii = 1 To antalet_kombinationer_utgangsram
 				' The step counter is reset for each row so that a run never carries over from the
 				' previous row.
@@ -139,8 +139,8 @@ Partial Public Class Form17
 		Dim hjalpram(13) As Byte
 		
 		For rad = 1 To antal_tvingat(113)
-			' Here too a false finns_rad ends the whole method, not just this filter.
-			If Not finns_rad(aktivt_tvingatfilter(113, CInt(rad))) Then Exit Sub
+			' Here too a false finns_rad skips just this filter.
+			If Not finns_rad(aktivt_tvingatfilter(113, CInt(rad))) Then Continue For
 			antal_stigande_minst_1 = 0
 			For ii = 1 To antalet_kombinationer_utgangsram
 				antallika = 0
@@ -230,7 +230,7 @@ Partial Public Class Form17
 		Dim hjalpram(13) As Byte
 		
 		For rad = 1 To antal_tvingat(112)
-			If Not finns_rad(aktivt_tvingatfilter(112, CInt(rad))) Then Exit Sub
+			If Not finns_rad(aktivt_tvingatfilter(112, CInt(rad))) Then Continue For
 			antal_stigande_minst_1 = 0
 			For ii = 1 To antalet_kombinationer_utgangsram
 				antallika = 0
