@@ -192,4 +192,176 @@ Public Class EngineTests
         Assert.Equal({"111", "222"}, {Module1.reduceradenkelrad(1), Module1.reduceradenkelrad(2)})
     End Sub
 
+    ' Single output-stage filter routines on the rows left by earlier filters (signs coded
+    ' 1/2/3), each with one output system of its own as the filter.
+    Private Shared Sub Utgangsrader(ParamArray rader() As String)
+        Jallaren.My.MyProject.Forms.Form3.Laddaform17()
+        Module1.antalfilter = 0
+        Module1.testade_utgangsrader = 0
+        Module1.totalt_antal_utgangsfilter = 1
+        Module1.spelobjekt = CByte(rader(0).Length)
+        For i = 1 To rader.Length
+            Module1.filtreradenkelrad_usystem(i) = rader(i - 1)
+        Next
+        Module1.antalet_kombinationer_utgangsram = rader.Length
+        Module1.antalet_kombinationer_grundram_fast = rader.Length
+    End Sub
+
+    Private Shared Function Kvar() As String()
+        Return Enumerable.Range(1, CInt(Module1.antalet_kombinationer_utgangsram)).Select(Function(i) Module1.filtreradenkelrad_usystem(i)).ToArray()
+    End Function
+
+    ' System f ranks sign 1 on matches 1 to 9 as 1, 2, 3, ... and wants exactly one run of
+    ' seven rises.
+    Private Shared Sub Sjustegsfilter(f As Integer)
+        Array.Clear(Module1.utgangssystem, 0, Module1.utgangssystem.Length)
+        For k = 1 To 9
+            Module1.utgangssystem(f, k, 1) = True
+            Module1.stigande_utgangsram(f, 1, k) = CStr(k)
+        Next
+        Module1.finns_rad(f) = True
+        Module1.stigande(f, 7) = True
+        For n = 0 To 14
+            Module1.e_tecken_stigandeval(f, 7, n) = (n = 1)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub SevenStepFilterAfterARejectedFilterStillFilters()
+        ' 111111112: seven rises, closed by the unranked X; 111111111 rises eight times.
+        Utgangsrader("111111112", "111111111")
+        Sjustegsfilter(202)
+        Module1.finns_rad(201) = False
+        Module1.antal_tvingat(115) = 2
+        Module1.aktivt_tvingatfilter(115, 1) = 201
+        Module1.aktivt_tvingatfilter(115, 2) = 202
+
+        F17().Kontrollera_antal_stigande_sjulingar()
+
+        Assert.Equal({"111111112"}, Kvar())
+        Assert.Equal("202", CStr(F17().DataGridView2.Rows(0).Cells(1).Value))
+    End Sub
+
+    <Fact>
+    Public Sub SevenStepRunEndingAtTheLastMatchIsCounted()
+        ' 11111111 rises seven times up to the last match; 11111112 only six.
+        Utgangsrader("11111111", "11111112")
+        Sjustegsfilter(202)
+        Module1.antal_tvingat(115) = 1
+        Module1.aktivt_tvingatfilter(115, 1) = 202
+
+        F17().Kontrollera_antal_stigande_sjulingar()
+
+        Assert.Equal({"11111111"}, Kvar())
+    End Sub
+
+    <Fact>
+    Public Sub IsolatedRiseFilterCountsMatchOneAndIgnoresUnrankedMatches()
+        ' Sign 1 ranked 2, 1, 2 on matches 1-3, X ranked 3 on match 2; keep one isolated rise.
+        Utgangsrader("111", "113", "121")
+        Array.Clear(Module1.utgangssystem, 0, Module1.utgangssystem.Length)
+        For k = 1 To 3
+            Module1.utgangssystem(203, k, 1) = True
+        Next
+        Module1.stigande_utgangsram(203, 1, 1) = "2"
+        Module1.stigande_utgangsram(203, 1, 2) = "1"
+        Module1.stigande_utgangsram(203, 1, 3) = "2"
+        Module1.utgangssystem(203, 2, 2) = True
+        Module1.stigande_utgangsram(203, 2, 2) = "3"
+        For n = 0 To 14
+            Module1.e_tecken_stigandeval(203, 0, n) = (n = 1)
+        Next
+        Module1.antal_tvingat(108) = 1
+        Module1.aktivt_tvingatfilter(108, 1) = 203
+
+        F17().Kontrollera_antal_stigande_nollor()
+
+        ' 111 rises 1-2 on matches 2-3; 113 has no rank on match 3, so no rise; 121 rises on
+        ' matches 1-2 only.
+        Assert.Equal({"111", "121"}, Kvar())
+    End Sub
+
+    <Fact>
+    Public Sub ThirteenSeriesFilterFindsAFullRow()
+        Utgangsrader("1111111111111", "1111111111112")
+        Array.Clear(Module1.utgangssystem, 0, Module1.utgangssystem.Length)
+        For k = 1 To 13
+            Module1.utgangssystem(204, k, 1) = True
+        Next
+        Module1.antal_serie_1x2_uradtrettlingar_utgangssystem(204, 0) = False
+        Module1.antal_serie_1x2_uradtrettlingar_utgangssystem(204, 1) = True
+        Module1.antal_tvingat(107) = 1
+        Module1.aktivt_tvingatfilter(107, 1) = 204
+
+        F17().Kontrollera_trettlingar_serie_1x2_urad()
+
+        Assert.Equal({"1111111111111"}, Kvar())
+    End Sub
+
+    <Fact>
+    Public Sub RunsOf1X2FilterTestsTheRowsLeftByEarlierFilters()
+        ' The base rows are in another order than the rows earlier output filters left.
+        Utgangsrader("111", "123")
+        Module1.filtreradenkelrad(1) = "123"
+        Module1.filtreradenkelrad(2) = "111"
+        Array.Clear(Module1.utgangssystem, 0, Module1.utgangssystem.Length)
+        For k = 1 To 3
+            For s = 1 To 3
+                Module1.utgangssystem(205, k, s) = True
+            Next
+        Next
+        For n = 0 To 14
+            Module1.antalfoljderekt_utgangssystem(205, n) = (n = 3)
+        Next
+        Module1.antal_tvingat(30) = 1
+        Module1.aktivt_tvingatfilter(30, 1) = 205
+
+        F17().Kontrollera_antalutgangsfilter_foljderekt_aktiva()
+
+        Assert.Equal({"111"}, Kvar())
+    End Sub
+
+    <Fact>
+    Public Sub TypeInverseLayerTwoPadsLikeTheOtherLayers()
+        Jallaren.My.MyProject.Forms.Form3.Laddaform17()
+        Module1.spelobjekt = 3
+        For m = 1 To 3
+            For s = 1 To 3
+                Module1.antal_Etecken_inverstyp_tabell_grundram(m, s, 2) = CByte(s)
+            Next
+        Next
+        ' Five dashes: the rows read ----1-1-1--- and ----1-2-3---, four dashes at most.
+        Module1.antal_etabell_inverstyp_grundram(2) = 1
+        Module1.einversetyp_etabell_grundram(1, 2) = "-----"
+        For k = 0 To 50
+            Module1.antal_etabell_inverstyper_grundram(k, 2) = (k = 0)
+        Next
+        Basrader("111", "123")
+
+        F17().Filtrera_etecken_poang_inverstyp_b()
+
+        Assert.Equal(2.0F, Module1.antalet_kombinationer_grundram)
+        Assert.Equal("2", CStr(F17().DataGridView1.Rows(99).Cells(1).Value))
+    End Sub
+
+    <Fact>
+    Public Sub RunButtonGivesForm90TheBaseFrameGridRows()
+        Jallaren.My.MyProject.Forms.Form3.Laddaform17()
+        Array.Clear(Module1.filter, 0, Module1.filter.Length)
+        Array.Clear(Module1.grundram, 0, Module1.grundram.Length)
+        Array.Clear(Module1.utgangsfilter, 0, Module1.utgangsfilter.Length)
+        Array.Clear(Module1.utgangsfilter_grupp, 0, Module1.utgangsfilter_grupp.Length)
+        Module1.grundram(1, 1) = True : Module1.grundram(2, 2) = True : Module1.grundram(3, 3) = True
+        Module1.spelobjekt = 3
+        Dim f90 = Jallaren.My.MyProject.Forms.Form90
+        f90.DataGridView2.Rows.Clear()
+        F17().Show()
+
+        F17().Button79.PerformClick()
+
+        ' The single row 1X2: match 1 is all 1s.
+        Assert.Equal(3, f90.DataGridView2.RowCount)
+        Assert.Equal("1", CStr(f90.DataGridView2.Rows(0).Cells(6).Value))
+    End Sub
+
 End Class
