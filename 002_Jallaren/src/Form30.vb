@@ -236,7 +236,7 @@ Partial Public Class Form30
         ' name prefix differs, and the header line is again the coupon name.
         If aktivkupongnamn = "EUROPATIPSET" Then
             If CheckBox1.Checked = True Then
-                xradrad = TextBox2.Text + "_" + DateTimePicker1.Value.ToShortDateString
+                xradrad = TextBox2.Text + "_" + DateTimePicker1.Value.ToShortDateString.Replace("/", "-")
             Else
                 xradrad = TextBox2.Text
             End If
@@ -381,7 +381,7 @@ Partial Public Class Form30
         ' "E,sign,..." layout.
         If aktivkupongnamn = "TOPPTIPSET" Then
             If CheckBox1.Checked = True Then
-                xradrad = TextBox2.Text + "_" + DateTimePicker1.Value.ToShortDateString
+                xradrad = TextBox2.Text + "_" + DateTimePicker1.Value.ToShortDateString.Replace("/", "-")
             Else
                 xradrad = TextBox2.Text
             End If
@@ -450,7 +450,7 @@ Partial Public Class Form30
         ' file name prefix is Topptipsetstryk_.
         If aktivkupongnamn = "TOPPTIPSETSTRYK" Then
             If CheckBox1.Checked = True Then
-                xradrad = TextBox2.Text + "_" + DateTimePicker1.Value.ToShortDateString
+                xradrad = TextBox2.Text + "_" + DateTimePicker1.Value.ToShortDateString.Replace("/", "-")
             Else
                 xradrad = TextBox2.Text
             End If
@@ -514,7 +514,7 @@ Partial Public Class Form30
         ' TopptipsetEuropa_.
         If aktivkupongnamn = "TOPPTIPSETEUROPA" Then
             If CheckBox1.Checked = True Then
-                xradrad = TextBox2.Text + "_" + DateTimePicker1.Value.ToShortDateString
+                xradrad = TextBox2.Text + "_" + DateTimePicker1.Value.ToShortDateString.Replace("/", "-")
             Else
                 xradrad = TextBox2.Text
             End If
@@ -578,7 +578,7 @@ Partial Public Class Form30
         ' and "E,sign,..." rows split across files by the grid counts.
         If aktivkupongnamn = "POWERPLAY" Then
             If CheckBox1.Checked = True Then
-                xradrad = TextBox2.Text + "_" + DateTimePicker1.Value.ToShortDateString
+                xradrad = TextBox2.Text + "_" + DateTimePicker1.Value.ToShortDateString.Replace("/", "-")
             Else
                 xradrad = TextBox2.Text
             End If
@@ -1323,7 +1323,7 @@ Partial Public Class Form30
 
 
             If CheckBox1.Checked = True Then
-                xradrad = TextBox2.Text + "_" + DateTimePicker1.Value.ToShortDateString
+                xradrad = TextBox2.Text + "_" + DateTimePicker1.Value.ToShortDateString.Replace("/", "-")
             Else
                 xradrad = TextBox2.Text
             End If
@@ -1373,7 +1373,7 @@ Partial Public Class Form30
         End If
         If aktivkupongnamn = "EUROPATIPSET" Then
             If CheckBox1.Checked = True Then
-                xradrad = TextBox2.Text + "_" + DateTimePicker1.Value.ToShortDateString
+                xradrad = TextBox2.Text + "_" + DateTimePicker1.Value.ToShortDateString.Replace("/", "-")
             Else
                 xradrad = TextBox2.Text
             End If
@@ -1509,7 +1509,7 @@ Partial Public Class Form30
 
         If aktivkupongnamn = "TOPPTIPSET" Then
             If CheckBox1.Checked = True Then
-                xradrad = TextBox2.Text + "_" + DateTimePicker1.Value.ToShortDateString
+                xradrad = TextBox2.Text + "_" + DateTimePicker1.Value.ToShortDateString.Replace("/", "-")
             Else
                 xradrad = TextBox2.Text
             End If
@@ -1570,7 +1570,7 @@ Partial Public Class Form30
         End If
         If aktivkupongnamn = "TOPPTIPSETSTRYK" Then
             If CheckBox1.Checked = True Then
-                xradrad = TextBox2.Text + "_" + DateTimePicker1.Value.ToShortDateString
+                xradrad = TextBox2.Text + "_" + DateTimePicker1.Value.ToShortDateString.Replace("/", "-")
             Else
                 xradrad = TextBox2.Text
             End If
@@ -1634,7 +1634,7 @@ Partial Public Class Form30
         End If
         If aktivkupongnamn = "TOPPTIPSETEUROPA" Then
             If CheckBox1.Checked = True Then
-                xradrad = TextBox2.Text + "_" + DateTimePicker1.Value.ToShortDateString
+                xradrad = TextBox2.Text + "_" + DateTimePicker1.Value.ToShortDateString.Replace("/", "-")
             Else
                 xradrad = TextBox2.Text
             End If
@@ -1695,7 +1695,7 @@ Partial Public Class Form30
         End If
         If aktivkupongnamn = "POWERPLAY" Then
             If CheckBox1.Checked = True Then
-                xradrad = TextBox2.Text + "_" + DateTimePicker1.Value.ToShortDateString
+                xradrad = TextBox2.Text + "_" + DateTimePicker1.Value.ToShortDateString.Replace("/", "-")
             Else
                 xradrad = TextBox2.Text
             End If
@@ -1854,7 +1854,7 @@ Partial Public Class Form30
 
 
             If CheckBox1.Checked = True Then
-                xradrad = TextBox2.Text + "_" + DateTimePicker1.Value.ToShortDateString
+                xradrad = TextBox2.Text + "_" + DateTimePicker1.Value.ToShortDateString.Replace("/", "-")
             Else
                 xradrad = TextBox2.Text
             End If
