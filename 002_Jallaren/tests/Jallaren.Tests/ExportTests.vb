@@ -55,4 +55,71 @@ Public Class ExportTests
         End Try
     End Sub
 
+    ' Four reduced rows of three matches, exported by klick on a fetched coupon of that name into the
+    ' given number of files; gives each written file's name and lines.
+    Private Shared Function Exportera(kupong As String, filer As Integer, klick As Action(Of Form30)) As Dictionary(Of String, String())
+        Dim formular = Jallaren.My.MyProject.Forms
+        Dim f30 = formular.Form30
+        Dim sparad = Module1.exePath
+        Module1.exePath = Path.Combine(Path.GetTempPath(), "jallaren-export-" & Guid.NewGuid().ToString("N"))
+        Try
+            formular.Form5.Label5.Text = "Full version"
+            Module1.aktivkupongnamn = kupong
+            Module1.kupong_drawnr = 4521
+            Module1.spelobjekt = 3
+            Module1.antalreduceraderader = 4
+            Module1.reduceradenkelrad(1) = "123" : Module1.reduceradenkelrad(2) = "111"
+            Module1.reduceradenkelrad(3) = "222" : Module1.reduceradenkelrad(4) = "333"
+            formular.Form2.Show()
+            formular.Form2.Button9.PerformClick()
+            f30.TextBox2.Text = "Test"
+            f30.NumericUpDown1.Value = filer
+            klick(f30)
+            Return Directory.GetFiles(Path.Combine(Module1.exePath, "egnarader")).ToDictionary(Function(fil) Path.GetFileName(fil), Function(fil) File.ReadAllLines(fil))
+        Finally
+            f30.NumericUpDown1.Value = 1
+            formular.Form5.Label5.Text = "DEMO"
+            If Directory.Exists(Module1.exePath) Then Directory.Delete(Module1.exePath, True)
+            Module1.exePath = sparad
+        End Try
+    End Function
+
+    <Fact>
+    Public Sub MGM_export_over_two_files_keeps_both_blocks()
+        Dim datum = ""
+        Dim filer = Exportera("MGM Tipset", 2, Sub(f30)
+                                                   datum = f30.DateTimePicker1.Value.ToShortDateString()
+                                                   Klicka_och_besvara(Sub() f30.Button1.PerformClick(), "Yes")
+                                               End Sub)
+        Assert.Equal({"MGMTest_" & datum & "_Filnr_1.txt", "MGMTest_" & datum & "_Filnr_2.txt"}, filer.Keys.OrderBy(Function(n) n))
+        Assert.Equal({"4521", "E,1,X,2", "E,1,1,1"}, filer("MGMTest_" & datum & "_Filnr_1.txt"))
+        Assert.Equal({"4521", "E,X,X,X", "E,2,2,2"}, filer("MGMTest_" & datum & "_Filnr_2.txt"))
+    End Sub
+
+    ' A coupon name read back from a game file (Form42), with no split of its own.
+    <Fact>
+    Public Sub VEIKKAUS_export_writes_its_file()
+        Dim filer = Exportera("VEIKKAUS", 1, Sub(f30) Klicka_och_besvara(Sub() f30.Button2.PerformClick(), "Yes", "OK"))
+        Dim fil = Assert.Single(filer)
+        Assert.Equal("Test.txt", fil.Key)
+        Assert.Equal({"1,X,2", "1,1,1", "X,X,X", "2,2,2"}, fil.Value)
+    End Sub
+
+    ' A short date with slashes, as en-US writes it, stays one file name.
+    <Fact>
+    Public Sub Export_dated_under_a_slash_culture_writes_its_file()
+        Dim kultur = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+        Try
+            Dim datum = ""
+            Dim filer = Exportera("STRYKTIPSET", 1, Sub(f30)
+                                                        datum = f30.DateTimePicker1.Value.ToString("M-d-yyyy")
+                                                        Klicka_och_besvara(Sub() f30.Button2.PerformClick(), "Yes", "OK")
+                                                    End Sub)
+            Assert.Equal("Stryktipset_Test_" & datum & "_Filnr_ 1_Rader_4.txt", Assert.Single(filer).Key)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = kultur
+        End Try
+    End Sub
+
 End Class
