@@ -1833,8 +1833,8 @@ Public Class Form52
     End Sub
 
     ''' <summary>
-    ''' Removes the selected sequence after confirmation and rewrites the arrays. Any runtime error,
-    ''' such as reading Items(-1) when nothing is selected, goes to Err1, whose Resume Next carries
+    ''' Removes the selected sequence after confirmation and rewrites the arrays. With nothing
+    ''' selected it returns at once; any runtime error goes to Err1, whose Resume Next carries
     ''' on at the following statement.
     ''' </summary>
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
@@ -1842,6 +1842,7 @@ Public Class Form52
         On Error GoTo Err1
 
         Dim rada As String = CStr(ListBox1.SelectedIndex)
+        If ListBox1.SelectedIndex < 0 Then Exit Sub
         If MsgBox("Vill du radera " & ListBox1.Items(ListBox1.SelectedIndex) & " ?", vbYesNo + vbQuestion, "Radera markerad") = vbYes Then
             ListBox1.Items.RemoveAt(ListBox1.SelectedIndex)
             TextBox1.Text = ""
@@ -2011,8 +2012,9 @@ Err1:
         FileClose(1)
 
 
-        ' Errors jump to label 1, whose Resume Next continues at the statement after the one that
-        ' failed, so a failing step does not end the handler.
+        ' Errors before the file is opened jump to label 1, whose Resume Next continues at the
+        ' statement after the one that failed; open and write errors close file number 1 and show a
+        ' message.
         On Error GoTo 1
         DirCreate(exePath & "\Filter")
         SaveFileDialog1.Filter = "Sekvenser(*.sekv1)|*.sekv1"
@@ -2029,6 +2031,7 @@ Err1:
         If SaveFileDialog1.ShowDialog <> vbCancel Then
 
             ' OpenMode.Output creates or truncates the chosen file.
+            On Error GoTo 2
             FileOpen(1, SaveFileDialog1.FileName, OpenMode.Output)
 
             PrintLine(1, CInt(ListBox1.Items.Count))
@@ -2047,7 +2050,10 @@ Err1:
 1:
         Resume Next
         If OpenFileDialog1.ShowDialog = System.Windows.Forms.DialogResult.Cancel Then OpenFileDialog1.Dispose()
-
+        Exit Sub
+2:
+        FileClose(1)
+        MsgBox("Filen kunde inte sparas", vbExclamation, "Fel")
     End Sub
 
     ''' <summary>
@@ -2060,8 +2066,8 @@ Err1:
         FileClose(1)
 
 
-        ' Errors jump to label 1, whose Resume Next continues at the statement after the failing
-        ' one.
+        ' Errors before the file is opened jump to label 1, whose Resume Next continues at the
+        ' statement after the failing one; open and read errors end the load with a message.
         On Error GoTo 1
 
         ' rad, hito and hitta are Bytes, so the loop counter and the count read from the file are
@@ -2080,6 +2086,7 @@ Err1:
 
         ' A cancelled dialog skips straight to FileClose(1) and leaves the list unchanged.
         If OpenFileDialog1.ShowDialog <> vbCancel Then
+            On Error GoTo 2
             FileOpen(1, OpenFileDialog1.FileName, OpenMode.Input)
 
             ' The first line is the entry count; the string from LineInput is converted to Byte on
@@ -2090,9 +2097,9 @@ Err1:
             ' it with the real list count.
             antal_sekvenstyp_utgangsram(aktivtutgangssystem) = hito
             For rad = 1 To hito
-                ' Checked before each line is read. Once the list holds more than 50 items the
-                ' file is closed and the handler returns without the final resync.
-                If ListBox1.Items.Count > 50 Then
+                ' Checked before each line is read. Once the list holds 50 items the file is
+                ' closed and the handler returns without the final resync.
+                If ListBox1.Items.Count > 49 Then
                     MsgBox("Progammet kan hantera max 50 olika filtertyper för grundramen", vbExclamation, "Maxvärde nådd")
                     FileClose(1)
                     Exit Sub
@@ -2107,17 +2114,15 @@ Err1:
 
                 Next
                 If hitta = 0 Then
-                    ' New entries go to slot rad, the line's position in the file, not the list's
-                    ' next position. Example: with 11 listed in slot 1 and a file holding only 22,
-                    ' slot 1 is overwritten with 22 and the list becomes 11, 22; check_sekvenstyp
-                    ' then sets slot 1 back to 11 and slot 2 to 22.
-                    sekvenstyp_utgangsram(aktivtutgangssystem, rad) = rad_string
-                    ListBox1.Items.Add(UCase(sekvenstyp_utgangsram(aktivtutgangssystem, rad)))
+                    ' New entries go to the slot after the list's Count, so stored entries are
+                    ' kept; check_sekvenstyp at the end renumbers the slots from the list.
+                    sekvenstyp_utgangsram(aktivtutgangssystem, ListBox1.Items.Count + 1) = rad_string
+                    ListBox1.Items.Add(UCase(rad_string))
 
                 End If
             Next
-            ' Stopparedutgang and the resync run only when a file was chosen and every line was
-            ' read without hitting the size limit.
+            ' Stopparedutgang and the resync run here when a file was chosen and every line was
+            ' read without hitting the size limit; after a read error label 2 runs them.
             Form2.Stopparedutgang()
             check_sekvenstyp()
 
@@ -2128,6 +2133,12 @@ Err1:
         Resume Next
         If OpenFileDialog1.ShowDialog = System.Windows.Forms.DialogResult.Cancel Then OpenFileDialog1.Dispose()
         FileClose(1)
+        Exit Sub
+2:
+        FileClose(1)
+        Form2.Stopparedutgang()
+        check_sekvenstyp()
+        MsgBox("Filen kunde inte läsas", vbExclamation, "Fel")
     End Sub
     ''' <summary>
     ''' RadioButton1 and RadioButton2 sit on the hidden Panel4; their handlers write 1 or 2 to
