@@ -2289,9 +2289,9 @@ kikkorad:
             antal_inverstyp_utgangsram(aktivtutgangssystem) = antalfiltertyper
             ' A header of 0 skips the loop and leaves the list as it was.
             For utgYY = 1 To antalfiltertyper
-                ' Checked before each line. Once more than 50 items are listed, the load stops
-                ' with a message and closes the file, and the lines already added are kept.
-                If ListBox1.Items.Count > 50 Then
+                ' Checked before each line. Once 50 items are listed, the load stops with a
+                ' message and closes the file, and the lines already added are kept.
+                If ListBox1.Items.Count > 49 Then
                     MsgBox("Progammet kan hantera max 50 olika filtertyper för grundramen", vbExclamation, "Maxvärde nådd")
                     FileClose(1) ' Stäng filen
                     Exit Sub
@@ -2310,8 +2310,8 @@ kikkorad:
                 If utgyt = 0 Then
                     ' Worked example: loading a file of 2, 1X and 22 into an empty list stores
                     ' slot 1 = 1X and slot 2 = 22 and lists both.
-                    inverstyper_utgangsram(aktivtutgangssystem, utgYY) = utgys
-                    ListBox1.Items.Add(UCase(inverstyper_utgangsram(aktivtutgangssystem, utgYY)))
+                    inverstyper_utgangsram(aktivtutgangssystem, ListBox1.Items.Count + 1) = utgys
+                    ListBox1.Items.Add(UCase(utgys))
                 End If
             Next
             Form2.Stopparedutgang()
