@@ -1607,12 +1607,13 @@ Public Class Form54
     ''' either answer.
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        ' Any runtime error, such as reading Items(-1) when nothing is selected, jumps to hell.
+        ' With nothing selected the handler returns at once. Any runtime error jumps to hell.
         ' Its Resume Next continues with the statement after the failing one, so this handler does
         ' not throw to its caller.
         On Error GoTo hell
 
         Dim s14 As String = ListBox1.SelectedIndex
+        If ListBox1.SelectedIndex < 0 Then Exit Sub
         Dim trr As Byte
         If MsgBox("Vill du radera " & ListBox1.Items(ListBox1.SelectedIndex) & " ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Radera allt") = vbYes Then
 
@@ -1799,8 +1800,8 @@ hell:
         ' File number 1 is closed first in case an earlier run left it open; save and load both
         ' use this same channel.
         FileClose(1)
-        ' Errors jump to klar, whose Resume Next carries on at the following statement, so a
-        ' failed dialog or write does not throw out of the handler.
+        ' Errors before the file is opened jump to klar, whose Resume Next carries on at the
+        ' following statement; open and write errors close file number 1 and show a message.
         On Error GoTo klar
         Dim v2ng As Byte
         Dim s232 As String = exePath & "\Filter"
@@ -1816,6 +1817,7 @@ hell:
 
         If SaveFileDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
 
+            On Error GoTo skrivfel
             FileOpen(1, SaveFileDialog1.FileName, OpenMode.Output)
             ' The leading count tells Button106 how many type lines follow.
             PrintLine(1, ListBox1.Items.Count)
@@ -1834,6 +1836,9 @@ hell:
         Exit Sub
 klar:
         Resume Next
+skrivfel:
+        FileClose(1)
+        MsgBox("Filen kunde inte sparas", MsgBoxStyle.Exclamation, "Fel")
     End Sub
 
     ''' <summary>
@@ -1843,8 +1848,9 @@ klar:
     ''' </summary>
     Private Sub Button106_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button106.Click
         FileClose(1)
-        ' Errors from reading the file or converting its lines resume at the next statement
-        ' instead of throwing.
+        ' Errors before the file is opened resume at the next statement; open and read errors,
+        ' such as a count line that does not convert or a missing line, end the load with a
+        ' message.
         On Error GoTo hell
         Dim s14 As Byte
 
@@ -1858,6 +1864,7 @@ klar:
         If OpenFileDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
             ' Opened for sequential input on channel 1; the FileClose(1) above ensures the channel
             ' is free.
+            On Error GoTo lasfel
             FileOpen(1, OpenFileDialog1.FileName, OpenMode.Input)
 
             Dim s15 As Byte
@@ -1870,8 +1877,8 @@ klar:
             For v2ng = 1 To s15
 
                 ' Checked before each line is read, so loading stops and the file is closed once
-                ' the list already holds more than 50 entries.
-                If ListBox1.Items.Count > 50 Then
+                ' the list already holds 50 entries.
+                If ListBox1.Items.Count > 49 Then
                     MsgBox("Progammet kan hantera max 50 olika filtertyper för grundramen", MsgBoxStyle.Exclamation, "Maxvärde nådd")
                     FileClose(1)
                     Exit Sub
@@ -1883,12 +1890,12 @@ klar:
                 For sa = 1 To ListBox1.Items.Count
                     If inverser_utgangsram(aktivtutgangssystem, sa) = s143 Then s145 = 1
                 Next
-                ' A new type goes into slot v2ng, its position in the file, and its upper-cased
-                ' form is appended to ListBox1. check_sekvenstyp later rewrites the slots in list
-                ' order.
+                ' A new type goes into the slot after the list's Count, so stored entries are
+                ' kept, and its upper-cased form is appended to ListBox1. check_sekvenstyp later
+                ' rewrites the slots in list order.
                 If s145 = 0 Then
-                    inverser_utgangsram(aktivtutgangssystem, v2ng) = s143
-                    ListBox1.Items.Add(UCase(inverser_utgangsram(aktivtutgangssystem, v2ng)))
+                    inverser_utgangsram(aktivtutgangssystem, ListBox1.Items.Count + 1) = s143
+                    ListBox1.Items.Add(UCase(s143))
                 End If
 
             Next v2ng
@@ -1903,6 +1910,11 @@ klar:
         Exit Sub
 hell:
         Resume Next
+lasfel:
+        FileClose(1)
+        Form2.Stopparedutgang()
+        check_sekvenstyp()
+        MsgBox("Filen kunde inte läsas", MsgBoxStyle.Exclamation, "Fel")
     End Sub
 
     ''' <summary>
