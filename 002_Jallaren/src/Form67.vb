@@ -205,7 +205,7 @@ Public Class Form67
             utgangssystem(aktivtutgangssystem, aktivtspelobjekt, 1) = False
             utgangssystem(aktivtutgangssystem, aktivtspelobjekt, 2) = True
             utgangssystem(aktivtutgangssystem, aktivtspelobjekt, 3) = False
-            For raknare99 = 1 To 200
+            For raknare99 = 1 To 252
                 If aktivtspelobjekt < spelobjekt Then
                     Form7.DataGridView1.Rows(aktivtspelobjekt - 1).Cells(raknare99 - 1).Selected = False
 
@@ -247,7 +247,7 @@ Public Class Form67
             utgangssystem(aktivtutgangssystem, aktivtspelobjekt, 1) = False
             utgangssystem(aktivtutgangssystem, aktivtspelobjekt, 2) = False
             utgangssystem(aktivtutgangssystem, aktivtspelobjekt, 3) = True
-            For raknare99 = 1 To 200
+            For raknare99 = 1 To 252
                 If aktivtspelobjekt < spelobjekt Then
 
                     Form7.DataGridView1.Rows(aktivtspelobjekt - 1).Cells(raknare99 - 1).Selected = False
@@ -294,7 +294,7 @@ Public Class Form67
             utgangssystem(aktivtutgangssystem, aktivtspelobjekt, 1) = True
             utgangssystem(aktivtutgangssystem, aktivtspelobjekt, 2) = True
             utgangssystem(aktivtutgangssystem, aktivtspelobjekt, 3) = False
-            For raknare99 = 1 To 200
+            For raknare99 = 1 To 252
                 If aktivtspelobjekt < spelobjekt Then
                     Form7.DataGridView1.Rows(aktivtspelobjekt - 1).Cells(raknare99 - 1).Selected = False
                     If aktivtutgangssystem <> raknare99 - 2 Then
@@ -331,7 +331,7 @@ Public Class Form67
         utgangssystem(aktivtutgangssystem, aktivtspelobjekt, 1) = True
         utgangssystem(aktivtutgangssystem, aktivtspelobjekt, 2) = False
         utgangssystem(aktivtutgangssystem, aktivtspelobjekt, 3) = True
-        For raknare99 = 1 To 200
+        For raknare99 = 1 To 252
             If aktivtspelobjekt < spelobjekt Then
 
                 Form7.DataGridView1.Rows(aktivtspelobjekt - 1).Cells(raknare99 - 1).Selected = False
@@ -378,7 +378,7 @@ Public Class Form67
             utgangssystem(aktivtutgangssystem, aktivtspelobjekt, 1) = False
             utgangssystem(aktivtutgangssystem, aktivtspelobjekt, 2) = True
             utgangssystem(aktivtutgangssystem, aktivtspelobjekt, 3) = True
-            For raknare99 = 1 To 200
+            For raknare99 = 1 To 252
                 If aktivtspelobjekt < spelobjekt Then
                     Form7.DataGridView1.Rows(aktivtspelobjekt - 1).Cells(raknare99 - 1).Selected = False
 
@@ -787,7 +787,7 @@ Public Class Form67
         utgangssystem(aktivtutgangssystem, aktivtspelobjekt, 2) = False
         utgangssystem(aktivtutgangssystem, aktivtspelobjekt, 3) = False
 
-        For raknare99 = 1 To 200
+        For raknare99 = 1 To 252
             If aktivtspelobjekt < spelobjekt Then
 
                 Form7.DataGridView1.Rows(aktivtspelobjekt - 1).Cells(raknare99 - 1).Selected = False
@@ -857,7 +857,7 @@ Public Class Form67
             utgangssystem(aktivtutgangssystem, aktivtspelobjekt, 1) = True
             utgangssystem(aktivtutgangssystem, aktivtspelobjekt, 2) = True
             utgangssystem(aktivtutgangssystem, aktivtspelobjekt, 3) = True
-            For raknare99 = 1 To 200
+            For raknare99 = 1 To 252
                 If aktivtspelobjekt < spelobjekt Then
 
                     Form7.DataGridView1.Rows(aktivtspelobjekt - 1).Cells(raknare99 - 1).Selected = False
