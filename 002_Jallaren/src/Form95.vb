@@ -261,7 +261,7 @@ Public Class Form95
         Next
 
         pi_vektor(1) = summamax / antal_intervall
-        pi_vektor(2) = NumericUpDown3.Value - NumericUpDown4.Value
+        pi_vektor(2) = Math.Max(1D, NumericUpDown3.Value - NumericUpDown4.Value)
         pi_vektor(3) = pi_vektor(1) / pi_vektor(2)
         pi_vektor(4) = pi_vektor(3) * (antal_intervall / 253)
         Label3.Text = pi_vektor(4)
@@ -380,7 +380,7 @@ Public Class Form95
         Next
 
         pi_vektor(1) = summamax / antal_intervall
-        pi_vektor(2) = NumericUpDown3.Value - NumericUpDown4.Value
+        pi_vektor(2) = Math.Max(1D, NumericUpDown3.Value - NumericUpDown4.Value)
         pi_vektor(3) = pi_vektor(1) / pi_vektor(2)
 
         pi_vektor(4) = pi_vektor(3) * (antal_intervall / 1212)
@@ -508,7 +508,7 @@ Public Class Form95
         ' Builds the same estimate as the first row, mean payout over the range width times
         ' kept/1212. A result above 1 tints Label14 and Panel3 light green.
         pi_vektor(1) = summamax / antal_intervall
-        pi_vektor(2) = NumericUpDown2.Value - NumericUpDown1.Value
+        pi_vektor(2) = Math.Max(1D, NumericUpDown2.Value - NumericUpDown1.Value)
         pi_vektor(3) = pi_vektor(1) / pi_vektor(2)
 
         pi_vektor(4) = pi_vektor(3) * (antal_intervall / 1212)
@@ -624,7 +624,7 @@ Public Class Form95
         ' The estimate is the mean kept payout divided by the range width, times the fraction of
         ' the 84 entries kept.
         pi_vektor(1) = sum_utdelning / antal_intervall
-        pi_vektor(2) = NumericUpDown3.Value - NumericUpDown4.Value
+        pi_vektor(2) = Math.Max(1D, NumericUpDown3.Value - NumericUpDown4.Value)
         pi_vektor(3) = pi_vektor(1) / pi_vektor(2)
         pi_vektor(4) = pi_vektor(3) * (antal_intervall / 84)
 
@@ -753,7 +753,7 @@ Public Class Form95
         Next
 
         pi_vektor(1) = summamax / antal_intervall
-        pi_vektor(2) = NumericUpDown3.Value - NumericUpDown4.Value
+        pi_vektor(2) = Math.Max(1D, NumericUpDown3.Value - NumericUpDown4.Value)
         pi_vektor(3) = pi_vektor(1) / pi_vektor(2)
 
         pi_vektor(4) = pi_vektor(3) * (antal_intervall / 253)
@@ -871,7 +871,7 @@ Public Class Form95
         Next
 
         pi_vektor(1) = summamax / antal_intervall
-        pi_vektor(2) = NumericUpDown3.Value - NumericUpDown4.Value
+        pi_vektor(2) = Math.Max(1D, NumericUpDown3.Value - NumericUpDown4.Value)
         pi_vektor(3) = pi_vektor(1) / pi_vektor(2)
         pi_vektor(4) = pi_vektor(3) * (antal_intervall / 1212)
         Label3.Text = pi_vektor(4)
