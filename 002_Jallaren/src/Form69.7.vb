@@ -150,9 +150,9 @@ Partial Public Class Form69
         ' columns 1 to 40.
         For matchnummer = ((HScrollBar1.Value * 40) - 39) To (HScrollBar1.Value * 40)
 
-            ' Shown rows fill columns from 1 without gaps; columns past the total count are
-            ' emptied so nothing from an earlier page remains.
-            If rader_mall_matte >= matchnummer Then
+            ' Shown rows fill columns from 1 without gaps; columns past the total count, or past
+            ' the 32000 rows radnummer_mall holds, are emptied so nothing from an earlier page remains.
+            If rader_mall_matte >= matchnummer And matchnummer <= 32000 Then
 
 
                 matchnummerkol = matchnummerkol + 1
