@@ -117,6 +117,30 @@ Public Class WorkspacePanesTests
     End Sub
 
     <Fact>
+    Public Sub Form67_delete_system_and_filters_switches_the_U_row_series_counts_off()
+        Kupong(13)
+        Jallaren.My.MyProject.Forms.Form3.Laddaform7()
+        Module1.aktivtutgangssystem = 5
+        Module1.aktivtspelobjekt = 1
+        Module1.utgangssystem(5, 1, 1) = True
+        Module1.antal_serie_1x2_uradfyrlingar_utgangssystem(5, 1) = True
+        Module1.utgangsfilter(5, 98) = 1
+        Dim f67 = Jallaren.My.MyProject.Forms.Form67
+        f67.Show()
+
+        Klicka_och_besvara(Sub() f67.Button30.PerformClick(), "Yes")
+
+        Assert.False(Module1.utgangssystem(5, 1, 1))
+        Assert.Equal(0, CInt(Module1.utgangsfilter(5, 98)))
+        For antal = 0 To 2
+            Assert.False(Module1.antal_serie_1x2_uradfyrlingar_utgangssystem(5, antal))
+            Assert.False(Module1.antal_serie_1x2_uradfemlingar_utgangssystem(5, antal))
+            Assert.False(Module1.antal_serie_1x2_uradsexlingar_utgangssystem(5, antal))
+        Next
+        f67.Hide()
+    End Sub
+
+    <Fact>
     Public Sub Form2_Hamtavarden_rebuilds_the_output_grid_from_utgangssystem()
         Kupong(13)
         Module1.utgangssystem(2, 1, 1) = True
