@@ -288,8 +288,6 @@ Partial Public Class Form17
         antalet_kombinationer_grundram = x
         '------------------------
 
-        reduceradenkelrad(antalreduceraderader) = filtreradenkelrad(D)
-
         ' Events are handled only once the whole scan is done, since the loop itself never yields.
         My.Application.DoEvents()
 
@@ -373,8 +371,6 @@ Partial Public Class Form17
         antalet_kombinationer_grundram = x
         '------------------------
 
-        reduceradenkelrad(antalreduceraderader) = filtreradenkelrad(D)
-
 
         ' Pending events are processed once, after the scan.
         My.Application.DoEvents()
@@ -455,8 +451,6 @@ Partial Public Class Form17
         antalet_kombinationer_grundram = x
         '------------------------
 
-        reduceradenkelrad(antalreduceraderader) = filtreradenkelrad(D)
-
 
         My.Application.DoEvents()
 
@@ -535,8 +529,6 @@ Partial Public Class Form17
         ' Must follow the grid writes, which divide by the count from before this filter.
         antalet_kombinationer_grundram = x
         '------------------------
-
-        reduceradenkelrad(antalreduceraderader) = filtreradenkelrad(D)
 
 
         ' Pending events are processed once, after the scan.
