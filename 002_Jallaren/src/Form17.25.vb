@@ -1571,6 +1571,7 @@ Partial Public Class Form17
 
 
                                 If Hittat_gruppfilter_filtertyp(ax, b) = 22 Then
+                                    grupp_true = 0
                                     If grupp_true = 1 Then sanna_grupp(ax) += 1
                                 End If
 
@@ -2282,6 +2283,7 @@ Partial Public Class Form17
 
 
                                 If Hittat_gruppfilter_filtertyp(ax, b) = 22 Then
+                                    grupp_true = 0
                                     If grupp_true = 1 Then sanna_grupp(ax) += 1
                                 End If
 
@@ -2984,6 +2986,7 @@ Partial Public Class Form17
 
 
                                 If Hittat_gruppfilter_filtertyp(ax, b) = 22 Then
+                                    grupp_true = 0
                                     If grupp_true = 1 Then sanna_grupp(ax) += 1
                                 End If
 
