@@ -543,6 +543,7 @@ Partial Public Class Form17
                                     If grupp_true = 1 Then sanna_grupp(filtertyp) += 1
                                 End If
                                 If (Hittat_gruppfilter_filtertyp(filtertyp, filtretal) = 22) Then
+                                    grupp_true = 0
                                     If grupp_true = 1 Then sanna_grupp(filtertyp) += 1
                                 End If
                                 If (Hittat_gruppfilter_filtertyp(filtertyp, filtretal) = 23) Then
