@@ -416,9 +416,9 @@ Partial Public Class Form17
                         antalerad = 0
                         antalertvaa = 0
                     End If
-                    ' Positions the base system leaves wholly unmarked save all three maxima and
-                    ' reset all three runs.
-                    If utgangssystem(aktivt_tvingatfilter(30, fil), tecken, 1) = False And utgangssystem(aktivt_tvingatfilter(30, fil), tecken, 2) = False And utgangssystem(aktivt_tvingatfilter(30, fil), tecken, 3) = False Then
+                    ' Positions where the row's sign is not marked in the base system save all
+                    ' three maxima and reset all three runs.
+                    If Not (utgangssystem(aktivt_tvingatfilter(30, fil), tecken, 1) And Mid(filtreradenkelrad_usystem(rad), tecken, 1) = "1") And Not (utgangssystem(aktivt_tvingatfilter(30, fil), tecken, 2) And Mid(filtreradenkelrad_usystem(rad), tecken, 1) = "2") And Not (utgangssystem(aktivt_tvingatfilter(30, fil), tecken, 3) And Mid(filtreradenkelrad_usystem(rad), tecken, 1) = "3") Then
                         If antalerad > maxantalerad Then maxantalerad = antalerad
                         If antalertvaa > maxantalertvaa Then maxantalertvaa = antalertvaa
                         If antalertre > maxantalertre Then maxantalertre = antalertre
