@@ -63,6 +63,67 @@ Public Class OutputFilterRowsTests
         Assert.Equal({"111113", "222223", "111111"}, Utgangsrader())
     End Sub
 
+    ' Rising-run filter slot (119: exactly 11 steps, 120: exactly 12) of system 5 on 13-match rows,
+    ' allowing one such run; sign 1 at match m is worth m, X 50 and 2 is worth 0.
+    Private Shared Function Stigande_utgang(slot As Integer, steg As Integer, ParamArray rader() As String) As String()
+        Array.Clear(Module1.utgangsfilter, 0, Module1.utgangsfilter.Length)
+        Module1.utgangsfilter(5, slot) = 1
+        Module1.spelobjekt = 13
+        Module1.avbryt = False
+        Module1.finns_rad(5) = True
+        Module1.stigande(5, steg) = True
+        For m = 1 To 13
+            For k = 1 To 3 : Module1.utgangssystem(5, m, k) = True : Next
+            Module1.stigande_utgangsram(5, 1, m) = CStr(m)
+            Module1.stigande_utgangsram(5, 2, m) = "50"
+            Module1.stigande_utgangsram(5, 3, m) = "0"
+        Next
+        For k = 0 To 14 : Module1.e_tecken_stigandeval(5, steg, k) = (k = 1) : Next
+        For i = 1 To rader.Length : Module1.filtreradenkelrad(i) = rader(i - 1) : Next
+        Module1.antalet_kombinationer_grundram = rader.Length
+        Module1.antalet_kombinationer_grundram_fast = rader.Length
+        Jallaren.My.MyProject.Forms.Form17.Utgangsstart()
+        Return Utgangsrader()
+    End Function
+
+    <Fact>
+    Public Sub Twelve_step_filter_does_not_take_an_eleven_step_run_that_breaks()
+        ' 1..13 rises 12 steps; 1..12 then 0 rises only 11.
+        Assert.Equal({"1111111111111"}, Stigande_utgang(120, 12, "1111111111111", "1111111111113"))
+    End Sub
+
+    <Fact>
+    Public Sub Eleven_step_filter_counts_a_run_that_reaches_the_last_match()
+        ' 50, 2..13 ends in an 11-step run; 1..12 then 0 breaks after 11; 1..13 is 12 steps.
+        Assert.Equal({"2111111111111", "1111111111113"}, Stigande_utgang(119, 11, "2111111111111", "1111111111113", "1111111111111"))
+    End Sub
+
+    <Fact>
+    Public Sub Group_run_per_sign_filter_ends_a_run_at_a_missed_match()
+        Array.Clear(Module1.utgangsfilter, 0, Module1.utgangsfilter.Length)
+        Array.Clear(Module1.utgangsfilter_grupp, 0, Module1.utgangsfilter_grupp.Length)
+        Array.Clear(Module1.flytande_gruppfilter, 0, Module1.flytande_gruppfilter.Length)
+        Array.Clear(Module1.flytande_grupper_summa_aktiv, 0, Module1.flytande_grupper_summa_aktiv.Length)
+        Module1.grupper_summa_aktiv = 0
+        Module1.avbryt = False
+        Module1.spelobjekt = 3
+        ' Type 30 in group 1 of system 5, which marks only sign 1; a longest run of 2 is allowed.
+        Module1.utgangsfilter(5, 30) = 2 : Module1.utgangsfilter_grupp(5, 30) = 1
+        Module1.grupp_min(1) = 1 : Module1.grupp_max(1) = 1
+        For m = 1 To 3
+            For k = 1 To 3 : Module1.utgangssystem(5, m, k) = (k = 1) : Next
+        Next
+        For k = 0 To 14 : Module1.antalfoljderekt_utgangssystem(5, k) = (k = 2) : Next
+        Dim rader() As String = {"111", "121", "112"}
+        For i = 1 To rader.Length : Module1.filtreradenkelrad_usystem(i) = rader(i - 1) : Next
+        Module1.antalet_kombinationer_utgangsram = rader.Length
+
+        Jallaren.My.MyProject.Forms.Form17.Gruppstart()
+
+        ' 111 runs three 1s; in 121 the X misses match 2, leaving two runs of one; 112 runs two.
+        Assert.Equal({"112"}, Utgangsrader())
+    End Sub
+
     <Fact>
     Public Sub Form13_sequence_list_saved_cleared_and_loaded_back_is_the_same()
         Dim fil = IO.Path.Combine(IO.Path.GetTempPath(), "Form13test.sekv1")
