@@ -71,7 +71,7 @@ Partial Public Class Form3
             Form7.DataGridView1.Columns(kolumn + 1).HeaderText = kolumn
             Form7.DataGridView1.Columns(kolumn + 1).SortMode = DataGridViewColumnSortMode.NotSortable
         Next
-        ' Shades zero-based rows 0–2, 6–8 and 13 across every column. Each later row is coloured
+        ' Shades zero-based rows 0–2, 6–8 and 12 across every column. Each later row is coloured
         ' only when spelobjekt is larger than the count tested before it.
         For fg = 0 To 251
             Form7.DataGridView1.Rows(0).Cells(fg).Style.BackColor = Color.Beige
@@ -86,8 +86,8 @@ Partial Public Class Form3
             If spelobjekt > 8 Then
                 Form7.DataGridView1.Rows(8).Cells(fg).Style.BackColor = Color.Beige
             End If
-            If spelobjekt > 13 Then
-                Form7.DataGridView1.Rows(13).Cells(fg).Style.BackColor = Color.Beige
+            If spelobjekt > 12 Then
+                Form7.DataGridView1.Rows(12).Cells(fg).Style.BackColor = Color.Beige
             End If
 
         Next
