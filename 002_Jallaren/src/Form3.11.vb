@@ -161,8 +161,8 @@ Partial Public Class Form3
 
 
         ' In DataGridView1, DataGridView5 and DataGridView2, every column index of rows 0–2, 6–8
-        ' and 13 is shaded beige. The spelobjekt tests only touch rows that exist; with spelobjekt
-        ' = 8, rows 6 and 7 are shaded but row 8 and row 13 are not. If a grid has fewer than 25
+        ' and 12 is shaded beige. The spelobjekt tests only touch rows that exist; with spelobjekt
+        ' = 8, rows 6 and 7 are shaded but row 8 and row 12 are not. If a grid has fewer than 25
         ' columns, the out-of-range indexes are skipped by the error handler.
         For Teckenf = 0 To 24
             Form19.DataGridView1.Rows(0).Cells(Teckenf).Style.BackColor = Color.Beige
@@ -181,8 +181,8 @@ Partial Public Class Form3
                 Form19.DataGridView1.Rows(8).Cells(Teckenf).Style.BackColor = Color.Beige
             End If
 
-            If spelobjekt > 13 Then
-                Form19.DataGridView1.Rows(13).Cells(Teckenf).Style.BackColor = Color.Beige
+            If spelobjekt > 12 Then
+                Form19.DataGridView1.Rows(12).Cells(Teckenf).Style.BackColor = Color.Beige
             End If
 
             Form19.DataGridView5.Rows(0).Cells(Teckenf).Style.BackColor = Color.Beige
@@ -197,8 +197,8 @@ Partial Public Class Form3
             If spelobjekt > 8 Then
                 Form19.DataGridView5.Rows(8).Cells(Teckenf).Style.BackColor = Color.Beige
             End If
-            If spelobjekt > 13 Then
-                Form19.DataGridView5.Rows(13).Cells(Teckenf).Style.BackColor = Color.Beige
+            If spelobjekt > 12 Then
+                Form19.DataGridView5.Rows(12).Cells(Teckenf).Style.BackColor = Color.Beige
             End If
 
             Form19.DataGridView2.Rows(0).Cells(Teckenf).Style.BackColor = Color.Beige
@@ -213,8 +213,8 @@ Partial Public Class Form3
             If spelobjekt > 8 Then
                 Form19.DataGridView2.Rows(8).Cells(Teckenf).Style.BackColor = Color.Beige
             End If
-            If spelobjekt > 13 Then
-                Form19.DataGridView2.Rows(13).Cells(Teckenf).Style.BackColor = Color.Beige
+            If spelobjekt > 12 Then
+                Form19.DataGridView2.Rows(12).Cells(Teckenf).Style.BackColor = Color.Beige
             End If
         Next
 
