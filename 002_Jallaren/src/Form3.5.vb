@@ -219,7 +219,7 @@ For k As Integer = 0 To 30
     If spelobjekt > 6 Then Form31.DataGridView2.Rows(6).Cells(k).Style.BackColor = Color.Beige
     If spelobjekt > 7 Then Form31.DataGridView2.Rows(7).Cells(k).Style.BackColor = Color.Beige
     If spelobjekt > 8 Then Form31.DataGridView2.Rows(8).Cells(k).Style.BackColor = Color.Beige
-    If spelobjekt > 13 Then Form31.DataGridView2.Rows(13).Cells(k).Style.BackColor = Color.Beige
+    If spelobjekt > 12 Then Form31.DataGridView2.Rows(12).Cells(k).Style.BackColor = Color.Beige
 Next
 
 
