@@ -170,15 +170,15 @@ Partial Public Class Form3
         '#### ändrar bakgrundsfärg på grundmenyns data- cells ########
         For k As Integer = 0 To 20
             ' Rows 0, 1 and 2 are coloured without a check, so spelobjekt must be at least 3 or
-            ' these lines throw; rows 6, 7, 8 and 13 are coloured only when that many matches
-            ' exist, giving beige matches 1-3, 7-9 and 14.
+            ' these lines throw; rows 6, 7, 8 and 12 are coloured only when that many matches
+            ' exist, giving beige matches 1-3, 7-9 and 13.
             Form16.DataGridView1.Rows(0).Cells(k).Style.BackColor = Color.Beige
             Form16.DataGridView1.Rows(1).Cells(k).Style.BackColor = Color.Beige
             Form16.DataGridView1.Rows(2).Cells(k).Style.BackColor = Color.Beige
             If spelobjekt > 6 Then Form16.DataGridView1.Rows(6).Cells(k).Style.BackColor = Color.Beige
             If spelobjekt > 7 Then Form16.DataGridView1.Rows(7).Cells(k).Style.BackColor = Color.Beige
             If spelobjekt > 8 Then Form16.DataGridView1.Rows(8).Cells(k).Style.BackColor = Color.Beige
-            If spelobjekt > 13 Then Form16.DataGridView1.Rows(13).Cells(k).Style.BackColor = Color.Beige
+            If spelobjekt > 12 Then Form16.DataGridView1.Rows(12).Cells(k).Style.BackColor = Color.Beige
         Next
 
         ' For each match the three SFT values are ranked 1 to 3, and the rank goes both into
@@ -267,7 +267,7 @@ Partial Public Class Form3
             If spelobjekt > 6 Then Form16.DataGridView1.Rows(6).Cells(k).Style.BackColor = Color.Beige
             If spelobjekt > 7 Then Form16.DataGridView1.Rows(7).Cells(k).Style.BackColor = Color.Beige
             If spelobjekt > 8 Then Form16.DataGridView1.Rows(8).Cells(k).Style.BackColor = Color.Beige
-            If spelobjekt > 13 Then Form16.DataGridView1.Rows(13).Cells(k).Style.BackColor = Color.Beige
+            If spelobjekt > 12 Then Form16.DataGridView1.Rows(12).Cells(k).Style.BackColor = Color.Beige
         Next
 
         For i = 1 To spelobjekt
@@ -311,7 +311,7 @@ Partial Public Class Form3
             If spelobjekt > 6 Then Form16.DataGridView2.Rows(6).Cells(k).Style.BackColor = Color.Beige
             If spelobjekt > 7 Then Form16.DataGridView2.Rows(7).Cells(k).Style.BackColor = Color.Beige
             If spelobjekt > 8 Then Form16.DataGridView2.Rows(8).Cells(k).Style.BackColor = Color.Beige
-            If spelobjekt > 13 Then Form16.DataGridView2.Rows(13).Cells(k).Style.BackColor = Color.Beige
+            If spelobjekt > 12 Then Form16.DataGridView2.Rows(12).Cells(k).Style.BackColor = Color.Beige
         Next
 
         ' Top, Left and Show repeat the earlier placement; the beige pass for DataGridView2 is
@@ -328,7 +328,7 @@ Partial Public Class Form3
             If spelobjekt > 6 Then Form16.DataGridView2.Rows(6).Cells(k).Style.BackColor = Color.Beige
             If spelobjekt > 7 Then Form16.DataGridView2.Rows(7).Cells(k).Style.BackColor = Color.Beige
             If spelobjekt > 8 Then Form16.DataGridView2.Rows(8).Cells(k).Style.BackColor = Color.Beige
-            If spelobjekt > 13 Then Form16.DataGridView2.Rows(13).Cells(k).Style.BackColor = Color.Beige
+            If spelobjekt > 12 Then Form16.DataGridView2.Rows(12).Cells(k).Style.BackColor = Color.Beige
         Next
 
         ' Rows whose lottade value is non-zero by the same Val test get red team cells in
@@ -365,7 +365,7 @@ Partial Public Class Form3
             If spelobjekt > 6 Then Form16.DataGridView3.Rows(6).Cells(k).Style.BackColor = Color.Beige
             If spelobjekt > 7 Then Form16.DataGridView3.Rows(7).Cells(k).Style.BackColor = Color.Beige
             If spelobjekt > 8 Then Form16.DataGridView3.Rows(8).Cells(k).Style.BackColor = Color.Beige
-            If spelobjekt > 13 Then Form16.DataGridView3.Rows(13).Cells(k).Style.BackColor = Color.Beige
+            If spelobjekt > 12 Then Form16.DataGridView3.Rows(12).Cells(k).Style.BackColor = Color.Beige
         Next
 
         ' Placement and Show are repeated, followed by a second beige pass for DataGridView3.
@@ -380,7 +380,7 @@ Partial Public Class Form3
             If spelobjekt > 6 Then Form16.DataGridView3.Rows(6).Cells(k).Style.BackColor = Color.Beige
             If spelobjekt > 7 Then Form16.DataGridView3.Rows(7).Cells(k).Style.BackColor = Color.Beige
             If spelobjekt > 8 Then Form16.DataGridView3.Rows(8).Cells(k).Style.BackColor = Color.Beige
-            If spelobjekt > 13 Then Form16.DataGridView3.Rows(13).Cells(k).Style.BackColor = Color.Beige
+            If spelobjekt > 12 Then Form16.DataGridView3.Rows(12).Cells(k).Style.BackColor = Color.Beige
         Next
 
         ' Red team cells mark the rows of DataGridView3 with a non-zero lottade value, applied
@@ -417,7 +417,7 @@ Partial Public Class Form3
             If spelobjekt > 6 Then Form16.DataGridView4.Rows(6).Cells(k).Style.BackColor = Color.Beige
             If spelobjekt > 7 Then Form16.DataGridView4.Rows(7).Cells(k).Style.BackColor = Color.Beige
             If spelobjekt > 8 Then Form16.DataGridView4.Rows(8).Cells(k).Style.BackColor = Color.Beige
-            If spelobjekt > 13 Then Form16.DataGridView4.Rows(13).Cells(k).Style.BackColor = Color.Beige
+            If spelobjekt > 12 Then Form16.DataGridView4.Rows(12).Cells(k).Style.BackColor = Color.Beige
         Next
         ' With new-row entry off, DataGridView4 ends with exactly spelobjekt rows.
         Form16.DataGridView4.AllowUserToAddRows = False
@@ -433,7 +433,7 @@ Partial Public Class Form3
             If spelobjekt > 6 Then Form16.DataGridView4.Rows(6).Cells(k).Style.BackColor = Color.Beige
             If spelobjekt > 7 Then Form16.DataGridView4.Rows(7).Cells(k).Style.BackColor = Color.Beige
             If spelobjekt > 8 Then Form16.DataGridView4.Rows(8).Cells(k).Style.BackColor = Color.Beige
-            If spelobjekt > 13 Then Form16.DataGridView4.Rows(13).Cells(k).Style.BackColor = Color.Beige
+            If spelobjekt > 12 Then Form16.DataGridView4.Rows(12).Cells(k).Style.BackColor = Color.Beige
         Next
 
 
