@@ -92,7 +92,7 @@ Partial Public Class Form3
             Form4.DataGridView1.RowHeadersWidth = 55
         Next
 
-        ' Beige bands cover matches 1-3, 7-9 and 14. Each later band is only painted when
+        ' Beige bands cover matches 1-3, 7-9 and 13. Each later band is only painted when
         ' spelobjekt is large enough for its row to exist.
         For kolumn = 0 To 24
             Form4.DataGridView1.Rows(0).Cells(kolumn).Style.BackColor = Color.Beige
@@ -107,8 +107,8 @@ Partial Public Class Form3
             If spelobjekt > 8 Then
                 Form4.DataGridView1.Rows(8).Cells(kolumn).Style.BackColor = Color.Beige
             End If
-            If spelobjekt > 13 Then
-                Form4.DataGridView1.Rows(13).Cells(kolumn).Style.BackColor = Color.Beige
+            If spelobjekt > 12 Then
+                Form4.DataGridView1.Rows(12).Cells(kolumn).Style.BackColor = Color.Beige
             End If
         Next
 
@@ -251,8 +251,8 @@ Partial Public Class Form3
             If spelobjekt > 8 Then
                 Form4.DataGridView1.Rows(8).Cells(kolumn).Style.BackColor = Color.Beige
             End If
-            If spelobjekt > 13 Then
-                Form4.DataGridView1.Rows(13).Cells(kolumn).Style.BackColor = Color.Beige
+            If spelobjekt > 12 Then
+                Form4.DataGridView1.Rows(12).Cells(kolumn).Style.BackColor = Color.Beige
             End If
         Next
 
