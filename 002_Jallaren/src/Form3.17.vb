@@ -263,6 +263,7 @@ Partial Public Class Form3
             ' Turnover is shown with a " kr:" suffix. Later, Val reads the number back from this
             ' box and stops at the space.
             Form73.TextBox45.Text = omsattning & " kr:"
+            Form73.TextBox42.Text = Int(Val(Form73.TextBox45.Text) * 0.65) + Val(Form73.TextBox43.Text) & " kr:"
             '###########################################################################################################
 
             skapa_sannolikheterstryktipset()
