@@ -7,7 +7,7 @@ Imports Jallaren
 
 ' Coupons from the draw API (Form3's list, laddakupongen, and its click handler) and the result
 ' check ("Rätta", Form2 Button7), against the API's stand-in (stubs/DrawApi), which each test
-' starts on a free port with the setting Apiadress pointed at it.
+' starts on a free port with the setting Apiadress pointed at it; and coupons pasted as text.
 Public Class CouponTests
 
     Private Shared ReadOnly Mapp As String = AppDomain.CurrentDomain.BaseDirectory
@@ -97,6 +97,73 @@ Public Class CouponTests
                        Jallaren.My.MyProject.Forms.Form3.Laddaform73()
                        Assert.Equal(summa, Val(Jallaren.My.MyProject.Forms.Form73.TextBox42.Text))
                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Coupon_list_survives_a_fetch_that_fails_after_the_probe()
+        ' An API that answers each probe but fails the fetch after it (500), as a slow one does
+        ' when the fetch times out.
+        Dim ledig As New TcpListener(IPAddress.Loopback, 0)
+        ledig.Start()
+        Dim port = CType(ledig.LocalEndpoint, IPEndPoint).Port
+        ledig.Stop()
+        Dim api As New HttpListener()
+        api.Prefixes.Add("http://127.0.0.1:" & port & "/")
+        api.Start()
+        Dim svara As New Threading.Thread(Sub()
+                                              Try
+                                                  For n = 1 To Integer.MaxValue
+                                                      Dim svar = api.GetContext().Response
+                                                      svar.StatusCode = If(n Mod 2 = 1, 200, 500)
+                                                      svar.Close()
+                                                  Next
+                                              Catch
+                                              End Try
+                                          End Sub) With {.IsBackground = True}
+        svara.Start()
+        Dim installningar = Global.Jallaren.My.MySettings.Default
+        Dim adress = installningar.Apiadress
+        installningar("Apiadress") = "http://127.0.0.1:" & port
+        Try
+            ' Each failed fetch shows its error, which is answered.
+            Klicka_och_besvara(Sub() Jallaren.My.MyProject.Forms.Form3.laddakupongen(), "OK")
+            Assert.Equal("STRYKTIPSET", CStr(Jallaren.My.MyProject.Forms.Form3.DataGridView1.Rows(0).Cells(0).Value))
+        Finally
+            installningar("Apiadress") = adress
+            api.Close()
+        End Try
+    End Sub
+
+    ' Pastes text into Form3's coupon box and clicks "Läs in kupong" (Button1).
+    Private Shared Sub Klistra_in(text As String)
+        Dim f3 = Jallaren.My.MyProject.Forms.Form3
+        f3.TextBox3.Text = "4711"
+        f3.TextBox1.Text = text
+        GetType(Form3).GetMethod("Button1_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f3, New Object() {f3.Button1, EventArgs.Empty})
+        ' The reload makes Form40 a child of the main window, which no test shows: others get a new one.
+        Jallaren.My.MyProject.Forms.Form40 = Nothing
+    End Sub
+
+    ' Eight matches as the pasted coupon gives them: teams, START, RADF and ODDS blocks.
+    Private Shared Function Atta_matcher() As String
+        Return String.Concat(Enumerable.Range(1, 8).Select(Function(m) $"Hemma {m}{vbCrLf}Borta {m}{vbCrLf}START 16:00{vbCrLf}RADF{vbCrLf}45{vbCrLf}30{vbCrLf}25{vbCrLf}ODDS{vbCrLf}2{vbCrLf}3{vbCrLf}4{vbCrLf}"))
+    End Function
+
+    <Fact>
+    Public Sub Pasted_coupon_with_its_matches_past_line_255_is_read()
+        ' A pasted page often has its matches below a long head of other text.
+        Klistra_in(String.Concat(Enumerable.Repeat("Kupong" & vbCrLf, 250)) & Atta_matcher())
+        Assert.Equal(8, CInt(Module1.spelobjekt))
+        Assert.Equal("Hemma 8", Module1.hemmalag(8))
+        Assert.Equal({45, 30, 25}, {CInt(Module1.SFT(8, 1)), CInt(Module1.SFT(8, 2)), CInt(Module1.SFT(8, 3))})
+    End Sub
+
+    <Fact>
+    Public Sub Pasted_coupon_with_START_on_its_second_line_is_read()
+        ' The paste lost the first home team: START stands on line 2 of the text.
+        Klistra_in("Borta 0" & vbCrLf & "START 16:00" & vbCrLf & Atta_matcher())
+        Assert.Equal(8, CInt(Module1.spelobjekt))
+        Assert.Equal("Hemma 1", Module1.hemmalag(1))
     End Sub
 
     <Fact>

@@ -87,6 +87,23 @@ Public Class GameFileTests
     End Sub
 
     <Fact>
+    Public Sub Entering_a_row_of_the_list_picks_the_name_of_that_row()
+        Module1.exePath = Mapp
+        Dim fil = Path.Combine(Mapp, "spelfiler", "Zeta.txt")
+        File.WriteAllLines(fil, {"STRYKTIPSET", "Svenska Spel", "4712"})
+        Try
+            Jallaren.My.MyProject.Forms.Form2.Oppnaspelfilen()
+            Dim grid = Jallaren.My.MyProject.Forms.Form42.DataGridView1
+            ' Arrow down from the first row (Exempelspel.txt) enters the second (Zeta.txt).
+            grid.CurrentCell = grid.Rows(0).Cells(0)
+            grid.CurrentCell = grid.Rows(1).Cells(0)
+            Assert.Equal("Zeta", Jallaren.My.MyProject.Forms.Form42.TextBox1.Text)
+        Finally
+            File.Delete(fil)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Shipped_game_file_opens_and_the_point_table_panels_list_its_tables()
         Module1.exePath = Mapp
         Array.Clear(Module1.tabell_text_konvertering, 0, Module1.tabell_text_konvertering.Length)
