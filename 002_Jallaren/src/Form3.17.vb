@@ -176,7 +176,7 @@ Partial Public Class Form3
                 pos4 = 0
                 ' The description is scanned one character at a time. At the first hyphen, the two
                 ' characters before it go to lottade column 1. At the second hyphen, a
-                ' three-character slice starting two places before it goes to column 2, and the
+                ' two-character slice starting two places before it goes to column 2, and the
                 ' two characters after it go to column 3. Fewer hyphens leave the remaining
                 ' columns untouched.
                 For pos6 = 1 To Len(globalref(19, x))
@@ -184,7 +184,7 @@ Partial Public Class Form3
                         pos4 += 1
                         If pos4 = 1 Then lottade(x + 1, pos4) = Mid(globalref(19, x), pos6 - 2, 2)
                         If pos4 = 2 Then
-                            lottade(x + 1, 2) = Mid(globalref(19, x), pos6 - 2, 3)
+                            lottade(x + 1, 2) = Mid(globalref(19, x), pos6 - 2, 2)
                             lottade(x + 1, 3) = Mid(globalref(19, x), pos6 + 1, 2)
                         End If
                     End If
@@ -363,7 +363,7 @@ Partial Public Class Form3
                         pos4 += 1
                         If pos4 = 1 Then lottade(x + 1, pos4) = Mid(globalref(19, x), pos6 - 2, 2)
                         If pos4 = 2 Then
-                            lottade(x + 1, 2) = Mid(globalref(19, x), pos6 - 2, 3)
+                            lottade(x + 1, 2) = Mid(globalref(19, x), pos6 - 2, 2)
                             lottade(x + 1, 3) = Mid(globalref(19, x), pos6 + 1, 2)
                         End If
                     End If
@@ -552,7 +552,7 @@ Partial Public Class Form3
                         ' branches.
                         If pos4 = 1 Then lottade(x + 1, pos4) = Mid(globalref(19, x), pos6 - 2, 2)
                         If pos4 = 2 Then
-                            lottade(x + 1, 2) = Mid(globalref(19, x), pos6 - 2, 3)
+                            lottade(x + 1, 2) = Mid(globalref(19, x), pos6 - 2, 2)
                             lottade(x + 1, 3) = Mid(globalref(19, x), pos6 + 1, 2)
                         End If
                     End If
@@ -719,7 +719,7 @@ Partial Public Class Form3
                         pos4 += 1
                         If pos4 = 1 Then lottade(x + 1, pos4) = Mid(globalref(19, x), pos6 - 2, 2)
                         If pos4 = 2 Then
-                            lottade(x + 1, 2) = Mid(globalref(19, x), pos6 - 2, 3)
+                            lottade(x + 1, 2) = Mid(globalref(19, x), pos6 - 2, 2)
                             lottade(x + 1, 3) = Mid(globalref(19, x), pos6 + 1, 2)
                         End If
                     End If
@@ -877,7 +877,7 @@ Partial Public Class Form3
                         pos4 += 1
                         If pos4 = 1 Then lottade(x + 1, pos4) = Mid(globalref(19, x), pos6 - 2, 2)
                         If pos4 = 2 Then
-                            lottade(x + 1, 2) = Mid(globalref(19, x), pos6 - 2, 3)
+                            lottade(x + 1, 2) = Mid(globalref(19, x), pos6 - 2, 2)
                             lottade(x + 1, 3) = Mid(globalref(19, x), pos6 + 1, 2)
                         End If
                     End If
@@ -1033,7 +1033,7 @@ Partial Public Class Form3
                         pos4 += 1
                         If pos4 = 1 Then lottade(x + 1, pos4) = Mid(globalref(19, x), pos6 - 2, 2)
                         If pos4 = 2 Then
-                            lottade(x + 1, 2) = Mid(globalref(19, x), pos6 - 2, 3)
+                            lottade(x + 1, 2) = Mid(globalref(19, x), pos6 - 2, 2)
                             lottade(x + 1, 3) = Mid(globalref(19, x), pos6 + 1, 2)
                         End If
                     End If
