@@ -81,7 +81,7 @@ Partial Public Class Form69
         Next
 
         ' Headers 1 to 40 are placeholders here; the display routines overwrite them with real
-        ' template row numbers. Rows 0 to 2 are always shaded, and rows 6, 7, 8 and 13 only when
+        ' template row numbers. Rows 0 to 2 are always shaded, and rows 6, 7, 8 and 12 only when
         ' spelobjekt exceeds the threshold on each line.
         For J = 0 To 40 'lista med koder 
             If J > 0 Then DataGridView1.Columns(J).HeaderText = J
@@ -91,7 +91,7 @@ Partial Public Class Form69
             If spelobjekt > 3 Then DataGridView1.Rows(6).Cells(J).Style.BackColor = Color.Beige
             If spelobjekt > 7 Then DataGridView1.Rows(7).Cells(J).Style.BackColor = Color.Beige
             If spelobjekt > 8 Then DataGridView1.Rows(8).Cells(J).Style.BackColor = Color.Beige
-            If spelobjekt > 13 Then DataGridView1.Rows(13).Cells(J).Style.BackColor = Color.Beige
+            If spelobjekt > 12 Then DataGridView1.Rows(12).Cells(J).Style.BackColor = Color.Beige
         Next
 
         ' Buttons 7 to 45 form thirteen groups of three, one group per match in order. Button7 to
@@ -278,7 +278,7 @@ Partial Public Class Form69
             If spelobjekt > 3 Then DataGridView1.Rows(6).Cells(J).Style.BackColor = Color.Beige
             If spelobjekt > 7 Then DataGridView1.Rows(7).Cells(J).Style.BackColor = Color.Beige
             If spelobjekt > 8 Then DataGridView1.Rows(8).Cells(J).Style.BackColor = Color.Beige
-            If spelobjekt > 13 Then DataGridView1.Rows(13).Cells(J).Style.BackColor = Color.Beige
+            If spelobjekt > 12 Then DataGridView1.Rows(12).Cells(J).Style.BackColor = Color.Beige
         Next
 
 

@@ -79,12 +79,12 @@ Partial Public Class Form69
             DataGridView1.Rows(0).Cells(i).Style.BackColor = Color.Beige
             DataGridView1.Rows(1).Cells(i).Style.BackColor = Color.Beige
             DataGridView1.Rows(2).Cells(i).Style.BackColor = Color.Beige
-            ' Each condition checks spelobjekt before colouring that row, so row 13 is coloured
-            ' only when there are at least 14 rows.
+            ' Each condition checks spelobjekt before colouring that row, so row 12 is coloured
+            ' only when there are at least 13 rows.
             If spelobjekt > 3 Then DataGridView1.Rows(6).Cells(i).Style.BackColor = Color.Beige
             If spelobjekt > 7 Then DataGridView1.Rows(7).Cells(i).Style.BackColor = Color.Beige
             If spelobjekt > 8 Then DataGridView1.Rows(8).Cells(i).Style.BackColor = Color.Beige
-            If spelobjekt > 13 Then DataGridView1.Rows(13).Cells(i).Style.BackColor = Color.Beige
+            If spelobjekt > 12 Then DataGridView1.Rows(12).Cells(i).Style.BackColor = Color.Beige
         Next
         ' Runs visa_mall_fil only after the grid's rows, widths, headers and colours are set.
         visa_mall_fil()

@@ -118,8 +118,8 @@ Partial Public Class Form69
             If spelobjekt > 8 Then
                 DataGridView1.Rows(8).Cells(i).Style.BackColor = Color.Beige
             End If
-            If spelobjekt > 13 Then
-                DataGridView1.Rows(13).Cells(i).Style.BackColor = Color.Beige
+            If spelobjekt > 12 Then
+                DataGridView1.Rows(12).Cells(i).Style.BackColor = Color.Beige
             End If
         Next
     End Sub
@@ -296,8 +296,8 @@ Partial Public Class Form69
             If spelobjekt > 8 Then
                 DataGridView1.Rows(8).Cells(i).Style.BackColor = Color.Beige
             End If
-            If spelobjekt > 13 Then
-                DataGridView1.Rows(13).Cells(i).Style.BackColor = Color.Beige
+            If spelobjekt > 12 Then
+                DataGridView1.Rows(12).Cells(i).Style.BackColor = Color.Beige
             End If
         Next
 
