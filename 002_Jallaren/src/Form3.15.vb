@@ -98,9 +98,8 @@ Partial Public Class Form3
             Form94.DataGridView1.RowHeadersWidth = 55
         Next
 
-        ' All 25 cells of rows 0–2, 6–8 and 13 (matches 1–3, 7–9 and 14) get a beige background.
-        ' Only rows 6, 7, 8 and 13 are checked against spelobjekt, and the test is strict: with
-        ' spelobjekt = 13, row 13 is skipped because 13 > 13 is false.
+        ' All 25 cells of rows 0–2, 6–8 and 12 (matches 1–3, 7–9 and 13) get a beige background.
+        ' Only rows 6, 7, 8 and 12 are checked against spelobjekt.
         For a = 0 To 24
             Form94.DataGridView1.Rows(0).Cells(a).Style.BackColor = Color.Beige
             Form94.DataGridView1.Rows(1).Cells(a).Style.BackColor = Color.Beige
@@ -108,7 +107,7 @@ Partial Public Class Form3
             If spelobjekt > 6 Then Form94.DataGridView1.Rows(6).Cells(a).Style.BackColor = Color.Beige
             If spelobjekt > 7 Then Form94.DataGridView1.Rows(7).Cells(a).Style.BackColor = Color.Beige
             If spelobjekt > 8 Then Form94.DataGridView1.Rows(8).Cells(a).Style.BackColor = Color.Beige
-            If spelobjekt > 13 Then Form94.DataGridView1.Rows(13).Cells(a).Style.BackColor = Color.Beige
+            If spelobjekt > 12 Then Form94.DataGridView1.Rows(12).Cells(a).Style.BackColor = Color.Beige
         Next
 
         ' Each match's three SFT values are ranked 1 (highest) to 3 into cells 18, 19 and 20 for
@@ -191,7 +190,7 @@ Partial Public Class Form3
             If spelobjekt > 6 Then Form94.DataGridView1.Rows(6).Cells(a).Style.BackColor = Color.Beige
             If spelobjekt > 7 Then Form94.DataGridView1.Rows(7).Cells(a).Style.BackColor = Color.Beige
             If spelobjekt > 8 Then Form94.DataGridView1.Rows(8).Cells(a).Style.BackColor = Color.Beige
-            If spelobjekt > 13 Then Form94.DataGridView1.Rows(13).Cells(a).Style.BackColor = Color.Beige
+            If spelobjekt > 12 Then Form94.DataGridView1.Rows(12).Cells(a).Style.BackColor = Color.Beige
         Next
 
 
@@ -286,7 +285,7 @@ Partial Public Class Form3
             If spelobjekt > 6 Then Form94.DataGridView3.Rows(6).Cells(a).Style.BackColor = Color.Beige
             If spelobjekt > 7 Then Form94.DataGridView3.Rows(7).Cells(a).Style.BackColor = Color.Beige
             If spelobjekt > 8 Then Form94.DataGridView3.Rows(8).Cells(a).Style.BackColor = Color.Beige
-            If spelobjekt > 13 Then Form94.DataGridView3.Rows(13).Cells(a).Style.BackColor = Color.Beige
+            If spelobjekt > 12 Then Form94.DataGridView3.Rows(12).Cells(a).Style.BackColor = Color.Beige
         Next
 
         ' This is the same ranking as above. FAT is overwritten with identical values, since SFT
@@ -364,7 +363,7 @@ Partial Public Class Form3
             If spelobjekt > 6 Then Form94.DataGridView3.Rows(6).Cells(a).Style.BackColor = Color.Beige
             If spelobjekt > 7 Then Form94.DataGridView3.Rows(7).Cells(a).Style.BackColor = Color.Beige
             If spelobjekt > 8 Then Form94.DataGridView3.Rows(8).Cells(a).Style.BackColor = Color.Beige
-            If spelobjekt > 13 Then Form94.DataGridView3.Rows(13).Cells(a).Style.BackColor = Color.Beige
+            If spelobjekt > 12 Then Form94.DataGridView3.Rows(12).Cells(a).Style.BackColor = Color.Beige
         Next
 
 
