@@ -132,7 +132,7 @@ Partial Public Class Form42
     End Sub
 
     ''' <summary>
-    ''' Rebuilds Form16 through Form3.Laddaform16, which shows it; as after a coupon load (Form3.17)
+    ''' Rebuilds Form16 through Form3.Laddaform16, which shows it; as after a coupon load (Form3.Kupongval_tabell.vb)
     ''' it is hidden again, so it does not cover Form4 and Form5.
     ''' </summary>
     Sub Ladda_konverteringstabell()
