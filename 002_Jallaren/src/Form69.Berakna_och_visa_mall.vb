@@ -380,11 +380,10 @@ Partial Public Class Form69
         ' Labels 253 and 254 show the first and last row numbers of the current page.
         Label253.Text = HScrollBar1.Value * 40 - 39
         Label254.Text = HScrollBar1.Value * 40
-        ' antal_rader is capped at 40, while the scroll range uses the uncapped total, so 25 rows
-        ' give Int(25/40)+1 = 1 and 100 rows give Int(2.5)+1 = 3.
+        ' The scroll range uses the whole row total, so 25 rows give Int(25/40)+1 = 1 and 100 rows
+        ' give Int(2.5)+1 = 3.
         Dim antal_rader As Single = rader_mall_golay + rader_mall_fil
-        If rader_mall_golay + rader_mall_fil > 40 Then antal_rader = 40
-        HScrollBar1.Maximum = Int((rader_mall_golay + rader_mall_fil) / 40) + 1
+        HScrollBar1.Maximum = Int(antal_rader / 40) + 1
     End Sub
     ''' <summary>
     ''' Shows at most the first 40 rows read from a template file, taking the codes from
