@@ -97,7 +97,6 @@ Partial Public Class Form17
                     filtreradenkelrad_usystem(antal_uppfyller_stigande) = filtreradenkelrad_usystem(w)
                 End If
             Next
-            If stigande_raknare = 10 Then antal_sant_stigande += 1
             testade_utgangsrader += 1
             ' The share is truncated, not rounded, to two decimals. For example, 7 of 30 filters
             ' gives 10000*7/30 = 2333.33, Int gives 2333, and the label shows 23.33 %.
@@ -202,7 +201,6 @@ nasta_fall4448:
                     filtreradenkelrad_usystem(antal_uppfyller_stigande) = filtreradenkelrad_usystem(w)
                 End If
             Next
-            If stigande_raknare = 9 Then antal_sant_stigande += 1
             testade_utgangsrader += 1
             ' The progress counter is shared with the other filter routines, so the label tracks
             ' all filter groups together.
@@ -302,7 +300,6 @@ nasta_fall4449:
                     filtreradenkelrad_usystem(antal_uppfyller_stigande) = filtreradenkelrad_usystem(w)
                 End If
             Next
-            If stigande_raknare = 8 Then antal_sant_stigande += 1
             testade_utgangsrader += 1
             Label6.Text = "Testade  " & Int(10000 * testade_utgangsrader / (totalt_antal_utgangsfilter)) / 100 & " %"
             DataGridView2.Rows.Add()
@@ -398,7 +395,6 @@ nasta_fall4450:
                     filtreradenkelrad_usystem(antal_uppfyller_stigande) = filtreradenkelrad_usystem(w)
                 End If
             Next
-            If stigande_raknare = 7 Then antal_sant_stigande += 1
             testade_utgangsrader += 1
             ' Truncated to two decimals, like the grid percentages.
             Label6.Text = "Testade  " & Int(10000 * testade_utgangsrader / (totalt_antal_utgangsfilter)) / 100 & " %"
