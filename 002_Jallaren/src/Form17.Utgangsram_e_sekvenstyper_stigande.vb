@@ -234,8 +234,7 @@ Partial Public Class Form17
     ''' <summary>
     ''' Runs the filters in slot 120, the twelve-step variant of the run filter. Unlike the
     ''' thirteen-step version, games whose played sign is outside the system get a marker value that
-    ''' breaks any run. Processing of slot 120 stops at the first filter that finns_rad reports as
-    ''' False.
+    ''' breaks any run. A filter that finns_rad reports as False is skipped.
     ''' </summary>
     Sub Kontrollera_antal_stigande_tolvingar()
         Dim funnit As Single
@@ -248,9 +247,9 @@ Partial Public Class Form17
         Dim d As Byte
 
         For i = 1 To antal_tvingat(120)
-            ' Exit For ends the whole slot, so no later filter in slot 120 is run or reported, and
-            ' the progress count skips them too.
-            If finns_rad(aktivt_tvingatfilter(120, i)) = False Then Exit For
+            ' Continue For skips only this filter: it is neither run nor reported, and the progress
+            ' count skips it too.
+            If finns_rad(aktivt_tvingatfilter(120, i)) = False Then Continue For
             k = 0
             For x = 1 To antalet_kombinationer_utgangsram
                 slutstegnr = 0
@@ -336,7 +335,7 @@ Partial Public Class Form17
 
     ''' <summary>
     ''' Runs the filters in slot 119 for runs of exactly 11 steps, with the same marker handling and
-    ''' the same early stop on finns_rad as the twelve-step version.
+    ''' the same skip on finns_rad as the twelve-step version.
     ''' </summary>
     Sub Kontrollera_antal_stigande_elvingar()
 
@@ -351,7 +350,7 @@ Partial Public Class Form17
 
         For i = 1 To antal_tvingat(119)
             k = 0
-            If finns_rad(aktivt_tvingatfilter(119, i)) = False Then Exit For
+            If finns_rad(aktivt_tvingatfilter(119, i)) = False Then Continue For
             For x = 1 To antalet_kombinationer_utgangsram
                 slutstegnr = 0
                 For y = 1 To spelobjekt
