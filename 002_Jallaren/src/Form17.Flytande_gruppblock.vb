@@ -763,7 +763,6 @@ Partial Public Class Form17
 
                                 If Hittat_gruppfilter_filtertyp(ax, b) = 22 Then
                                     grupp_true = 0
-                                    If grupp_true = 1 Then sanna_grupp(ax) += 1
                                 End If
 
                                 'Kontrollerar att grupptyp 23= tecken ettor i utgångsfiltren är uppfyllda
@@ -1572,7 +1571,6 @@ Partial Public Class Form17
 
                                 If Hittat_gruppfilter_filtertyp(ax, b) = 22 Then
                                     grupp_true = 0
-                                    If grupp_true = 1 Then sanna_grupp(ax) += 1
                                 End If
 
                                 'Kontrollerar att grupptyp 23= tecken ettor i utgångsfiltren är uppfyllda
@@ -2284,7 +2282,6 @@ Partial Public Class Form17
 
                                 If Hittat_gruppfilter_filtertyp(ax, b) = 22 Then
                                     grupp_true = 0
-                                    If grupp_true = 1 Then sanna_grupp(ax) += 1
                                 End If
 
                                 'Kontrollerar att grupptyp 23= tecken ettor i utgångsfiltren är uppfyllda
@@ -2987,7 +2984,6 @@ Partial Public Class Form17
 
                                 If Hittat_gruppfilter_filtertyp(ax, b) = 22 Then
                                     grupp_true = 0
-                                    If grupp_true = 1 Then sanna_grupp(ax) += 1
                                 End If
 
                                 'Kontrollerar att grupptyp 23= tecken ettor i utgångsfiltren är uppfyllda

@@ -544,7 +544,6 @@ Partial Public Class Form17
                                 End If
                                 If (Hittat_gruppfilter_filtertyp(filtertyp, filtretal) = 22) Then
                                     grupp_true = 0
-                                    If grupp_true = 1 Then sanna_grupp(filtertyp) += 1
                                 End If
                                 If (Hittat_gruppfilter_filtertyp(filtertyp, filtretal) = 23) Then
                                     Kontrollera_grupp_teckenettor()
