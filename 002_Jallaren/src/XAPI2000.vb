@@ -271,7 +271,7 @@ Module XAPI2000
     Public Declare Sub GetFieldValueFromText_x Lib "XAPI2000.DLL" Alias "GetFieldValueFromText" (ByVal sText As String, ByVal sFieldName As String, ByVal sSep As String, ByVal sFieldData As String)
     Public Declare Function GetFileSystem_x Lib "XAPI2000.DLL" Alias "GetFileSystem" (ByVal Drv As String, ByVal FS As String) As Boolean
     Public Declare Function GetFileVersionData_x Lib "XAPI2000.DLL" Alias "GetFileVersionData" (ByVal FName As String, ByVal CompanyName As String, ByVal ProductName As String, ByVal ProductVer As String, ByVal FileDesc As String, ByVal FileVer As String, ByVal InternalName As String, ByVal Copyright As String, ByVal Comments As String) As Boolean
-    Public Declare Function GetFileVersionNumber Lib "XAPI2000.DLL" (ByVal FName As String, ByVal VNR_MS As Integer, ByVal VNR_LS As Integer) As Boolean
+    Public Declare Function GetFileVersionNumber Lib "XAPI2000.DLL" (ByVal FName As String, ByRef VNR_MS As Integer, ByRef VNR_LS As Integer) As Boolean
     Public Declare Function GetFilenameExtDescription_x Lib "XAPI2000.DLL" Alias "GetFilenameExtDescription" (ByVal Ext As String, ByVal Desc As String) As Boolean
     Public Declare Sub GetFirstCdRomDrive_x Lib "XAPI2000.DLL" Alias "GetFirstCdRomDrive" (ByVal Drv As String)
     Public Declare Function GetFirstSpecWeekDay Lib "XAPI2000.DLL" (ByVal WD As Integer, ByVal Year As Integer, ByVal Month As Integer) As Integer
@@ -422,7 +422,7 @@ Module XAPI2000
     Public Declare Sub RemoveLastBackslash_x Lib "XAPI2000.DLL" Alias "RemoveLastBackslash" (ByVal FName As String)
     Public Declare Function RemoveWriteProtAttribute Lib "XAPI2000.DLL" (ByVal FName As String) As Boolean
     Public Declare Function RunApplication Lib "XAPI2000.DLL" (ByVal FName As String, ByVal Flags As Integer) As Boolean
-    Public Declare Function RunApplicationEx Lib "XAPI2000.DLL" (ByVal FName As String, ByVal Parameters As String, ByVal ProcessID As Integer) As Boolean
+    Public Declare Function RunApplicationEx Lib "XAPI2000.DLL" (ByVal FName As String, ByVal Parameters As String, ByRef ProcessID As Integer) As Boolean
     Public Declare Function SecToHMS Lib "XAPI2000.DLL" (ByVal Seconds As Integer, ByRef H As Integer, ByRef M As Integer, ByRef S As Integer) As Boolean
     Public Declare Function SetAutoStartApp Lib "XAPI2000.DLL" (ByVal AppName As String, ByVal FName As String, ByVal Flags As Integer) As Boolean
     Public Declare Function SetFileDateTime Lib "XAPI2000.DLL" (ByVal FName As String, ByVal Y As Integer, ByVal Mo As Integer, ByVal D As Integer, ByVal H As Integer, ByVal M As Integer, ByVal S As Integer) As Boolean
@@ -694,7 +694,7 @@ Module XAPI2000
     End Sub
     
     ' __________________________________________________________________________________________________
-    Public Sub PickFirstAndLastAndMiddleName(ByVal sName As String, ByVal sFirstName As String, ByVal sMidName As String, ByVal sLastName As String)
+    Public Sub PickFirstAndLastAndMiddleName(ByVal sName As String, ByRef sFirstName As String, ByRef sMidName As String, ByRef sLastName As String)
         ' Same scheme as PickFirstAndLastName with a third 350-character buffer, passed between
         ' the first-name and last-name buffers in the native argument order.
         Dim sFName As String
@@ -1428,7 +1428,7 @@ DateFormatStr_Err:
     End Function
     
     ' __________________________________________________________________________________________________
-    Public Sub YWDFromDate(ByVal DateVal As Object, ByVal Y As Integer, ByVal WNr As Integer, ByVal WDay As Integer)
+    Public Sub YWDFromDate(ByVal DateVal As Object, ByRef Y As Integer, ByRef WNr As Integer, ByRef WDay As Integer)
         ' The Date is turned into a Julian day number by JulianDay first, because the native
         ' week-date routine works only from Julian numbers.
         Dim Ret As Integer
