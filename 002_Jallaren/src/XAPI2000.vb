@@ -416,7 +416,7 @@ Module XAPI2000
     ''' characters instead of cutting at the first null.
     ''' </summary>
     Public Declare Function ReadFileDataBytes_x Lib "XAPI2000.DLL" Alias "ReadFileDataBytes" (ByVal FName As String, ByVal StartOffset As Integer, ByVal BytesToRead As Integer, ByVal Buffer As String) As Boolean
-    Public Declare Function RegKeyExists Lib "XAPI2000.DLL" (ByVal RotKey As Long, ByVal SubKey As String) As Boolean
+    Public Declare Function RegKeyExists Lib "XAPI2000.DLL" (ByVal RotKey As Integer, ByVal SubKey As String) As Boolean
     Public Declare Sub RemoveDupBackslashes_x Lib "XAPI2000.DLL" Alias "RemoveDupBackslashes" (ByVal FName As String)
     Public Declare Sub RemoveDupBackslashesEx_x Lib "XAPI2000.DLL" Alias "RemoveDupBackslashesEx" (ByVal FName As String)
     Public Declare Sub RemoveLastBackslash_x Lib "XAPI2000.DLL" Alias "RemoveLastBackslash" (ByVal FName As String)
@@ -506,7 +506,7 @@ Module XAPI2000
     ''' PathRelativePathToA writes the relative path into its first argument and returns nonzero on
     ''' success, zero when no relative path can be formed.
     ''' </summary>
-    Public Declare Function PathRelativePathTo Lib "shlwapi.dll" Alias "PathRelativePathToA" (ByVal pszPath As String, ByVal pszFrom As String, ByVal dwAttrFrom As Long, ByVal pszTo As String, ByVal dwAttrTo As Long) As Long
+    Public Declare Function PathRelativePathTo Lib "shlwapi.dll" Alias "PathRelativePathToA" (ByVal pszPath As String, ByVal pszFrom As String, ByVal dwAttrFrom As Integer, ByVal pszTo As String, ByVal dwAttrTo As Integer) As Integer
     
     ' __________________________________________________________________________________________________
     Public Sub StrStripLastNulls(ByRef S As String)
