@@ -821,10 +821,10 @@ Module XAPI2000
     ' __________________________________________________________________________________________________
     Public Function ConvertToLocaleNumberFormat(ByVal S As String) As String
         Dim Temp As String
-        ' The 300-character allocation is replaced by S plus one null, so the locale-formatted
-        ' number must not be longer than the input text.
+        ' S is followed by the 300-character null allocation, room for the separators and
+        ' decimals the locale format adds to the input text.
         Temp = New String(Chr(0), 300)
-        Temp = S & Chr(0)
+        Temp = S & Temp
         Call ConvertToLocaleNumberFormat_x(Temp)
         ConvertToLocaleNumberFormat = StrStripLastNullsF(Temp)
     End Function
@@ -1000,11 +1000,11 @@ Module XAPI2000
     
     ' __________________________________________________________________________________________________
     Public Function ReadFileDataBytes(ByVal FName As String, ByVal StartOffset As Integer, ByVal BytesToRead As Integer, ByRef Buffer As String) As Boolean
-        ' The 2060-character buffer bounds what one call can deliver; the data are raw bytes, so
-        ' the first BytesToRead characters are kept nulls included, and Buffer is left unchanged
-        ' when the call fails.
+        ' The buffer is sized from BytesToRead, plus a terminator, so one call can deliver all it
+        ' reads; the data are raw bytes, so the first BytesToRead characters are kept nulls
+        ' included, and Buffer is left unchanged when the call fails.
         Dim Temp As String
-        Temp = New String(Chr(0), 2060)
+        Temp = New String(Chr(0), BytesToRead + 1)
         If ReadFileDataBytes_x(FName, StartOffset, BytesToRead, Temp) Then
             Buffer = Left$(Temp, BytesToRead)
             ReadFileDataBytes = True
@@ -1624,12 +1624,12 @@ TimeFormatStr_Err:
     
     ' __________________________________________________________________________________________________
     Public Sub XPNrFormatPnr(ByRef PostNr As String, ByVal IncludeSpace As Boolean)
-        ' An empty PostNr is left as it was; otherwise the text plus one null is reformatted in
-        ' place and cut at its first null.
+        ' An empty PostNr is left as it was; otherwise the text plus the 300 nulls, room for the
+        ' space IncludeSpace inserts, is reformatted in place and cut at its first null.
         Dim Temp As String
         Temp = New String(Chr(0), 300)
         If PostNr <> "" Then
-            Temp = PostNr & Chr(0)
+            Temp = PostNr & Temp
             Call XPNrFormatPnr_x(Temp, IncludeSpace)
             PostNr = Temp
             Call StrStripLastNulls(PostNr)
