@@ -1,9 +1,10 @@
 /*
  * Stand-in for the native XAPI2000.DLL (a Windows DLL that can't be had here). It holds only the
  * native members the program reaches: StrCount, DirCreate, HiResTimer_Start and
- * HiResTimer_GetElapsedTime, taking their arguments as XAPI2000.vb's Declares pass them (ANSI
- * strings, Integer, Boolean as a 4-byte BOOL). Built by Jallaren.vbproj with gcc into the file
- * name XAPI2000.DLL beside Jallaren.exe, where Mono finds it.
+ * HiResTimer_GetElapsedTime, and FileExists, which GetMP3TagData asks before it reads a tag,
+ * taking their arguments as XAPI2000.vb's Declares pass them (ANSI strings, Integer, Boolean as a
+ * 4-byte BOOL). Built by Jallaren.vbproj with gcc into the file name XAPI2000.DLL beside
+ * Jallaren.exe, where Mono finds it.
  */
 #include <errno.h>
 #include <string.h>
@@ -49,6 +50,19 @@ int DirCreate(const char *Directory)
     }
     mkdir(path, 0777);
     return is_dir(path);
+}
+
+/* True when FName names an existing file, not a folder; backslashes count as separators. */
+int FileExists(const char *FName)
+{
+    char path[4096];
+    size_t i, n;
+    struct stat st;
+    if (FName == NULL || (n = strlen(FName)) == 0 || n >= sizeof path)
+        return 0;
+    for (i = 0; i <= n; i++)
+        path[i] = FName[i] == '\\' ? '/' : FName[i];
+    return stat(path, &st) == 0 && S_ISREG(st.st_mode);
 }
 
 static struct timespec started;

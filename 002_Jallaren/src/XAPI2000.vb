@@ -29,7 +29,7 @@ Module XAPI2000
     End Structure
     ''' <summary>
     ''' Filled field by field by GetMP3TagData from the fixed-width tag block at the end of a file;
-    ''' Genre holds the character code of a single byte rather than text.
+    ''' Genre holds the value of a single byte rather than text.
     ''' </summary>
     Public Structure TMP3Data
         Dim Songname As String
@@ -1656,12 +1656,15 @@ TimeFormatStr_Err:
         ' Reads the fixed-layout tag with VB file functions rather than the native library.
         Dim F As Integer
         Dim Temp As String
+        Dim Genre As Byte
         GetMP3TagData = False
         ' A missing file raises error 2 with source "XAPI2000" rather than returning False.
         If Not FileExists(FName) Then
             Err.Raise(2, "XAPI2000", "File Not Found!")
             Exit Function
         End If
+        ' A file shorter than the 128-byte tag block holds no tag and returns False unopened.
+        If FileLen(FName) < 128 Then Exit Function
         ' FreeFile picks an unused file number, which is opened for binary, read-only access.
         F = FreeFile
         FileOpen(F, FName, OpenMode.Binary, OpenAccess.Read)
@@ -1675,8 +1678,8 @@ TimeFormatStr_Err:
             FileClose(F)
             Exit Function
         End If
-        ' Fields are read in tag order with fixed widths of 30, 30, 30, 4 and 29 characters, each
-        ' InputString advancing the file position.
+        ' Fields are read in tag order with fixed widths of 30, 30, 30, 4 and 30 characters, each
+        ' InputString advancing the file position, so Genre is the tag's last byte.
         Temp = InputString(F, 30)
         MP3Data.Songname = Temp
         Temp = Trim(InputString(F, 30))
@@ -1685,11 +1688,12 @@ TimeFormatStr_Err:
         MP3Data.Album = Temp
         Temp = Trim(InputString(F, 4))
         MP3Data.Year = Temp
-        Temp = Trim(InputString(F, 29))
+        Temp = Trim(InputString(F, 30))
         MP3Data.Comment = Temp
-        ' Genre takes the character code of the next single character.
-        Temp = Asc(Trim$(InputString(F, 1)))
-        MP3Data.Genre = Temp
+        ' Genre takes the value of the next single byte, read as a byte so a space (32) or a null
+        ' counts as any other.
+        FileGet(F, Genre)
+        MP3Data.Genre = Genre
         FileClose(F)
         ' True only after every field was read and the file closed.
         GetMP3TagData = True

@@ -23,4 +23,21 @@ Public Class NativeStubTests
         Assert.Equal("3131", Module1.filtreradenkelrad(2))
     End Sub
 
+    <Fact>
+    Public Sub Mp3TagGivesLastByteAsGenreAndShortFileFalse()
+        Dim tagg = IO.Path.GetTempFileName(), kort = IO.Path.GetTempFileName()
+        Dim data(199) As Byte
+        ' "TAG" opens the last 128 bytes, and the genre, their last byte, is a space.
+        data(72) = 84 : data(73) = 65 : data(74) = 71
+        data(199) = 32
+        IO.File.WriteAllBytes(tagg, data)
+        IO.File.WriteAllBytes(kort, New Byte(49) {})
+        Dim mp3 As XAPI2000.TMP3Data
+        Assert.True(XAPI2000.GetMP3TagData(tagg, mp3))
+        Assert.Equal(32, mp3.Genre)
+        Assert.False(XAPI2000.GetMP3TagData(kort, mp3))
+        IO.File.Delete(tagg)
+        IO.File.Delete(kort)
+    End Sub
+
 End Class
