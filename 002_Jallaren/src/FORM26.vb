@@ -996,12 +996,13 @@ AvnavPos:
             antalträffar = LineInput(1)
 
             For rad = 1 To antalträffar
-                ' The size check runs before each row is read, and the handler leaves at once when
-                ' it trips.
-                If ListBox1.Items.Count > 50 Then
+                ' The size check runs before each row is read and stops the load at 50 rows, the
+                ' last slot; the loop is left so the end below still rebuilds the shared state and
+                ' enables Form4 again.
+                If ListBox1.Items.Count > 49 Then
                     MsgBox("Progammet kan hantera max 50 olika filtertyper för grundramen", MsgBoxStyle.Exclamation, "Maxvärde nådd")
                     FileClose(1)
-                    Exit Sub
+                    Exit For
                 End If
 
                 rad_i_fil = LineInput(1)
@@ -1009,7 +1010,8 @@ AvnavPos:
                 hittad = 0
                 With ListBox1
                     ' The duplicate test looks at the shared slots, which mirror the list because
-                    ' check_inverstyper ran after the last change.
+                    ' check_inverstyper ran after the last change and each row added below goes to
+                    ' the slot after the list's last row.
                     For i = 1 To ListBox1.Items.Count
                         If inverstyper_grundram(i) = rad_i_fil Then
                             hittad = 1
@@ -1018,12 +1020,12 @@ AvnavPos:
                 End With
 
                 If hittad = 0 Then
-                    ' A new row goes into slot rad, its row number in the file, and into the list
+                    ' A new row goes into the slot after the list's last row, and into the list
                     ' upper-cased. The final check_inverstyper then recopies all slots from the
                     ' list. For example, with "1X2" listed and a file of 1X2 and 2*1, row 1 is
-                    ' skipped, row 2 is added, and the list holds two rows.
-                    inverstyper_grundram(rad) = rad_i_fil
-                    ListBox1.Items.Add(UCase(inverstyper_grundram(rad)))
+                    ' skipped, row 2 is added in slot 2, and the list holds two rows.
+                    inverstyper_grundram(ListBox1.Items.Count + 1) = rad_i_fil
+                    ListBox1.Items.Add(UCase(rad_i_fil))
                 End If
             Next
         End If

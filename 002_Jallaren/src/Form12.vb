@@ -900,12 +900,12 @@ nisse:
             ' from 0 to 255.
             count = LineInput(1)
             For nr = 1 To count
-                ' Loading stops once the list holds more than 50 entries, and the file is closed
-                ' before leaving.
-                If ListBox1.Items.Count > 50 Then
+                ' Loading stops once the list holds 50 entries, the last slot; the loop is left so
+                ' the end below still sets the count and enables Form4 again.
+                If ListBox1.Items.Count > 49 Then
                     MsgBox("Progammet kan hantera max 50 olika filtertyper för grundramen", MsgBoxStyle.Exclamation, "Maxvärde nådd")
                     FileClose(1)
-                    Exit Sub
+                    Exit For
                 End If
                 ' Each following line is one sequence, read as raw text.
                 linje = LineInput(1)
@@ -916,10 +916,10 @@ nisse:
                     If filtertyp_grundram(x3) = linje Then ok = 1
                 Next
                 If ok = 0 Then
-                    ' The line is stored in the slot numbered by its position in the file and is
-                    ' shown upper-cased in the list.
-                    filtertyp_grundram(nr) = linje
-                    ListBox1.Items.Add(UCase(filtertyp_grundram(nr)))
+                    ' The line is stored in the slot after the list's last entry, so the slots keep
+                    ' matching the list, and is shown upper-cased in the list.
+                    filtertyp_grundram(ListBox1.Items.Count + 1) = linje
+                    ListBox1.Items.Add(UCase(linje))
                 End If
             Next nr
         End If

@@ -3,7 +3,8 @@ Imports Jallaren
 
 ''' <summary>
 ''' Base-frame panels Form20/21 (points), Form22/28/29/39 (E-tables), Form25 (sign combinations)
-''' and Form27 (inverse sequences), reached the way the program reaches them.
+''' and Form27 (inverse sequences), and the file loads of the Form26 (inverse types) and Form12
+''' (sequences) lists, reached the way the program reaches them.
 ''' </summary>
 Public Class BasePanels1Tests
 
@@ -100,4 +101,64 @@ Public Class BasePanels1Tests
         Assert.True(Module1.filter(36))
         Assert.Equal(CByte(1), Module1.invers_grundram_filtreringstyp)
     End Sub
+
+    ' A file loaded into a list that already holds rows (Form26, the inverse types; Form12, the
+    ' sequences) adds its new rows after them and skips rows met again; with 50 rows listed it adds
+    ' none, says so and gives the coupon pane back.
+    <Fact>
+    Public Sub TypeAndSequenceListsMergeALoadedFileAndStopAtFifty()
+        Dim f26 = Jallaren.My.MyProject.Forms.Form26
+        Dim f12 = Jallaren.My.MyProject.Forms.Form12
+        Ladda_in_i_lista(f26.ListBox1, f26.Button106, AddressOf f26.check_inverstyper, Module1.inverstyper_grundram)
+        Ladda_in_i_lista(f12.ListBox1, f12.Button55, AddressOf f12.check_filtertyp, Module1.filtertyp_grundram)
+    End Sub
+
+    Private Shared Sub Ladda_in_i_lista(lista As ListBox, ladda As Button, bygg As Action, fack() As String)
+        Dim fil = IO.Path.Combine(IO.Path.GetTempPath(), "lista.sekv1")
+        Module1.exePath = IO.Path.GetTempPath().TrimEnd("/"c)
+        lista.FindForm().Show()
+        lista.Items.Clear()
+        lista.Items.AddRange({"1X2", "XX", "2"})
+        bygg()
+        IO.File.WriteAllLines(fil, {"2", "**", "1X2"})
+        Klicka_och_ladda(ladda, fil)
+        Assert.Equal({"1X2", "XX", "2", "**"}, lista.Items.Cast(Of String)().ToArray())
+        Assert.Equal({"1X2", "XX", "2", "**"}, fack.Skip(1).Take(4).ToArray())
+
+        lista.Items.Clear()
+        For i = 1 To 50
+            lista.Items.Add(New String("1"c, i))
+        Next
+        bygg()
+        Klicka_och_ladda(ladda, fil)
+        Assert.Equal(50, lista.Items.Count)
+        Assert.True(Jallaren.My.MyProject.Forms.Form4.Enabled)
+    End Sub
+
+    ' Clicks knapp and answers the file dialog it opens (Mono's own dialog form) with fil, and a
+    ' message box after it with OK.
+    Private Shared Sub Klicka_och_ladda(knapp As Button, fil As String)
+        Using svara As New Timer With {.Interval = 200}
+            AddHandler svara.Tick,
+                Sub()
+                    For Each ruta In Application.OpenForms.OfType(Of Form)().Where(Function(r) r.GetType().Name = "DialogForm").ToList()
+                        Dim delar = Delar_av(ruta)
+                        delar.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = fil
+                        delar.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+                    Next
+                    Besvara("OK")
+                End Sub
+            svara.Start()
+            knapp.PerformClick()
+        End Using
+    End Sub
+
+    Private Shared Function Delar_av(c As Control) As List(Of Control)
+        Dim alla As New List(Of Control)
+        For Each k As Control In c.Controls
+            alla.Add(k)
+            alla.AddRange(Delar_av(k))
+        Next
+        Return alla
+    End Function
 End Class
