@@ -64,7 +64,7 @@ Partial Public Class Form17
         Form89.DataGridView1.Rows(19).Cells(2).Value = (Int(10000 * antalraknatutdel / antalet_kombinationer_grundram)) / 100
         Form89.DataGridView1.Rows(19).Cells(3).Value = antalet_kombinationer_grundram - antalraknatutdel
         Form89.DataGridView1.Rows(19).Cells(4).Value = (Int(10000 * (antalet_kombinationer_grundram - antalraknatutdel) / antalet_kombinationer_grundram)) / 100
-        Form89.DataGridView1.Rows(19).Cells(5).Value = (Int(10000 * (antalraknatutdel / antalet_kombinationer_grundram_fast))) / 10
+        Form89.DataGridView1.Rows(19).Cells(5).Value = (Int(10000 * (antalraknatutdel / antalet_kombinationer_grundram_fast))) / 100
         ' From here on the shared count is the kept count, so the next filter scans only the
         ' compacted front of filtreradenkelrad.
         antalet_kombinationer_grundram = antalraknatutdel
@@ -112,7 +112,7 @@ Partial Public Class Form17
         Form89.DataGridView1.Rows(12).Cells(2).Value = (Int(10000 * antalraknatutdel / antalet_kombinationer_grundram)) / 100
         Form89.DataGridView1.Rows(12).Cells(3).Value = antalet_kombinationer_grundram - antalraknatutdel
         Form89.DataGridView1.Rows(12).Cells(4).Value = (Int(10000 * (antalet_kombinationer_grundram - antalraknatutdel) / antalet_kombinationer_grundram)) / 100
-        Form89.DataGridView1.Rows(12).Cells(5).Value = (Int(10000 * (antalraknatutdel / antalet_kombinationer_grundram_fast))) / 10
+        Form89.DataGridView1.Rows(12).Cells(5).Value = (Int(10000 * (antalraknatutdel / antalet_kombinationer_grundram_fast))) / 100
         antalet_kombinationer_grundram = antalraknatutdel
         My.Application.DoEvents()
 
@@ -153,7 +153,7 @@ Partial Public Class Form17
         Form89.DataGridView1.Rows(13).Cells(2).Value = (Int(10000 * antalraknatutdel / antalet_kombinationer_grundram)) / 100
         Form89.DataGridView1.Rows(13).Cells(3).Value = antalet_kombinationer_grundram - antalraknatutdel
         Form89.DataGridView1.Rows(13).Cells(4).Value = (Int(10000 * (antalet_kombinationer_grundram - antalraknatutdel) / antalet_kombinationer_grundram)) / 100
-        Form89.DataGridView1.Rows(13).Cells(5).Value = (Int(10000 * (antalraknatutdel / antalet_kombinationer_grundram_fast))) / 10
+        Form89.DataGridView1.Rows(13).Cells(5).Value = (Int(10000 * (antalraknatutdel / antalet_kombinationer_grundram_fast))) / 100
         antalet_kombinationer_grundram = antalraknatutdel
         My.Application.DoEvents()
 
@@ -195,7 +195,7 @@ Partial Public Class Form17
         Form89.DataGridView1.Rows(14).Cells(2).Value = (Int(10000 * antalraknatutdel / antalet_kombinationer_grundram)) / 100
         Form89.DataGridView1.Rows(14).Cells(3).Value = antalet_kombinationer_grundram - antalraknatutdel
         Form89.DataGridView1.Rows(14).Cells(4).Value = (Int(10000 * (antalet_kombinationer_grundram - antalraknatutdel) / antalet_kombinationer_grundram)) / 100
-        Form89.DataGridView1.Rows(14).Cells(5).Value = (Int(10000 * (antalraknatutdel / antalet_kombinationer_grundram_fast))) / 10
+        Form89.DataGridView1.Rows(14).Cells(5).Value = (Int(10000 * (antalraknatutdel / antalet_kombinationer_grundram_fast))) / 100
         antalet_kombinationer_grundram = antalraknatutdel
         My.Application.DoEvents()
 
@@ -255,7 +255,7 @@ Partial Public Class Form17
         Form89.DataGridView1.Rows(8).Cells(2).Value = (Int(10000 * antalraknatutdel / antalet_kombinationer_grundram)) / 100
         Form89.DataGridView1.Rows(8).Cells(3).Value = antalet_kombinationer_grundram - antalraknatutdel
         Form89.DataGridView1.Rows(8).Cells(4).Value = (Int(10000 * (antalet_kombinationer_grundram - antalraknatutdel) / antalet_kombinationer_grundram)) / 100
-        Form89.DataGridView1.Rows(8).Cells(5).Value = (Int(10000 * (antalraknatutdel / antalet_kombinationer_grundram_fast))) / 10
+        Form89.DataGridView1.Rows(8).Cells(5).Value = (Int(10000 * (antalraknatutdel / antalet_kombinationer_grundram_fast))) / 100
         antalet_kombinationer_grundram = antalraknatutdel
         My.Application.DoEvents()
     End Sub
@@ -297,7 +297,7 @@ Partial Public Class Form17
         Form89.DataGridView1.Rows(9).Cells(2).Value = (Int(10000 * antalraknatutdel / antalet_kombinationer_grundram)) / 100
         Form89.DataGridView1.Rows(9).Cells(3).Value = antalet_kombinationer_grundram - antalraknatutdel
         Form89.DataGridView1.Rows(9).Cells(4).Value = (Int(10000 * (antalet_kombinationer_grundram - antalraknatutdel) / antalet_kombinationer_grundram)) / 100
-        Form89.DataGridView1.Rows(9).Cells(5).Value = (Int(10000 * (antalraknatutdel / antalet_kombinationer_grundram_fast))) / 10
+        Form89.DataGridView1.Rows(9).Cells(5).Value = (Int(10000 * (antalraknatutdel / antalet_kombinationer_grundram_fast))) / 100
         antalet_kombinationer_grundram = antalraknatutdel
         My.Application.DoEvents()
     End Sub
@@ -338,7 +338,7 @@ Partial Public Class Form17
         Form89.DataGridView1.Rows(10).Cells(2).Value = (Int(10000 * antalraknatutdel / antalet_kombinationer_grundram)) / 100
         Form89.DataGridView1.Rows(10).Cells(3).Value = antalet_kombinationer_grundram - antalraknatutdel
         Form89.DataGridView1.Rows(10).Cells(4).Value = (Int(10000 * (antalet_kombinationer_grundram - antalraknatutdel) / antalet_kombinationer_grundram)) / 100
-        Form89.DataGridView1.Rows(10).Cells(5).Value = (Int(10000 * (antalraknatutdel / antalet_kombinationer_grundram_fast))) / 10
+        Form89.DataGridView1.Rows(10).Cells(5).Value = (Int(10000 * (antalraknatutdel / antalet_kombinationer_grundram_fast))) / 100
         antalet_kombinationer_grundram = antalraknatutdel
         My.Application.DoEvents()
     End Sub
@@ -389,7 +389,7 @@ Partial Public Class Form17
         Form89.DataGridView1.Rows(4).Cells(2).Value = (Int(10000 * antalraknatutdel / antalet_kombinationer_grundram)) / 100
         Form89.DataGridView1.Rows(4).Cells(3).Value = antalet_kombinationer_grundram - antalraknatutdel
         Form89.DataGridView1.Rows(4).Cells(4).Value = (Int(10000 * (antalet_kombinationer_grundram - antalraknatutdel) / antalet_kombinationer_grundram)) / 100
-        Form89.DataGridView1.Rows(4).Cells(5).Value = (Int(10000 * (antalraknatutdel / antalet_kombinationer_grundram_fast))) / 10
+        Form89.DataGridView1.Rows(4).Cells(5).Value = (Int(10000 * (antalraknatutdel / antalet_kombinationer_grundram_fast))) / 100
         antalet_kombinationer_grundram = antalraknatutdel
         My.Application.DoEvents()
     End Sub
@@ -432,7 +432,7 @@ Partial Public Class Form17
         Form89.DataGridView1.Rows(5).Cells(2).Value = (Int(10000 * antalraknatutdel / antalet_kombinationer_grundram)) / 100
         Form89.DataGridView1.Rows(5).Cells(3).Value = antalet_kombinationer_grundram - antalraknatutdel
         Form89.DataGridView1.Rows(5).Cells(4).Value = (Int(10000 * (antalet_kombinationer_grundram - antalraknatutdel) / antalet_kombinationer_grundram)) / 100
-        Form89.DataGridView1.Rows(5).Cells(5).Value = (Int(10000 * (antalraknatutdel / antalet_kombinationer_grundram_fast))) / 10
+        Form89.DataGridView1.Rows(5).Cells(5).Value = (Int(10000 * (antalraknatutdel / antalet_kombinationer_grundram_fast))) / 100
         antalet_kombinationer_grundram = antalraknatutdel
         My.Application.DoEvents()
     End Sub
@@ -475,7 +475,7 @@ Partial Public Class Form17
         Form89.DataGridView1.Rows(6).Cells(2).Value = (Int(10000 * antalraknatutdel / antalet_kombinationer_grundram)) / 100
         Form89.DataGridView1.Rows(6).Cells(3).Value = antalet_kombinationer_grundram - antalraknatutdel
         Form89.DataGridView1.Rows(6).Cells(4).Value = (Int(10000 * (antalet_kombinationer_grundram - antalraknatutdel) / antalet_kombinationer_grundram)) / 100
-        Form89.DataGridView1.Rows(6).Cells(5).Value = (Int(10000 * (antalraknatutdel / antalet_kombinationer_grundram_fast))) / 10
+        Form89.DataGridView1.Rows(6).Cells(5).Value = (Int(10000 * (antalraknatutdel / antalet_kombinationer_grundram_fast))) / 100
         ' The next filter loops over this reduced count. Each test looks at one row alone, so the
         ' final set of rows does not depend on the order the caller runs these filters in. The
         ' kept, removed and percentage figures in each grid row do depend on that order.

@@ -364,4 +364,18 @@ Public Class EngineTests
         Assert.Equal("1", CStr(f90.DataGridView2.Rows(0).Cells(6).Value))
     End Sub
 
+    <Fact>
+    Public Sub PairFilterShowsTheSameFixedTotalShareInForm89AsInItsOwnGrid()
+        Jallaren.My.MyProject.Forms.Form3.Laddaform17()
+        Array.Clear(Module1.antaltvaor_dubletter_grundram, 0, Module1.antaltvaor_dubletter_grundram.Length)
+        Module1.antaltvaor_dubletter_grundram(1) = True
+        ' Only 133 holds a lone pair of 3s: 1 of 4 rows kept, 25 % of the fixed total.
+        Basrader("133", "111", "333", "121")
+
+        F17().Filtrera_antal_tvaor_dubletter_grundram()
+
+        Assert.Equal("25", CStr(F17().DataGridView1.Rows(19).Cells(5).Value))
+        Assert.Equal("25", CStr(Jallaren.My.MyProject.Forms.Form89.DataGridView1.Rows(19).Cells(5).Value))
+    End Sub
+
 End Class
