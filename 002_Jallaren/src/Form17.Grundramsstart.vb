@@ -162,9 +162,10 @@ Partial Public Class Form17
                                                                     ' the row is "13" followed by twelve 4s from the
                                                                     ' default ranges.
                                                                     filtreradenkelrad(antalet_kombinationer_grundram) = kaa & Ab & Ac & Ad & ae & af & ag & ah & ai & aj & ak & al & am & an
-                                                                    ' This field is written only here. After the loops
-                                                                    ' it therefore holds the full generated count,
-                                                                    ' whatever happens to the working count afterwards.
+                                                                    ' In this mode the field is written only here. After
+                                                                    ' the loops it therefore holds the full generated
+                                                                    ' count, whatever happens to the working count
+                                                                    ' afterwards.
                                                                     antalet_kombinationer_grundram_fast = antalet_kombinationer_grundram
                                                                     ' Each new row starts unmarked in reducerad_rad, so
                                                                     ' a mark left from an earlier run cannot carry over
@@ -232,8 +233,10 @@ Partial Public Class Form17
 
             End Using
             ' The working count becomes the number of lines read, so an empty file gives zero rows
-            ' and the later tally is skipped.
+            ' and the later tally is skipped. The fixed total that column 5 of the grids divides by
+            ' is the same number of lines.
             antalet_kombinationer_grundram = rad
+            antalet_kombinationer_grundram_fast = rad
         End If
 
         ' Mode 2 performs the same clear-and-load sequence on the second statistics file.
@@ -254,6 +257,7 @@ Partial Public Class Form17
 
             End Using
             antalet_kombinationer_grundram = rad
+            antalet_kombinationer_grundram_fast = rad
         End If
 
         ' Any mode value above 2 loads from the third statistics file in the same way. Every value
@@ -276,6 +280,7 @@ Partial Public Class Form17
             ' From this point every source has set antalet_kombinationer_grundram as the number of
             ' rows the filters start from.
             antalet_kombinationer_grundram = rad
+            antalet_kombinationer_grundram_fast = rad
         End If
         ' All three Form2 bars restart at zero before filtering begins.
         Form2.ProgressBar1.Value = 0

@@ -378,4 +378,31 @@ Public Class EngineTests
         Assert.Equal("25", CStr(Jallaren.My.MyProject.Forms.Form89.DataGridView1.Rows(19).Cells(5).Value))
     End Sub
 
+    <Fact>
+    Public Sub StatisticsRunMeasuresColumnFiveAgainstTheRowsItLoaded()
+        Jallaren.My.MyProject.Forms.Form3.Laddaform17()
+        Array.Clear(Module1.filter, 0, Module1.filter.Length)
+        For k = 0 To 14
+            Module1.antalettor_grundram(k) = True
+        Next
+        Module1.filter(1) = True
+        Module1.avbryt = False
+        ' An earlier frame run left its own total.
+        Module1.antalet_kombinationer_grundram_fast = 7
+        Dim sparad = Module1.exePath
+        Module1.exePath = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("\"c, "/"c)
+        Module1.filtrera_statistiska_rader = 2
+        Try
+            F17().Grundramsstart()
+        Finally
+            Module1.exePath = sparad
+            Module1.filtrera_statistiska_rader = 0
+        End Try
+
+        ' Every statistics row is kept: all of the loaded total.
+        Dim rader = IO.File.ReadAllLines(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "statistik", "stryktipset_statistik.txt")).Length
+        Assert.Equal(CSng(rader), Module1.antalet_kombinationer_grundram_fast)
+        Assert.Equal("100", CStr(F17().DataGridView1.Rows(0).Cells(5).Value))
+    End Sub
+
 End Class
