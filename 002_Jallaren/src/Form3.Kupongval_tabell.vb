@@ -17,14 +17,15 @@ Partial Public Class Form3
         If sannolikhet_aktiverat = False Then aktivkupongnamn = ""
         SLACKFORM4()
         ' The match count is zero until a branch sets it to 13 or 8. If the clicked row matches no
-        ' branch it stays 0, so the start-odds count at the end loops zero times and neither
-        ' completeness check can disable the button.
+        ' branch, or its draw cannot be fetched, it stays 0, so the start-odds count at the end
+        ' loops zero times and neither completeness check can disable the button.
         spelobjekt = 0
 
         ' From here on, every runtime error is skipped and execution continues with the next
-        ' statement. A missing JSON field, an empty string given to CDbl or CInt, or a failed
-        ' request therefore leaves the target variable with its previous value instead of stopping
-        ' the load.
+        ' statement. An empty string given to CDbl or CInt therefore leaves the target variable
+        ' with its previous value instead of stopping the load. A missing JSON field reads as "0";
+        ' a failed request reads as draw number 0, and the branch then stops with a message and
+        ' goes to 10 with no coupon.
         On Error Resume Next
 
         ' pos3 indexes the events inside the read loops, 0 to 12 at most; as a Byte it never goes
@@ -95,6 +96,7 @@ Partial Public Class Form3
             Form2.Label8.Text = starttid
             ' omgang follows the draw number that was just read.
             omgang = kupong_drawnr
+            If kupong_drawnr = 0 Then MsgBox("Fel inläsning av kupongnumret", MsgBoxStyle.Information, "Fel") : GoTo 10
             ' Turnover is stored both as the fetched value and in omsattning. omsattning is what
             ' the Form73 turnover box is filled from after the event loop.
             omsattning_hamta = CSng(JsonHandler.GetJsonSection(jObj, $"draws[0].turnover"))
@@ -294,6 +296,7 @@ Partial Public Class Form3
             starttid = JsonHandler.GetJsonSection(jObj, $"draws[0].closeTime")
             Form2.Label8.Text = starttid
             omgang = kupong_drawnr
+            If kupong_drawnr = 0 Then MsgBox("Fel inläsning av kupongnumret", MsgBoxStyle.Information, "Fel") : GoTo 10
             ' Unlike the row 0 branch, omsattning is not updated here; the box is filled from
             ' omsattning_hamta after the loop.
             omsattning_hamta = CSng(JsonHandler.GetJsonSection(jObj, $"draws[0].turnover"))
@@ -469,6 +472,7 @@ Partial Public Class Form3
             Form2.Label8.Text = starttid
             ' omgang takes the draw number read from the single draw object.
             omgang = kupong_drawnr
+            If kupong_drawnr = 0 Then MsgBox("Fel inläsning av kupongnumret", MsgBoxStyle.Information, "Fel") : GoTo 10
             '###########################################################################################################
 
             'matchinfo översta play
@@ -632,6 +636,7 @@ Partial Public Class Form3
             tipset_tillganligt = JsonHandler.GetJsonSection(jObj, $"draws[{0}].drawState")
             Form2.Label8.Text = starttid
             omgang = kupong_drawnr
+            If kupong_drawnr = 0 Then MsgBox("Fel inläsning av kupongnumret", MsgBoxStyle.Information, "Fel") : GoTo 10
             ' Turnover and jackpot are read here; the boxes below get raw values first.
             omsattning_hamta = CSng(JsonHandler.GetJsonSection(jObj, $"draws[0].turnover"))
             jackpotItems_hamta = CStr(JsonHandler.GetJsonSection(jObj, $"draws[0].jackpotitems"))
@@ -795,6 +800,7 @@ Partial Public Class Form3
             tipset_tillganligt = JsonHandler.GetJsonSection(jObj, $"draws[{0}].drawState")
             Form2.Label8.Text = starttid
             omgang = kupong_drawnr
+            If kupong_drawnr = 0 Then MsgBox("Fel inläsning av kupongnumret", MsgBoxStyle.Information, "Fel") : GoTo 10
             ' Turnover and jackpot are read before the events.
             omsattning_hamta = CSng(JsonHandler.GetJsonSection(jObj, $"draws[0].turnover"))
             jackpotItems_hamta = CStr(JsonHandler.GetJsonSection(jObj, $"draws[0].jackpotitems"))
@@ -957,6 +963,7 @@ Partial Public Class Form3
             starttid = JsonHandler.GetJsonSection(jObj, $"draw.closeTime")
             Form2.Label8.Text = starttid
             omgang = kupong_drawnr
+            If kupong_drawnr = 0 Then MsgBox("Fel inläsning av kupongnumret", MsgBoxStyle.Information, "Fel") : GoTo 10
             '###########################################################################################################
             'matchinfo översta play
             tipset_tillganligt = JsonHandler.GetJsonSection(jObj, $"draw.drawState")
@@ -1099,7 +1106,8 @@ Partial Public Class Form3
         End If
 
 10:     Form72.Show()
-        ' Form18 is shown together with Form72 straight after the branches, before the early-exit
+        ' Form18 is shown together with Form72 straight after the branches (or where a branch
+        ' whose draw could not be fetched jumps, leaving the coupon empty), before the early-exit
         ' check below.
         Form18.Show()
 

@@ -196,4 +196,21 @@ Public Class CouponTests
                    End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Row_whose_draw_cannot_be_fetched_loads_no_coupon()
+        MedStandIn(Sub()
+                       ' The listed draw is gone when its row is clicked: the API answers 404.
+                       Dim lista = Valj(4)
+                       lista.Rows(5).Cells(7).Value = "9999"
+                       Dim klick = GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                       Dim graf = Module1.xstegvarde_graf_FT
+                       Module1.xstegvarde_graf_FT = 0
+                       Klicka_och_besvara(Sub() klick.Invoke(lista, New Object() {New DataGridViewCellEventArgs(0, 5)}), "OK")
+                       Module1.xstegvarde_graf_FT = graf
+                       ' No coupon of zeros: no matches, no teams.
+                       Assert.Equal(0, CInt(Module1.spelobjekt))
+                       Assert.Equal("", Module1.hemmalag(1))
+                   End Sub)
+    End Sub
+
 End Class
