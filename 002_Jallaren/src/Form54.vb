@@ -1578,9 +1578,9 @@ Public Class Form54
     End Sub
 
     ''' <summary>
-    ''' Clears all sequence types after confirmation: the Yes branch empties the list and text box
-    ''' and calls Stopparedutgang. The flags in antal_inversertyper_utgangsram are left alone, so
-    ''' the number buttons keep their colours.
+    ''' Clears all sequence types after confirmation: the Yes branch empties the list and text box,
+    ''' calls Stopparedutgang and blanks the stored types and count; No changes nothing. The flags
+    ''' in antal_inversertyper_utgangsram are left alone, so the number buttons keep their colours.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
@@ -1592,13 +1592,13 @@ Public Class Form54
 
             Form2.Stopparedutgang()
 
+            ' Blanks inverser_utgangsram slots 1 to 50 and sets the count to 0. Slot 0 is not
+            ' touched, and check_sekvenstyp is not called here.
+            For v = 1 To 50
+                inverser_utgangsram(aktivtutgangssystem, v) = ""
+                antal_inverser_utgangsram(aktivtutgangssystem) = 0
+            Next
         End If
-        ' Blanks inverser_utgangsram slots 1 to 50 and sets the count to 0. Slot 0 is not touched,
-        ' and check_sekvenstyp is not called here.
-        For v = 1 To 50
-            inverser_utgangsram(aktivtutgangssystem, v) = ""
-            antal_inverser_utgangsram(aktivtutgangssystem) = 0
-        Next
     End Sub
 
     ''' <summary>

@@ -245,4 +245,19 @@ Public Class OutputPanelsTests
 
         Assert.False(Module1.filter(140))
     End Sub
+
+    <Fact>
+    Public Sub Form54_clear_all_answered_No_keeps_the_stored_types()
+        Utgangssystem()
+        Dim f = Jallaren.My.MyProject.Forms.Form54
+        f.Show()
+        f.ListBox1.Items.Clear() : f.ListBox1.Items.Add("1X2")
+        f.check_sekvenstyp()
+
+        Klicka_och_besvara(Sub() f.Button2.PerformClick(), "No")
+
+        Assert.Equal(1, f.ListBox1.Items.Count)
+        Assert.Equal(1, CInt(Module1.antal_inverser_utgangsram(5)))
+        Assert.Equal("1X2", Module1.inverser_utgangsram(5, 1))
+    End Sub
 End Class
