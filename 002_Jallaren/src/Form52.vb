@@ -2172,7 +2172,7 @@ Err1:
 
     ''' <summary>
     ''' Full reset for the active system: clears all 51 count flags and button colours, then
-    ''' check_sekvens blanks the sequence slots, count and filter. Only after that are ListBox1 and
+    ''' check_sekvens zeroes the sequence count and the filter. Only after that are ListBox1 and
     ''' the input box cleared.
     ''' </summary>
     Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click
@@ -2234,9 +2234,9 @@ Err1:
         Button52.BackColor = Color.White
         Button53.BackColor = Color.White
         Button54.BackColor = Color.White
-        ' check_sekvens copies the list into sekvens_grundram, so it must run while the list still
-        ' holds its items; with the Clear moved above it, the copy loop would not run and
-        ' sekvens_grundram would keep its old contents.
+        ' check_sekvens runs while the list still holds its items, so its copy loop writes them
+        ' back into the sequence slots it has just blanked; every reader stops at the count, which
+        ' it leaves at 0.
         check_sekvens()
 
         ListBox1.Items.Clear()
@@ -2246,7 +2246,8 @@ Err1:
     End Sub
     ''' <summary>
     ''' Clears utgangsfilter slot 13 and all 51 count flags for the active system, and copies the
-    ''' current list into sekvens_grundram from slot 1. The sequence slots and ListBox1 stay intact.
+    ''' current list into sekvenstyp_utgangsram from slot 1, as check_sekvenstyp does. The sequence
+    ''' count and ListBox1 stay intact.
     ''' The final check_knappar_farg finds no marked count and disables the filter up-downs.
     ''' </summary>
     Public Sub check_sekvens1()
@@ -2256,9 +2257,8 @@ Err1:
 
         Next
         For a = 1 To ListBox1.Items.Count
-            ' sekvens_grundram has no system index, so this copy is the same for whichever output
-            ' system is active; entries above the list count keep their old values.
-            sekvens_grundram(a) = ListBox1.Items(a - 1)
+            ' Entries above the list count keep their old values.
+            sekvenstyp_utgangsram(aktivtutgangssystem, a) = ListBox1.Items(a - 1)
 
         Next
 
@@ -2266,8 +2266,8 @@ Err1:
     End Sub
     ''' <summary>
     ''' Works like check_sekvens1 but first blanks sequence slots 1 to 50 and sets the sequence
-    ''' count to 0. ListBox1 is not cleared here, so it still supplies the items copied into
-    ''' sekvens_grundram.
+    ''' count to 0. ListBox1 is not cleared here, so it still supplies the items copied back into
+    ''' the slots, which the zero count leaves unread.
     ''' </summary>
     Public Sub check_sekvens()
 
@@ -2282,7 +2282,7 @@ Err1:
 
         Next
         For a = 1 To ListBox1.Items.Count
-            sekvens_grundram(a) = ListBox1.Items(a - 1)
+            sekvenstyp_utgangsram(aktivtutgangssystem, a) = ListBox1.Items(a - 1)
 
         Next
 

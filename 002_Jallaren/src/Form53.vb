@@ -2379,8 +2379,8 @@ kikkorad:
         Next
 
         ' The list is emptied before check_inverstyper runs, so that routine's loop over slots 1
-        ' to the list count runs zero times; the stored texts stay in inverstyper_utgangsram while
-        ' the count becomes 0.
+        ' to the list count runs zero times; its loop over all 50 slots still blanks the stored
+        ' texts, and the count becomes 0.
         ListBox1.Items.Clear()
         TextBox1.Text = ""
         TextBox1.Focus()
@@ -2441,10 +2441,11 @@ kikkorad:
 
     End Sub
     ''' <summary>
-    ''' Shared reset. It zeroes inverstyper_grundram 1 to 50, sets filter slot 14 to 0, clears all
-    ''' 51 count flags of the active system, blanks the slots for the items currently listed and
-    ''' sets the count to 0. The closing check_knappar_farg then paints Form18.Button15 WhiteSmoke,
-    ''' and since no flag is set, check_filter_ok disables the selector and shows Inaktiv.
+    ''' Shared reset. It blanks inverstyper_utgangsram slots 1 to 50 of the active system, sets
+    ''' filter slot 14 to 0, clears all 51 count flags of the active system, blanks the slots for
+    ''' the items currently listed again and sets the count to 0. The closing check_knappar_farg
+    ''' then paints Form18.Button15 WhiteSmoke, and since no flag is set, check_filter_ok disables
+    ''' the selector and shows Inaktiv.
     ''' </summary>
     Sub check_inverstyper()
 
@@ -2453,7 +2454,7 @@ kikkorad:
         Dim inv As Single
 
         For inv = 1 To 50
-            inverstyper_grundram(inv) = 0
+            inverstyper_utgangsram(aktivtutgangssystem, inv) = ""
         Next
 
         utgangsfilter(aktivtutgangssystem, 14) = 0
@@ -2461,8 +2462,8 @@ kikkorad:
             antal_inverstyper_utgangsram(aktivtutgangssystem, inv) = False
         Next
 
-        ' Only as many slots as the list currently shows are blanked; with an empty list, none
-        ' are.
+        ' Only as many slots as the list currently shows are blanked here; with an empty list,
+        ' none are. The loop at the top has already blanked all 50.
         For inv = 1 To ListBox1.Items.Count
             inverstyper_utgangsram(aktivtutgangssystem, inv) = ""
         Next
@@ -2473,17 +2474,15 @@ kikkorad:
     End Sub
 
     ''' <summary>
-    ''' Clears antal_inverstyper_grundram 0 to 50, repaints all count buttons White and runs
+    ''' Clears the active system's count flags 0 to 50, repaints all count buttons White and runs
     ''' check_inverstyper. The list is not emptied here, so check_inverstyper blanks the slots of
-    ''' the listed items while the list still shows them, and it also clears the active system's
-    ''' count flags.
+    ''' the listed items while the list still shows them, and it clears the count flags once more.
     ''' </summary>
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
         Form2.Stopparedutgang()
-        ' This is the grundram flag array, not the utgangsram array that the count buttons toggle;
-        ' check_inverstyper clears that one below.
+        ' The flags the count buttons toggle; check_inverstyper clears them again below.
         For b = 0 To 50
-            antal_inverstyper_grundram(b) = False
+            antal_inverstyper_utgangsram(aktivtutgangssystem, b) = False
         Next
 
         Button4.BackColor = Color.White

@@ -2041,7 +2041,7 @@ lasfel:
         Form2.Stopparedutgang()
     End Sub
     ''' <summary>
-    ''' Clears filter mode slot 15, the antal_inverssekvenser_grundram flags 0 to 50, the
+    ''' Clears filter mode slot 15, the antal_inversertyper_utgangsram flags 0 to 50, the
     ''' inverser_utgangsram slots 1 to the list count, and the count, then refreshes colour and
     ''' filter state. The slot loop depends on the list's current size, so it blanks only as many
     ''' slots as the list holds when called.
@@ -2054,7 +2054,7 @@ lasfel:
 
         ' s14 is a Single, so 0 to 50 steps by 1.0 and each whole value indexes the array.
         For s14 = 0 To 50
-            antal_inverssekvenser_grundram(s14) = False
+            antal_inversertyper_utgangsram(aktivtutgangssystem, s14) = False
         Next
         For s14 = 1 To ListBox1.Items.Count
             inverser_utgangsram(aktivtutgangssystem, s14) = ""
@@ -2063,7 +2063,7 @@ lasfel:
         check_knappar_farg()
     End Sub
     ''' <summary>
-    ''' Applies the same resets of slot 15 and the antal_inverssekvenser_grundram flags as
+    ''' Applies the same resets of slot 15 and the antal_inversertyper_utgangsram flags as
     ''' Check_inverssekvens but leaves the sequence slots and the count alone. PictureBox2 uses it
     ''' to clear flags while keeping the list.
     ''' </summary>
@@ -2074,7 +2074,7 @@ lasfel:
         Dim s14 As Integer
 
         For s14 = 0 To 50
-            antal_inverssekvenser_grundram(s14) = False
+            antal_inversertyper_utgangsram(aktivtutgangssystem, s14) = False
         Next
         check_knappar_farg()
     End Sub

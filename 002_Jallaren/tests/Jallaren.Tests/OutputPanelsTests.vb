@@ -260,4 +260,24 @@ Public Class OutputPanelsTests
         Assert.Equal(1, CInt(Module1.antal_inverser_utgangsram(5)))
         Assert.Equal("1X2", Module1.inverser_utgangsram(5, 1))
     End Sub
+
+    <Fact>
+    Public Sub Form52_to_Form54_reset_pictures_leave_the_base_frame_data_alone()
+        Utgangssystem()
+        Module1.sekvens_grundram(1) = "X2" : Module1.inverstyper_grundram(1) = "1X"
+        Module1.antal_inverstyper_grundram(3) = True : Module1.antal_inverssekvenser_grundram(3) = True
+        Dim f52 = Jallaren.My.MyProject.Forms.Form52
+        f52.ListBox1.Items.Clear() : f52.ListBox1.Items.Add("11")
+        For Each f As Form In {f52, Jallaren.My.MyProject.Forms.Form53, Jallaren.My.MyProject.Forms.Form54}
+            f.Show()
+            For Each bild In {"PictureBox1_Click", "PictureBox2_Click"}
+                f.GetType().GetMethod(bild, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, New Object() {f, EventArgs.Empty})
+            Next
+        Next
+
+        Assert.Equal("X2", Module1.sekvens_grundram(1))
+        Assert.Equal("1X", Module1.inverstyper_grundram(1))
+        Assert.True(Module1.antal_inverstyper_grundram(3))
+        Assert.True(Module1.antal_inverssekvenser_grundram(3))
+    End Sub
 End Class
