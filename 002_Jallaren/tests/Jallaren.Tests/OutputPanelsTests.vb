@@ -280,4 +280,33 @@ Public Class OutputPanelsTests
         Assert.True(Module1.antal_inverstyper_grundram(3))
         Assert.True(Module1.antal_inverssekvenser_grundram(3))
     End Sub
+
+    <Fact>
+    Public Sub Form52_and_Form55_count_buttons_keep_the_chosen_filter_mode()
+        Utgangssystem()
+        For n = 0 To 50 : Module1.antal_sekvenstyper_utgangsram(5, n) = False : Next
+        Module1.antal_sekvenstyper_utgangsram(5, 3) = True : Module1.antal_sekvenstyper_utgangsram(5, 6) = True
+        Dim f52 = Jallaren.My.MyProject.Forms.Form52
+        f52.Show() : f52.ListBox1.Items.Clear()
+        f52.check_filter_ok()
+        f52.DomainUpDown1.SelectedIndex = 0
+        f52.DomainUpDown1.SelectedIndex = 2 ' Grupp
+
+        f52.Button10.PerformClick() ' count 6 off, count 3 stays marked
+
+        Assert.Equal(2, CInt(Module1.utgangsfilter(5, 13)))
+
+        For n = 0 To 29 : Module1.diff_diff(5, n) = False : Next
+        Module1.diff_diff(5, 1) = True
+        Dim f55 = Jallaren.My.MyProject.Forms.Form55
+        f55.Show()
+        f55.Button16.Visible = True ' row 14 as Form3.Laddaform55 shows it for 14 matches
+        f55.check_filter_ok()
+        f55.DomainUpDown1.SelectedIndex = 0
+        f55.DomainUpDown1.SelectedIndex = 2 ' Grupp
+
+        f55.Button16.PerformClick() ' difference -14 on
+
+        Assert.Equal(2, CInt(Module1.utgangsfilter(5, 16)))
+    End Sub
 End Class
