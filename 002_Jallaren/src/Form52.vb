@@ -74,10 +74,10 @@ Public Class Form52
     ''' system, provided the box is not empty and the sequence is not already listed.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        ' The click is refused with a message only once the list already holds more than 250
-        ' entries.
-        If ListBox1.Items.Count > 250 Then
-            MsgBox("Progammet kan hantera max 250 olika sekvenstyper för varje utgångssystem", vbExclamation, "Maxvärde nådd")
+        ' The click is refused with a message once the list already holds 50 entries, the number
+        ' of slots sekvenstyp_utgangsram has for each system.
+        If ListBox1.Items.Count > 49 Then
+            MsgBox("Progammet kan hantera max 50 olika sekvenstyper för varje utgångssystem", vbExclamation, "Maxvärde nådd")
             Exit Sub
         End If
 

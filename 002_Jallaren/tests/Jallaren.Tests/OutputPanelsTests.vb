@@ -309,4 +309,20 @@ Public Class OutputPanelsTests
 
         Assert.Equal(2, CInt(Module1.utgangsfilter(5, 16)))
     End Sub
+
+    <Fact>
+    Public Sub Form52_add_refuses_the_51st_sequence()
+        Utgangssystem()
+        Dim f = Jallaren.My.MyProject.Forms.Form52
+        f.Show()
+        f.ListBox1.Items.Clear()
+        For n = 1 To 50 : f.ListBox1.Items.Add(New String("1"c, n)) : Next
+        f.check_sekvenstyp()
+        f.TextBox1.Text = "2"
+
+        Klicka_och_besvara(Sub() f.Button1.PerformClick(), "OK")
+
+        Assert.Equal(50, f.ListBox1.Items.Count)
+        Assert.Equal(50, CInt(Module1.antal_sekvenstyp_utgangsram(5)))
+    End Sub
 End Class
