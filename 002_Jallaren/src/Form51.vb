@@ -1709,11 +1709,11 @@ skrivfel:
             antal_filtertyp_utgangsram(aktivtutgangssystem) = antal
             For VariabelT2 = 1 To antal
                 ' Checked before each read: once the list holds 50 entries, the load stops with
-                ' a message and closes the file.
+                ' a message and closes the file, and the resync below still runs.
                 If ListBox1.Items.Count > 49 Then
                     MsgBox("Progammet kan hantera max 50 olika filtertyper för grundramen", MsgBoxStyle.Exclamation, Title:="Maxvärde nådd")
                     FileClose(1)
-                    Exit Sub
+                    Exit For
                 End If
                 sekvenstyp = LineInput(1)
                 ' Reset for each line; becomes 1 if the sequence is already in slots 1..Count.

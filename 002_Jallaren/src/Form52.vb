@@ -2092,11 +2092,11 @@ Err1:
             antal_sekvenstyp_utgangsram(aktivtutgangssystem) = hito
             For rad = 1 To hito
                 ' Checked before each line is read. Once the list holds 50 items the file is
-                ' closed and the handler returns without the final resync.
+                ' closed and the loop ends, so the final resync still runs.
                 If ListBox1.Items.Count > 49 Then
                     MsgBox("Progammet kan hantera max 50 olika filtertyper för grundramen", vbExclamation, "Maxvärde nådd")
                     FileClose(1)
-                    Exit Sub
+                    Exit For
                 End If
                 rad_string = LineInput(1)
 
@@ -2115,8 +2115,8 @@ Err1:
 
                 End If
             Next
-            ' Stopparedutgang and the resync run here when a file was chosen and every line was
-            ' read without hitting the size limit; after a read error label 2 runs them.
+            ' Stopparedutgang and the resync run here when a file was chosen and read, also when
+            ' the size limit ended the loop; after a read error label 2 runs them.
             Form2.Stopparedutgang()
             check_sekvenstyp()
 

@@ -2290,11 +2290,12 @@ kikkorad:
             ' A header of 0 skips the loop and leaves the list as it was.
             For utgYY = 1 To antalfiltertyper
                 ' Checked before each line. Once 50 items are listed, the load stops with a
-                ' message and closes the file, and the lines already added are kept.
+                ' message and closes the file, and the lines already added are kept and resynced
+                ' below.
                 If ListBox1.Items.Count > 49 Then
                     MsgBox("Progammet kan hantera max 50 olika filtertyper för grundramen", vbExclamation, "Maxvärde nådd")
                     FileClose(1) ' Stäng filen
-                    Exit Sub
+                    Exit For
                 End If
 
                 Dim utgys As String = LineInput(1)

@@ -1877,11 +1877,11 @@ skrivfel:
             For v2ng = 1 To s15
 
                 ' Checked before each line is read, so loading stops and the file is closed once
-                ' the list already holds 50 entries.
+                ' the list already holds 50 entries; the resync after the loop still runs.
                 If ListBox1.Items.Count > 49 Then
                     MsgBox("Progammet kan hantera max 50 olika filtertyper för grundramen", MsgBoxStyle.Exclamation, "Maxvärde nådd")
                     FileClose(1)
-                    Exit Sub
+                    Exit For
                 End If
                 s143 = LineInput(1)
                 Dim s145 As Byte = 0

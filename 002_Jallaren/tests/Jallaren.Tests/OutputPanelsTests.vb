@@ -325,4 +325,50 @@ Public Class OutputPanelsTests
         Assert.Equal(50, f.ListBox1.Items.Count)
         Assert.Equal(50, CInt(Module1.antal_sekvenstyp_utgangsram(5)))
     End Sub
+
+    <Fact>
+    Public Sub Form52_and_Form54_loads_that_fill_the_list_store_the_list_count()
+        Utgangssystem()
+        Dim fil = IO.Path.Combine(IO.Path.GetTempPath(), "Form54test.sekv1")
+        IO.File.WriteAllLines(fil, {"2", "2", "22"})
+        Module1.exePath = IO.Path.GetTempPath().TrimEnd("/"c)
+        Dim f52 = Jallaren.My.MyProject.Forms.Form52, f54 = Jallaren.My.MyProject.Forms.Form54
+        f52.Show() : f52.ListBox1.Items.Clear()
+        f54.Show() : f54.ListBox1.Items.Clear()
+        For n = 1 To 49
+            f52.ListBox1.Items.Add(New String("1"c, n)) : f54.ListBox1.Items.Add(New String("1"c, n))
+        Next
+        f52.check_sekvenstyp() : f54.check_sekvenstyp()
+
+        Ladda(f52.Button106, fil) ' the second line meets the limit of 50
+        Ladda(f54.Button106, fil)
+
+        Assert.Equal(50, CInt(Module1.antal_sekvenstyp_utgangsram(5)))
+        Assert.Equal(50, CInt(Module1.antal_inverser_utgangsram(5)))
+    End Sub
+
+    ' Clicks knapp, answers Mono's file dialog with fil and then the message box with OK.
+    Private Shared Sub Ladda(knapp As Button, fil As String)
+        Using svara As New Timer With {.Interval = 200}
+            AddHandler svara.Tick,
+                Sub()
+                    Dim ruta = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(r) r.GetType().Name = "DialogForm")
+                    If ruta Is Nothing Then Besvara("OK") : Return
+                    Dim delar = Delar_av(ruta).ToList()
+                    delar.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = fil
+                    delar.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+                End Sub
+            svara.Start()
+            knapp.PerformClick()
+        End Using
+    End Sub
+
+    Private Shared Iterator Function Delar_av(c As Control) As IEnumerable(Of Control)
+        For Each k As Control In c.Controls
+            Yield k
+            For Each u In Delar_av(k)
+                Yield u
+            Next
+        Next
+    End Function
 End Class
