@@ -349,8 +349,10 @@ Public Class Form52
     End Sub
 
     ''' <summary>
-    ''' Count 6 (Button10) acts on flag index 6 as the other count buttons do; utgangsfilter slot 13
-    ''' is not touched here unless check_filter_ok finds no count marked.
+    ''' Count 6 (Button10). Marking works as on the other count buttons, but the unmark branch also
+    ''' sets DomainUpDown1 to Aktiv, writes 1 to utgangsfilter slot 13 and paints it Lime.
+    ''' check_sekvenstyp then still resets the filter to Inaktiv and 0 when count 6 was the only
+    ''' marked count.
     ''' </summary>
     Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
         Dim utgangsrams_finns As Byte
@@ -374,7 +376,11 @@ Public Class Form52
             antal_sekvenstyper_utgangsram(aktivtutgangssystem, 6) = False
 
             Button10.BackColor = Color.White
-
+            ' Example: with counts 3 and 6 marked and the filter in Grupp, unmarking 6 leaves
+            ' utgangsfilter slot 13 at 1, because count 3 keeps check_filter_ok from resetting it.
+            DomainUpDown1.Text = "Aktiv"
+            utgangsfilter(aktivtutgangssystem, 13) = 1
+            DomainUpDown1.BackColor = Color.Lime
         End If
         Form2.Stopparedutgang()
         check_sekvenstyp()

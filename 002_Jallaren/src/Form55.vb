@@ -659,12 +659,19 @@ Public Class Form55
     ''' <summary>
     ''' Label "-14", diff_diff index 0. For every difference button the index is the label plus 14:
     ''' -14 → 0, -1 → 13, 0 → 14, 13 → 27, 14 → 28. Unlike Button17 through Button14, this handler
-    ''' skips the output-frame check.
+    ''' skips the output-frame check. When it switches on, it also makes the filter mode active
+    ''' itself instead of going through DomainUpDown1.
     ''' </summary>
     Private Sub Button16_Click(sender As Object, e As EventArgs) Handles Button16.Click
         If diff_diff(aktivtutgangssystem, 0) = False Then
             diff_diff(aktivtutgangssystem, 0) = True
             Button16.BackColor = Color.Gold
+            ' The displayed text and, on the next line, the stored mode 1 are set together. The
+            ' mode therefore becomes Aktiv even while DomainUpDown1 is still disabled from an
+            ' earlier check_filter_ok.
+            DomainUpDown1.Text = "Aktiv"
+            utgangsfilter(aktivtutgangssystem, 16) = 1
+            DomainUpDown1.BackColor = Color.Lime
         Else
             ' Switching off leaves utgangsfilter as it is. It drops back to 0 only through
             ' check_filter_ok, and only once no difference flag at all remains.
@@ -1368,8 +1375,8 @@ Public Class Form55
         checH_diff()
     End Sub
     ''' <summary>
-    ''' Label "14", index 28, the mirror of Button16. It has no output-frame guard, and like
-    ''' Button16 it leaves the filter mode alone. It starts hidden in the designer.
+    ''' Label "14", index 28, the mirror of Button16. It has no output-frame guard, and unlike
+    ''' Button16 it leaves the filter mode alone when switched on. It starts hidden in the designer.
     ''' </summary>
     Private Sub Button15_Click(sender As Object, e As EventArgs) Handles Button15.Click
         If diff_diff(aktivtutgangssystem, 28) = False Then

@@ -134,31 +134,4 @@ Public Class BasePanels1Tests
         Assert.Equal(50, lista.Items.Count)
         Assert.True(Jallaren.My.MyProject.Forms.Form4.Enabled)
     End Sub
-
-    ' Clicks knapp and answers the file dialog it opens (Mono's own dialog form) with fil, and a
-    ' message box after it with OK.
-    Private Shared Sub Klicka_och_ladda(knapp As Button, fil As String)
-        Using svara As New Timer With {.Interval = 200}
-            AddHandler svara.Tick,
-                Sub()
-                    For Each ruta In Application.OpenForms.OfType(Of Form)().Where(Function(r) r.GetType().Name = "DialogForm").ToList()
-                        Dim delar = Delar_av(ruta)
-                        delar.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = fil
-                        delar.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
-                    Next
-                    Besvara("OK")
-                End Sub
-            svara.Start()
-            knapp.PerformClick()
-        End Using
-    End Sub
-
-    Private Shared Function Delar_av(c As Control) As List(Of Control)
-        Dim alla As New List(Of Control)
-        For Each k As Control In c.Controls
-            alla.Add(k)
-            alla.AddRange(Delar_av(k))
-        Next
-        Return alla
-    End Function
 End Class

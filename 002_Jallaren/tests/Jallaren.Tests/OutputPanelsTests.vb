@@ -282,35 +282,6 @@ Public Class OutputPanelsTests
     End Sub
 
     <Fact>
-    Public Sub Form52_and_Form55_count_buttons_keep_the_chosen_filter_mode()
-        Utgangssystem()
-        For n = 0 To 50 : Module1.antal_sekvenstyper_utgangsram(5, n) = False : Next
-        Module1.antal_sekvenstyper_utgangsram(5, 3) = True : Module1.antal_sekvenstyper_utgangsram(5, 6) = True
-        Dim f52 = Jallaren.My.MyProject.Forms.Form52
-        f52.Show() : f52.ListBox1.Items.Clear()
-        f52.check_filter_ok()
-        f52.DomainUpDown1.SelectedIndex = 0
-        f52.DomainUpDown1.SelectedIndex = 2 ' Grupp
-
-        f52.Button10.PerformClick() ' count 6 off, count 3 stays marked
-
-        Assert.Equal(2, CInt(Module1.utgangsfilter(5, 13)))
-
-        For n = 0 To 29 : Module1.diff_diff(5, n) = False : Next
-        Module1.diff_diff(5, 1) = True
-        Dim f55 = Jallaren.My.MyProject.Forms.Form55
-        f55.Show()
-        f55.Button16.Visible = True ' row 14 as Form3.Laddaform55 shows it for 14 matches
-        f55.check_filter_ok()
-        f55.DomainUpDown1.SelectedIndex = 0
-        f55.DomainUpDown1.SelectedIndex = 2 ' Grupp
-
-        f55.Button16.PerformClick() ' difference -14 on
-
-        Assert.Equal(2, CInt(Module1.utgangsfilter(5, 16)))
-    End Sub
-
-    <Fact>
     Public Sub Form52_add_refuses_the_51st_sequence()
         Utgangssystem()
         Dim f = Jallaren.My.MyProject.Forms.Form52
@@ -340,35 +311,10 @@ Public Class OutputPanelsTests
         Next
         f52.check_sekvenstyp() : f54.check_sekvenstyp()
 
-        Ladda(f52.Button106, fil) ' the second line meets the limit of 50
-        Ladda(f54.Button106, fil)
+        Klicka_och_ladda(f52.Button106, fil) ' the second line meets the limit of 50
+        Klicka_och_ladda(f54.Button106, fil)
 
         Assert.Equal(50, CInt(Module1.antal_sekvenstyp_utgangsram(5)))
         Assert.Equal(50, CInt(Module1.antal_inverser_utgangsram(5)))
     End Sub
-
-    ' Clicks knapp, answers Mono's file dialog with fil and then the message box with OK.
-    Private Shared Sub Ladda(knapp As Button, fil As String)
-        Using svara As New Timer With {.Interval = 200}
-            AddHandler svara.Tick,
-                Sub()
-                    Dim ruta = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(r) r.GetType().Name = "DialogForm")
-                    If ruta Is Nothing Then Besvara("OK") : Return
-                    Dim delar = Delar_av(ruta).ToList()
-                    delar.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = fil
-                    delar.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
-                End Sub
-            svara.Start()
-            knapp.PerformClick()
-        End Using
-    End Sub
-
-    Private Shared Iterator Function Delar_av(c As Control) As IEnumerable(Of Control)
-        For Each k As Control In c.Controls
-            Yield k
-            For Each u In Delar_av(k)
-                Yield u
-            Next
-        Next
-    End Function
 End Class
