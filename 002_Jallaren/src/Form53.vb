@@ -2379,9 +2379,8 @@ kikkorad:
             antal_inverstyper_utgangsram(aktivtutgangssystem, b) = False
         Next
 
-        ' The list is emptied before check_inverstyper runs, so that routine's loop over slots 1
-        ' to the list count runs zero times; its loop over all 50 slots still blanks the stored
-        ' texts, and the count becomes 0.
+        ' The list is emptied before check_inverstyper runs, which blanks all 50 stored texts and
+        ' sets the count to 0.
         ListBox1.Items.Clear()
         TextBox1.Text = ""
         TextBox1.Focus()
@@ -2443,8 +2442,8 @@ kikkorad:
     End Sub
     ''' <summary>
     ''' Shared reset. It blanks inverstyper_utgangsram slots 1 to 50 of the active system, sets
-    ''' filter slot 14 to 0, clears all 51 count flags of the active system, blanks the slots for
-    ''' the items currently listed again and sets the count to 0. The closing check_knappar_farg
+    ''' filter slot 14 to 0, clears all 51 count flags of the active system and sets the count to
+    ''' 0. The closing check_knappar_farg
     ''' then paints Form18.Button15 WhiteSmoke, and since no flag is set, check_filter_ok disables
     ''' the selector and shows Inaktiv.
     ''' </summary>
@@ -2463,12 +2462,6 @@ kikkorad:
             antal_inverstyper_utgangsram(aktivtutgangssystem, inv) = False
         Next
 
-        ' Only as many slots as the list currently shows are blanked here; with an empty list,
-        ' none are. The loop at the top has already blanked all 50.
-        For inv = 1 To ListBox1.Items.Count
-            inverstyper_utgangsram(aktivtutgangssystem, inv) = ""
-        Next
-
         antal_inverstyp_utgangsram(aktivtutgangssystem) = 0
         check_knappar_farg()
 
@@ -2476,8 +2469,8 @@ kikkorad:
 
     ''' <summary>
     ''' Clears the active system's count flags 0 to 50, repaints all count buttons White and runs
-    ''' check_inverstyper. The list is not emptied here, so check_inverstyper blanks the slots of
-    ''' the listed items while the list still shows them, and it clears the count flags once more.
+    ''' check_inverstyper. The list is not emptied here, but check_inverstyper blanks all 50 stored
+    ''' texts while the list still shows them, and it clears the count flags once more.
     ''' </summary>
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
         Form2.Stopparedutgang()
