@@ -31,16 +31,25 @@ static int is_dir(const char *path)
     return stat(path, &st) == 0 && S_ISDIR(st.st_mode);
 }
 
-/* Creates the folder and its parents; true when it exists afterwards. Backslashes count as
- * separators, as the program writes its paths with them. */
+/* Copies name into path (4096 bytes) with backslashes as slashes, as the program writes its paths
+ * with them; gives the length, or 0 when name is empty or too long. */
+static size_t to_path(const char *name, char *path)
+{
+    size_t i, n;
+    if (name == NULL || (n = strlen(name)) == 0 || n >= 4096)
+        return 0;
+    for (i = 0; i <= n; i++)
+        path[i] = name[i] == '\\' ? '/' : name[i];
+    return n;
+}
+
+/* Creates the folder and its parents; true when it exists afterwards. */
 int DirCreate(const char *Directory)
 {
     char path[4096];
     size_t i, n;
-    if (Directory == NULL || (n = strlen(Directory)) == 0 || n >= sizeof path)
+    if ((n = to_path(Directory, path)) == 0)
         return 0;
-    for (i = 0; i <= n; i++)
-        path[i] = Directory[i] == '\\' ? '/' : Directory[i];
     for (i = 1; i < n; i++) {
         if (path[i] == '/') {
             path[i] = '\0';
@@ -52,17 +61,12 @@ int DirCreate(const char *Directory)
     return is_dir(path);
 }
 
-/* True when FName names an existing file, not a folder; backslashes count as separators. */
+/* True when FName names an existing file, not a folder. */
 int FileExists(const char *FName)
 {
     char path[4096];
-    size_t i, n;
     struct stat st;
-    if (FName == NULL || (n = strlen(FName)) == 0 || n >= sizeof path)
-        return 0;
-    for (i = 0; i <= n; i++)
-        path[i] = FName[i] == '\\' ? '/' : FName[i];
-    return stat(path, &st) == 0 && S_ISREG(st.st_mode);
+    return to_path(FName, path) != 0 && stat(path, &st) == 0 && S_ISREG(st.st_mode);
 }
 
 static struct timespec started;
